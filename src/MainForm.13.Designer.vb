@@ -1,0 +1,52 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label42 As Label
+    Friend WithEvents RadioButton9 As RadioButton
+    Friend WithEvents RadioButton10 As RadioButton
+    Friend WithEvents Panel59 As Panel
+    Friend WithEvents Label81 As Label
+    Friend WithEvents RadioButton68 As RadioButton
+    Friend WithEvents RadioButton69 As RadioButton
+    Friend WithEvents Panel35 As Panel
+    Friend WithEvents Label69 As Label
+    Friend WithEvents CurrentControl_Enabled As RadioButton
+    Friend WithEvents CurrentControl_Disabled As RadioButton
+    Friend WithEvents Panel33 As Panel
+    Friend WithEvents Label45 As Label
+    Friend WithEvents OpedDriveTestmode_Enabled As RadioButton
+    Friend WithEvents OpedDriveTestmode_Disabled As RadioButton
+    Friend WithEvents Panel61 As Panel
+    Friend WithEvents Label83 As Label
+    Friend WithEvents DelayStandbyUntilStationary_Enabled As RadioButton
+    Friend WithEvents DelayStandbyUntilStationary_Disabled As RadioButton
+    Friend WithEvents Panel38 As Panel
+    Friend WithEvents RadioButton60 As RadioButton
+    Friend WithEvents RadioButton61 As RadioButton
+    Friend WithEvents Panel62 As Panel
+    Friend WithEvents Label85 As Label
+    Friend WithEvents RadioButton74 As RadioButton
+    Friend WithEvents RadioButton75 As RadioButton
+    Friend WithEvents Panel56 As Panel
+    Friend WithEvents Label71 As Label
+    Friend WithEvents DirectDriveAngle_Enabled As RadioButton
+    Friend WithEvents DirectDriveAngle_Disabled As RadioButton
+    Friend WithEvents Panel63 As Panel
+    Friend WithEvents Label96 As Label
+    Friend WithEvents RadioButton76 As RadioButton
+    Friend WithEvents RadioButton77 As RadioButton
+    Friend WithEvents Panel70 As Panel
+    Friend WithEvents Label122 As Label
+    Friend WithEvents RadioButton78 As RadioButton
+    Friend WithEvents RadioButton79 As RadioButton
+    Friend WithEvents StartupCurrentLimit_1_2 As RadioButton
+    Friend WithEvents StartupCurrentLimit_3_8 As RadioButton
+    Friend WithEvents StartupMode_AlignGo As RadioButton
+    Friend WithEvents StartupMode_SlightMove As RadioButton
+    Friend WithEvents Panel60 As Panel
+    Friend WithEvents Label82 As Label
+    Friend WithEvents OpenWindowTestmode_Enabled As RadioButton
+    Friend WithEvents OpenWindowTestmode_Disabled As RadioButton
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Label36 As Label
+End Class

@@ -1,0 +1,62 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar8_DS As System.Windows.Forms.TrackBar
+    Friend WithEvents Panel55 As System.Windows.Forms.Panel
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents IpdCurrentThreshold As System.Windows.Forms.TrackBar
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Panel72 As System.Windows.Forms.Panel
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar13_DS As System.Windows.Forms.TrackBar
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents SafeBraking_2x As System.Windows.Forms.RadioButton
+    Friend WithEvents SafeBraking_1x As System.Windows.Forms.RadioButton
+    Friend WithEvents SafeBraking_8x As System.Windows.Forms.RadioButton
+    Friend WithEvents SafeBraking_4x As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel71 As System.Windows.Forms.Panel
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton51 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton52 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel73 As System.Windows.Forms.Panel
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton53 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton54 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel74 As System.Windows.Forms.Panel
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton55 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton82 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel75 As System.Windows.Forms.Panel
+    Friend WithEvents Label155 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton83 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton84 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel43 As System.Windows.Forms.Panel
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton107 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton108 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton111 As System.Windows.Forms.RadioButton
+    Friend WithEvents r134_DS As System.Windows.Forms.TextBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents r133_DS As System.Windows.Forms.TextBox
+    Friend WithEvents r130_DS As System.Windows.Forms.TextBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents r131_DS As System.Windows.Forms.TextBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents PolePairs As System.Windows.Forms.TextBox
+    Friend WithEvents CurrentStatus As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents TextBox8_DS As System.Windows.Forms.TextBox
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents SpeedRatio As System.Windows.Forms.TextBox
+    Friend WithEvents Panel52 As System.Windows.Forms.Panel
+    Friend WithEvents StartupLockDetect_13deg As System.Windows.Forms.RadioButton
+    Friend WithEvents StartupLockDetect_9deg As System.Windows.Forms.RadioButton
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents OcpFilter_240ns As System.Windows.Forms.RadioButton
+    Friend WithEvents OcpFilter_NoFilter As System.Windows.Forms.RadioButton
+    Friend WithEvents OcpFilter_120ns As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel78 As System.Windows.Forms.Panel
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents OcpResetMode_5econds As System.Windows.Forms.RadioButton
+    Friend WithEvents OcpResetMode_MotorRestart As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel77 As System.Windows.Forms.Panel
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton133 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton134 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel76 As System.Windows.Forms.Panel
+    Friend WithEvents Label156 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton131 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton132 As System.Windows.Forms.RadioButton
+    Friend WithEvents SetDemandViaI2C As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel79 As System.Windows.Forms.Panel
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents SenseResistor As System.Windows.Forms.TrackBar
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents Panel81 As System.Windows.Forms.Panel
+    Friend WithEvents Label175 As System.Windows.Forms.Label
+    Friend WithEvents RatedVoltage As System.Windows.Forms.TrackBar
+    Friend WithEvents Label176 As System.Windows.Forms.Label
+    Friend WithEvents Panel83 As System.Windows.Forms.Panel
+    Friend WithEvents Label177 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar27_DS As System.Windows.Forms.TrackBar
+    Friend WithEvents Panel86 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton141 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton142 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton143 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton144 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton139 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton140 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel95 As System.Windows.Forms.Panel
+    Friend WithEvents Label194 As System.Windows.Forms.Label
+    Friend WithEvents Standby_Disabled As System.Windows.Forms.RadioButton
+    Friend WithEvents Standby_Enabled As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel94 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton173 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton174 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel96 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton177 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton178 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel93 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton171 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton172 As System.Windows.Forms.RadioButton
+End Class

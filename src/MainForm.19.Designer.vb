@@ -1,0 +1,52 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents OverSpeedFault_Enabled As System.Windows.Forms.RadioButton
+    Friend WithEvents OverSpeedFault_Disabled As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel112 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton195 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton196 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents RadioButton197 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton198 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label241 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton199 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton200 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel115 As System.Windows.Forms.Panel
+    Friend WithEvents Label246 As System.Windows.Forms.Label
+    Friend WithEvents BrakeMode_Uncontrolled As System.Windows.Forms.RadioButton
+    Friend WithEvents BrakeMode_WhenSafe As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel114 As System.Windows.Forms.Panel
+    Friend WithEvents Label243 As System.Windows.Forms.Label
+    Friend WithEvents SpdMode_Analog As System.Windows.Forms.RadioButton
+    Friend WithEvents SpdMode_Digital As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel113 As System.Windows.Forms.Panel
+    Friend WithEvents LockDetectRestartAttempt_10x As System.Windows.Forms.RadioButton
+    Friend WithEvents LockDetectRestartAttempt_5x As System.Windows.Forms.RadioButton
+    Friend WithEvents Label242 As System.Windows.Forms.Label
+    Friend WithEvents LockDetectRestartAttempt_3x As System.Windows.Forms.RadioButton
+    Friend WithEvents LockDetectRestartAttempt_Always As System.Windows.Forms.RadioButton
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents Panel120 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton217 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton218 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel110 As System.Windows.Forms.Panel
+    Friend WithEvents Label257 As System.Windows.Forms.Label
+    Friend WithEvents SoftOffTime_4s As System.Windows.Forms.RadioButton
+    Friend WithEvents SoftOffTime_1s As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel116 As System.Windows.Forms.Panel
+    Friend WithEvents Label258 As System.Windows.Forms.Label
+    Friend WithEvents VibrationLockDetect_Enabled As System.Windows.Forms.RadioButton
+    Friend WithEvents VibrationLockDetect_Disabled As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel117 As System.Windows.Forms.Panel
+    Friend WithEvents Label259 As System.Windows.Forms.Label
+    Friend WithEvents DeadtimeCompensation_Enabled As System.Windows.Forms.RadioButton
+    Friend WithEvents DeadtimeCompensation_Disabled As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel118 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton213 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton214 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel119 As System.Windows.Forms.Panel
+    Friend WithEvents Label262 As System.Windows.Forms.Label
+    Friend WithEvents LockDetectReset_10s As System.Windows.Forms.RadioButton
+    Friend WithEvents LockDetectReset_5s As System.Windows.Forms.RadioButton
+End Class
