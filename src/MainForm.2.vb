@@ -230,7 +230,7 @@ Partial Public Class MainForm
         End Select
     End Function
 
-    Friend Sub MainForm_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Friend Sub MainForm_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MessageConsole_DS.KeyPress
         Dim c As Char = e.KeyChar
         ' Space toggles PWM_Button1, and + and - change the scale one step.
         If (c = " ") Then

@@ -848,6 +848,10 @@ Partial Public Class MainForm
     ''' Rebuilds word 8 from the controls and sends it to the live register on every change.
     ''' </summary>
     Private Sub update_shadow8(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AccelRange_Low.Click, AccelRange_High.Click, Direction_ACB.Click, Direction_ABC.Click, PwmInputFreq_High.Click, PwmInputFreq_Low.Click, SpeedControl_OpenLoop.Click, SpeedControl_ClosedLoop.Click, DigitalSpeedMode_PWM.Click, DigitalSpeedMode_Clock.Click, RatedSpeed.ValueChanged
+        writeShadow(8, 2, eepromWord8())
+    End Sub
+
+    Function eepromWord8() As Integer
         Dim bit8_10, bit8_11, bit8_12, bit8_13, bit8_14 As Integer
 
         bit8_10 = IIf(SpeedControl_OpenLoop.Checked, 0, 1)
@@ -859,14 +863,22 @@ Partial Public Class MainForm
         ' Bits 0-10 hold rated speed and bits 11-15 one flag each. Example: rated speed 1000 with
         ' only closed loop set gives 1000 + (1 << 11) = 3048 (0BE8). RatedSpeed is not masked, so
         ' it must stay within 0..2047.
-        writeShadow(8, 2, RatedSpeed.Value + (bit8_10 << 11) + (bit8_11 << 12) + (bit8_12 << 13) + (bit8_13 << 14) + (bit8_14 << 15))
-    End Sub
+        Return RatedSpeed.Value + (bit8_10 << 11) + (bit8_11 << 12) + (bit8_12 << 13) + (bit8_13 << 14) + (bit8_14 << 15)
+    End Function
 
     Private Sub update_shadow9(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AccelerationAtStartup.ValueChanged, MotorResistance.ValueChanged
-        writeShadow(9, 2, AccelerationAtStartup.Value + (MotorResistance.Value << 8))
+        writeShadow(9, 2, eepromWord9())
     End Sub
 
+    Function eepromWord9() As Integer
+        Return AccelerationAtStartup.Value + (MotorResistance.Value << 8)
+    End Function
+
     Private Sub update_shadow10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonA11.Click, RadioButtonA12.Click, StartupCurrentLimit_2.Click, StartupCurrentLimit_1_4.Click, StartupCurrentLimit_3_8.Click, StartupCurrentLimit_1_2.Click, StartupCurrentLimit_5_8.Click, StartupCurrentLimit_3_4.Click, StartupCurrentLimit_7_8.Click, StartupCurrentLimit_1.Click, SpdMode_Digital.Click, SpdMode_Analog.Click, RatedCurrent.ValueChanged
+        writeShadow(10, 2, eepromWord10())
+    End Sub
+
+    Function eepromWord10() As Integer
         Dim bit10_13_14_15, bit10_12, bit10_11 As Integer
 
         bit10_11 = IIf(RadioButtonA11.Checked, 0, 1)
@@ -894,11 +906,15 @@ Partial Public Class MainForm
         ' bit10_11 lands in bit 12 and bit10_12 in bit 11, matching parseEepromData. Example:
         ' rated current 500, limit code 2 and the second speed mode give 500 + (1 << 11) + (2 <<
         ' 13) = 18932, shown as 49F4.
-        writeShadow(10, 2, RatedCurrent.Value + (bit10_12 << 11) + (bit10_11 << 12) + (bit10_13_14_15 << 13))
+        Return RatedCurrent.Value + (bit10_12 << 11) + (bit10_11 << 12) + (bit10_13_14_15 << 13)
 
-    End Sub
+    End Function
 
     Private Sub update_shadow11(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton35.Click, RadioButton34.Click, RadioButton27.Click, RadioButton26.Click, RadioButton9.Click, RadioButton10.Click, OpedDriveTestmode_Disabled.Click, OpedDriveTestmode_Enabled.Click, RadioButton61.Click, RadioButton60.Click, DirectDriveAngle_Disabled.Click, DirectDriveAngle_Enabled.Click, MaxStartCurrent_Disabled.Click, MaxStartCurrent_Enabled.Click, CurrentControl_Disabled.Click, CurrentControl_Enabled.Click, RadioButton77.Click, RadioButton76.Click, RadioButton79.Click, RadioButton78.Click, StartupMode_6pulseIpd.Click, StartupMode_2pulseIpd.Click, StartupMode_SlightMove.Click, StartupMode_AlignGo.Click, DelayStandbyUntilStationary_Disabled.Click, DelayStandbyUntilStationary_Enabled.Click, RadioButton75.Click, RadioButton74.Click, ExtendLockDetectMask_Disabled.Click, ExtendLockDetectMask_Enabled.Click, RadioButton69.Click, RadioButton68.Click
+        writeShadow(11, 2, eepromWord11())
+    End Sub
+
+    Function eepromWord11() As Integer
 
         Dim bit11_0, bit11_1, bit11_2, bit11_3, bit11_4, bit11_5, bit11_6, bit11_7, bit11_8 As Integer
         Dim bit11_9, bit11_10_11, bit11_12, bit11_13, bit11_14, bit11_15 As Integer
@@ -932,10 +948,14 @@ Partial Public Class MainForm
 
         ' Bits 10-11 take the two-bit mode code. Every other term is a single bit at its own
         ' position.
-        writeShadow(11, 2, bit11_0 + (bit11_1 << 1) + (bit11_2 << 2) + (bit11_3 << 3) + (bit11_4 << 4) + (bit11_5 << 5) + (bit11_6 << 6) + (bit11_7 << 7) + (bit11_8 << 8) + (bit11_9 << 9) + (bit11_10_11 << 10) + (bit11_12 << 12) + (bit11_13 << 13) + (bit11_14 << 14) + (bit11_15 << 15))
+        Return bit11_0 + (bit11_1 << 1) + (bit11_2 << 2) + (bit11_3 << 3) + (bit11_4 << 4) + (bit11_5 << 5) + (bit11_6 << 6) + (bit11_7 << 7) + (bit11_8 << 8) + (bit11_9 << 9) + (bit11_10_11 << 10) + (bit11_12 << 12) + (bit11_13 << 13) + (bit11_14 << 14) + (bit11_15 << 15)
 
-    End Sub
+    End Function
     Private Sub update_shadow12(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PositionObserverP.ValueChanged, MotorInductance.ValueChanged, OverSpeedFault_Disabled.Click, OverSpeedFault_Enabled.Click, OpenWindowTestmode_Disabled.Click, OpenWindowTestmode_Enabled.Click
+        writeShadow(12, 2, eepromWord12())
+    End Sub
+
+    Function eepromWord12() As Integer
 
         Dim bit12_13, bit12_15 As Integer
 
@@ -944,10 +964,14 @@ Partial Public Class MainForm
 
         ' Bit 14 is always 0 here. Neither value is masked, so PositionObserverP must stay within
         ' 0..255 and MotorInductance within 0..31 to keep out of neighbouring fields.
-        writeShadow(12, 2, PositionObserverP.Value + (MotorInductance.Value << 8) + (bit12_13 << 13) + (bit12_15 << 15))
-    End Sub
+        Return PositionObserverP.Value + (MotorInductance.Value << 8) + (bit12_13 << 13) + (bit12_15 << 15)
+    End Function
 
     Private Sub update_shadow13(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PositionObserverI.ValueChanged, TrackBar13_DS.ValueChanged, RadioButton153.Click, RadioButton152.Click, RadioButton151.Click, RadioButton154.Click, DelayStart_Disabled.Click, DelayStart_Enabled.Click, RadioButton158.Click, RadioButton157.Click
+        writeShadow(13, 2, eepromWord13())
+    End Sub
+
+    Function eepromWord13() As Integer
 
         Dim bit13_7_6, bit13_13_12, bit13_15_14 As Integer
         ' If RadioButton154 is checked, or no button is, the code is 0.
@@ -965,12 +989,16 @@ Partial Public Class MainForm
         bit13_15_14 = If(RadioButton158.Checked, 0, 1)
         ' Fields go to bits 0-7, 8-11, 12-13, 14 and 15, matching the parse rather than the
         ' variable names.
-        writeShadow(13, 2, PositionObserverI.Value + (TrackBar13_DS.Value << 8) + (bit13_7_6 << 12) + (bit13_13_12 << 14) + (bit13_15_14 << 15))
+        Return PositionObserverI.Value + (TrackBar13_DS.Value << 8) + (bit13_7_6 << 12) + (bit13_13_12 << 14) + (bit13_15_14 << 15)
 
-    End Sub
+    End Function
 
 
     Private Sub update_shadow14(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar34_DS.ValueChanged, TrackBar8_DS.ValueChanged, FgPinMode_Enabled.Click, FgPinMode_Disabled.Click, RadioButton228.Click, RadioButton227.Click, RadioButton224.Click, RadioButton223.Click, RadioButton222.Click, RadioButton221.Click
+        writeShadow(14, 2, eepromWord14())
+    End Sub
+
+    Function eepromWord14() As Integer
         Dim bit14_4, bit14_5, bit14_6, bit14_7 As Integer
         ' A checked second option gives 1 here. This is the same encoding as the parse, with the
         ' test written the other way round.
@@ -979,10 +1007,14 @@ Partial Public Class MainForm
         bit14_6 = If(RadioButton223.Checked, 1, 0)
         bit14_7 = If(RadioButton221.Checked, 1, 0)
         ' TrackBar8_DS fills bits 8-15.
-        writeShadow(14, 2, TrackBar34_DS.Value + (bit14_4 << 4) + (bit14_5 << 5) + (bit14_6 << 6) + (bit14_7 << 7) + (TrackBar8_DS.Value << 8))
-    End Sub
+        Return TrackBar34_DS.Value + (bit14_4 << 4) + (bit14_5 << 5) + (bit14_6 << 6) + (bit14_7 << 7) + (TrackBar8_DS.Value << 8)
+    End Function
 
     Private Sub update_shadow15(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SoftOff_Enabled.Click, SoftOff_Disabled.Click, RadioButton28.Click, RadioButton4.Click, RadioButton30.Click, RadioButton29.Click, DeadTime.ValueChanged, StartupLockDetect_Disabled.Click, StartupLockDetect_5deg.Click, StartupLockDetect_9deg.Click, StartupLockDetect_13deg.Click, RadioButton54.Click, RadioButton53.Click, RadioButton84.Click, RadioButton83.Click, SoftOn_Enabled.Click, SoftOn_Disabled.Click, RadioButton52.Click, RadioButton51.Click, RadioButton55.Click, RadioButton82.Click, SafeBraking_1x.Click, SafeBraking_2x.Click, SafeBraking_4x.Click, SafeBraking_8x.Click
+        writeShadow(15, 2, eepromWord15())
+    End Sub
+
+    Function eepromWord15() As Integer
 
         Dim bit15_0, bit15_1, bit15_3_2, bit15_6, bit15_7, bit15_11_8, bit15_13_12, bit15_14, bit15_12, bit15_13 As Integer
         Dim bit14_safeBraking As Integer
@@ -1023,8 +1055,8 @@ Partial Public Class MainForm
 
         ' Example: dead time 5 and safe braking 2x, with everything else cleared, gives (5 << 8) +
         ' (1 << 14) = 17664 (4500).
-        writeShadow(15, 2, bit15_0 + (bit15_1 << 1) + (bit15_3_2 << 2) + (bit15_6 << 4) + (bit15_7 << 5) + (bit15_11_8 << 6) + (bit15_13_12 << 7) + (bit15_14 << 8) + (bit15_12 << 12) + (bit15_13 << 13) + (bit14_safeBraking << 14))
-    End Sub
+        Return bit15_0 + (bit15_1 << 1) + (bit15_3_2 << 2) + (bit15_6 << 4) + (bit15_7 << 5) + (bit15_11_8 << 6) + (bit15_13_12 << 7) + (bit15_14 << 8) + (bit15_12 << 12) + (bit15_13 << 13) + (bit14_safeBraking << 14)
+    End Function
 
 
 End Class

@@ -382,7 +382,7 @@ Partial Public Class MainForm
 
     Private Sub RadioButton67_CheckedChanged(sender As Object, e As EventArgs) Handles StartupMode_6pulseIpd.CheckedChanged, StartupMode_AlignGo.CheckedChanged, StartupMode_2pulseIpd.CheckedChanged, StartupMode_SlightMove.CheckedChanged
         ' The IPD tab is found by its text. It is disabled only in align-and-go startup.
-        For Each tab In TabControl1.TabPages
+        For Each tab As TabPage In TabControl1.TabPages
             If tab.Text = "IPD" Then tab.Enabled = Not StartupMode_AlignGo.Checked
         Next
         RadioButton107.Enabled = Not StartupMode_6pulseIpd.Checked

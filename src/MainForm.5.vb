@@ -214,7 +214,7 @@ Partial Public Class MainForm
             Dim val As String = tbRegSet(j).Text
             Dim temp_int As Integer = HexToDecimal(val) 'Convert hex value to decimal
             tbRegSet(j).Text = val
-            Dim ret As String = DecToBin(temp_int).Replace(" ", "") 'converting first to decimal and then to binary
+            Dim ret As String = CBinS16(temp_int).Replace(" ", "") 'converting first to decimal and then to binary
             For i As Integer = 0 To 15
                 ' Each mask is 16 characters, most significant bit first, with X marking bits that
                 ' are not checked. ret must also be 16 characters.

@@ -32,7 +32,6 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Each hex literal here is an Integer constant; for example, &amp;H40 = 64 and &amp;H9C = 156.
     ''' </summary>
-    Private Const shadowOffset = &H40
     Private Const regTemperature = &H9C
     Private Const regCurrentReadback = &H79
     Private Const regCurrentReadback2 = &H7A

@@ -1,0 +1,261 @@
+Imports System.IO.Ports
+
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The plot's three lines (speed, current, Q current): newest point at index 0, savedPoints + 1
+    ''' slots a line, as addPoint shifts them. Times are ms since startMs.
+    ''' </summary>
+    Friend numPoints(2) As Integer
+    Friend dataPoints(2, savedPoints) As Point
+    Friend startMs As Double
+
+    ''' <summary>
+    ''' Appends a line to the console and to the history. An error is also shown in DialogError.
+    ''' </summary>
+    Sub Add(ByVal text As String, ByVal isError As Boolean)
+        history &= text & vbCrLf
+        MessageConsole_DS.AppendText(text & vbCrLf)
+        If isError Then
+            DialogError.TextBox1.Text = text
+            DialogError.Show()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Hex text to Integer: "0BE8" gives 3048, "0xFFFF" gives 65535. Blank or non-hex text gives 0.
+    ''' </summary>
+    Function HexToDecimal(ByVal text As String) As Integer
+        Dim value As Integer
+        text = Trim(text)
+        If text.StartsWith("0x", StringComparison.OrdinalIgnoreCase) Then text = text.Substring(2)
+        If Integer.TryParse(text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, value) Then Return value
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' True in offline mode or with the port open; otherwise opens the port chosen under Select Port.
+    ''' Nothing reaches the port before the form has loaded.
+    ''' </summary>
+    Function CheckOrMakeConnection() As Boolean
+        If Not formOpened Then Return False
+        If offline.Checked OrElse port.IsOpen Then Return True
+        If String.IsNullOrEmpty(selectedPortName) Then
+            Add("No port selected: choose the adapter under Select Port", False)
+            Return False
+        End If
+        Try
+            port.PortName = selectedPortName
+            port.Open()
+            adapterOK = True
+            Add("Connected to " & selectedPortName, False)
+            Return True
+        Catch ex As Exception
+            Add("Could not open " & selectedPortName & ": " & ex.Message, False)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The mirror of smaller: one point more on every listed font, and the form scaled by 1.1.
+    ''' </summary>
+    Sub bigger(Optional ByRef doUpdateUser As Boolean = True)
+        If doUpdateUser Then userScale += 1
+        Me.Font = New Font(Me.Font.FontFamily, Me.Font.SizeInPoints + 1)
+        DialogHistory.Font = New Font(DialogHistory.Font.FontFamily, DialogHistory.Font.SizeInPoints + 1)
+        DialogInfo.Font = New Font(DialogInfo.Font.FontFamily, DialogInfo.Font.SizeInPoints + 1)
+        DialogError.Font = New Font(DialogError.Font.FontFamily, DialogError.Font.SizeInPoints + 1)
+        MessageConsole_DS.Font = New Font(MessageConsole_DS.Font.FontFamily, MessageConsole_DS.Font.SizeInPoints + 1)
+        MenuStrip1.Font = New Font(MenuStrip1.Font.FontFamily, MenuStrip1.Font.SizeInPoints + 1)
+
+        Me.Scale(New System.Drawing.SizeF(1.1!, 1.1!))
+    End Sub
+
+    Sub setTitle()
+        Me.Text = appName & " - " & openFileName
+    End Sub
+
+    ''' <summary>
+    ''' The 24 EEPROM words from the form: the inverse of parseEepromData. Words 0-7 and 23 are the
+    ''' ones last parsed; words 8-22 are packed from their controls.
+    ''' </summary>
+    Function generateEepromData() As Integer()
+        Return {_ee0, _ee1, _ee2, _ee3, _ee4, _ee5, _ee6, _ee7,
+                eepromWord8(), eepromWord9(), eepromWord10(), eepromWord11(), eepromWord12(), eepromWord13(), eepromWord14(), eepromWord15(),
+                eepromWord16(), eepromWord17(), eepromWord18(), eepromWord19(), eepromWord20(), eepromWord21(), eepromWord22(), _ee23}
+    End Function
+
+    ''' <summary>
+    ''' The position of the checked button in the list, which is the field's code; 0 when none is.
+    ''' </summary>
+    Function checkedIndex(ParamArray buttons() As RadioButton) As Integer
+        Return Math.Max(0, Array.FindIndex(buttons, Function(b) b.Checked))
+    End Function
+
+    Function eepromWord16() As Integer
+        Return checkedIndex(OcpFilter_NoFilter, OcpFilter_120ns, OcpFilter_240ns, OcpFilter_360ns, OcpFilter_480ns, OcpFilter_DisableHsOcp, OcpFilter_DisableLsOcp, OcpFilter_DisableOcp) +
+            (checkedIndex(OcpResetMode_MotorRestart, OcpResetMode_5econds) << 3) +
+            (checkedIndex(OcpMasking_NoMasking, OcpMasking_320ns, OcpMasking_640ns, OcpMasking_1280ns) << 4) +
+            (checkedIndex(FirstCycleSpeed_p55Hz, FirstCycleSpeed_1p1Hz, FirstCycleSpeed_2p2Hz, FirstCycleSpeed_4p4Hz) << 6) +
+            (checkedIndex(OpenLoopAccelBuffer_None, OpenLoopAccelBuffer_Fast, OpenLoopAccelBuffer_Medium, OpenLoopAccelBuffer_Slow) << 8) +
+            (checkedIndex(ClosedLoopAccelBuffer_None, ClosedLoopAccelBuffer_Fast, ClosedLoopAccelBuffer_Medium, ClosedLoopAccelBuffer_Slow) << 10) +
+            (checkedIndex(BemfLockDetectFilter_LockDisabled, BemfLockDetectFilter_Robust, BemfLockDetectFilter_Medium, BemfLockDetectFilter_Sensitive) << 12) +
+            (checkedIndex(RadioButton132, RadioButton131) << 14) +
+            (checkedIndex(RadioButton134, RadioButton133) << 15)
+    End Function
+
+    Function eepromWord17() As Integer
+        Return I2CDemandValue.Value +
+            (If(SetDemandViaI2C.Checked, 1, 0) << 9) +
+            (checkedIndex(RadioButton196, RadioButton195) << 10) +
+            (checkedIndex(RadioButton194, RadioButton192, RadioButton190, RadioButton188) << 11) +
+            (checkedIndex(RadioButton186, RadioButton184, RadioButton182, RadioButton180, RadioButton185, RadioButton183, RadioButton181, RadioButton179) << 13)
+    End Function
+
+    Function eepromWord18() As Integer
+        Return TrackBar36.Value + (TrackBar35_DS.Value << 4) +
+            (checkedIndex(RadioButton144, RadioButton143, RadioButton142, RadioButton141) << 6) +
+            (IpdCurrentThreshold.Value << 8) +
+            (checkedIndex(GateSlewRate_0, GateSlewRate_1, GateSlewRate_2) << 14)
+    End Function
+
+    Function eepromWord19() As Integer
+        Return TrackBar27_DS.Value + (CissFalling.Value << 8) + (CissRising.Value << 12)
+    End Function
+
+    Function eepromWord20() As Integer
+        Return RatedVoltage.Value + (SenseResistor.Value << 8)
+    End Function
+
+    Function eepromWord21() As Integer
+        Return checkedIndex(RadioButton148, RadioButton147, RadioButton146, RadioButton145) +
+            (SlightMoveControlDemand.Value << 5) +
+            (checkedIndex(SpeedInputOff_9p7, SpeedInputOff_5p8, SpeedInputOff_12p8, SpeedInputOff_19p5) << 8) +
+            (checkedIndex(RadioButton170, RadioButton169, RadioButton168, RadioButton167) << 10) +
+            (checkedIndex(RadioButton172, RadioButton171) << 12) +
+            (checkedIndex(RadioButton174, RadioButton173) << 13) +
+            (checkedIndex(RadioButton178, RadioButton177) << 14) +
+            (checkedIndex(Standby_Enabled, Standby_Disabled) << 15)
+    End Function
+
+    Function eepromWord22() As Integer
+        Return SpeedResponseTimeConstant_FreqToRPM.Value +
+            (checkedIndex(LockDetectRestartAttempt_Always, LockDetectRestartAttempt_3x, LockDetectRestartAttempt_5x, LockDetectRestartAttempt_10x) << 6) +
+            (checkedIndex(BrakeMode_WhenSafe, BrakeMode_Uncontrolled) << 8) +
+            (checkedIndex(SoftOffTime_1s, SoftOffTime_4s) << 9) +
+            (checkedIndex(VibrationLockDetect_Disabled, VibrationLockDetect_Enabled) << 10) +
+            (checkedIndex(LockDetectReset_5s, LockDetectReset_10s) << 11) +
+            (checkedIndex(DeadtimeCompensation_Disabled, DeadtimeCompensation_Enabled) << 12) +
+            (checkedIndex(RadioButton214, RadioButton213) << 13) +
+            (checkedIndex(RadioButton218, RadioButton217) << 14) +
+            (checkedIndex(OcpVdsThreshold_1V, OcpVdsThreshold_2V) << 15)
+    End Function
+
+    ''' <summary>
+    ''' Writes the 24 words of the R/W EEPROM tab through writeEE, which skips 0-7 and 23, and stops
+    ''' at the first failed transfer.
+    ''' </summary>
+    Sub writeEEAll()
+        For i = 0 To numAddr - 1
+            writeEE(i, HexToDecimal(tbRegSet(i).Text))
+            If Not adapterOK AndAlso Not offline.Checked Then Exit Sub
+        Next
+    End Sub
+
+    Sub writeShadowAll()
+        For i = 0 To numAddr - 1
+            If dontSkip(i) Then writeShadow(i, 2, HexToDecimal(tbRegSet(i).Text))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' True, with a log line, when the chip did not acknowledge; False when "Ignore no ACK" is checked.
+    ''' </summary>
+    Function noAckRecived() As Boolean
+        If adapterOK OrElse offline.Checked OrElse ignoreNack_DS.Checked Then Return False
+        Add("No ACK received from the device at address 0x" & add_in_DS.Text & ": nothing more was written", False)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Word 23 (trim / version) of 0000 or FFFF means the chip's trim data is missing.
+    ''' </summary>
+    Sub checkTrim(ByVal word As Integer)
+        Dim invalid As Boolean = word = 0 Or word = &HFFFF
+        trimWarn.Visible = invalid
+        If invalid Then Add(trimWarn.Text, False)
+    End Sub
+
+    ''' <summary>
+    ''' The plot's current axis: the rated current in mA plus 20 %, unless the plot scales itself.
+    ''' </summary>
+    Sub updateGaugeScale()
+        If Not formOpened OrElse DialogPlot.AutoYaxisScaleToolStripMenuItem.Checked Then Exit Sub
+        DialogPlot.yMax2.Text = (1.2 * RatedCurrent.Value / (SenseResistor.Value / 125)).ToString("0")
+    End Sub
+
+    '///////////////////////////////////////////////////////////////////////////
+    '//////////////////////////start and window-level handlers//////////////////
+    '///////////////////////////////////////////////////////////////////////////
+
+    Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        appName = My.Application.Info.ProductName
+        appCompany = My.Application.Info.CompanyName
+        formName = Me.Name
+        ' A silent adapter ends in the timeout that ReadAdapter and WriteAdapter catch.
+        port = New SerialPort With {.ReadTimeout = 1000, .WriteTimeout = 1000}
+        tbRegSet = {manualData00, manualData01, manualData02, manualData03, manualData04, manualData05, manualData06, manualData07,
+                    manualData08, manualData09, manualData10, manualData11, manualData12, manualData13, manualData14, manualData15,
+                    manualData16, manualData17, manualData18, manualData19, manualData20, manualData21, manualData22, manualData23}
+        ' The live-data block, registers regSpeedReadback (120) to regTemperature (156).
+        ReDim longRead(regTemperature - regSpeedReadback)
+        ReDim dataPoints2(savedPoints2)
+        ReDim dataPoints4(savedPoints4)
+        ReDim buttC(13)
+        seconds2 = 10
+        seconds4 = 10
+        startMs = Now.Ticks / 10000
+        startMs2 = startMs
+        startMs4 = startMs
+        ' The files hold no other default words than the form as designed.
+        defaultData = generateEepromData()
+        openFileName = "<no filename specified>"
+        setTitle()
+        userScale = GetSetting(appCompany, appName, "TextSize", 0)
+        setUserScale()
+        formOpened = True
+    End Sub
+
+    Private Sub MainForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        SaveSetting(appCompany, appName, "TextSize", userScale)
+    End Sub
+
+    Private Sub BiggerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BiggerToolStripMenuItem.Click
+        bigger(True)
+    End Sub
+
+    Private Sub SmallToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SmallToolStripMenuItem.Click
+        smaller(True)
+    End Sub
+
+    Private Sub ApplicationInfo_Click(sender As Object, e As EventArgs) Handles ApplicationInfoToolStripMenuItem.Click, PictureBox1.Click
+        DialogInfo.Show()
+    End Sub
+
+    Private Sub HistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HistoryToolStripMenuItem.Click
+        DialogHistory.TextBox1.Text = history
+        DialogHistory.Show()
+    End Sub
+
+    Private Sub DisclaimerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DisclaimerToolStripMenuItem.Click
+        MsgBox("This program is provided as is, without warranty of any kind. Check every setting against the chip's data sheet before writing it: a wrong setting can damage the motor or the board.", MsgBoxStyle.OkOnly, "Disclaimer")
+    End Sub
+
+    Private Sub offline_CheckedChanged(sender As Object, e As EventArgs) Handles offline.CheckedChanged
+        ' Offline mode stays on until the program restarts, as Label244 says.
+        Label244.Visible = offline.Checked
+        offline.Enabled = Not offline.Checked
+    End Sub
+
+End Class
