@@ -37,7 +37,7 @@ Module UI
                              done.Set()
                          End Try
                      End Sub)
-            done.Wait()
+            If Not done.Wait(120000) Then Throw New TimeoutException("the window's thread is blocked (a modal box?)")
         End Using
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
@@ -50,4 +50,23 @@ Module UI
             Thread.Sleep(5)
         Loop While Now < until
     End Sub
+
+    ''' <summary>Chooses the stand-in's port under Select Port, as a person would.</summary>
+    Sub Connect(form As MainForm)
+        Dim port = Environment.GetEnvironmentVariable("DEVICE_PORT")
+        Assert.False(String.IsNullOrEmpty(port), "run the tests through stubs/with-device")
+        form.add_in_DS.Text = "55"
+        form.SelectPortToolStripMenuItem.ShowDropDown()
+        Dim item = form.SelectPortToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = port)
+        form.SelectPortToolStripMenuItem.HideDropDown()
+        item.PerformClick()
+        Assert.Equal("Port: " & port, form.SelectPortToolStripMenuItem.Text)
+    End Sub
+
+    ''' <summary>What the console gained while the action ran.</summary>
+    Function ConsoleOf(form As MainForm, action As Action) As String
+        Dim start = form.MessageConsole_DS.TextLength
+        action()
+        Return form.MessageConsole_DS.Text.Substring(start)
+    End Function
 End Module
