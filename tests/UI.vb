@@ -69,4 +69,9 @@ Module UI
         action()
         Return form.MessageConsole_DS.Text.Substring(start)
     End Function
+
+    ''' <summary>Raises a control's event through its protected On... method, as a click or key would.</summary>
+    Sub Raise(target As Object, method As String, args As EventArgs)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
 End Module
