@@ -153,6 +153,49 @@ Partial Public Class MainForm
     End Function
 
     ''' <summary>
+    ''' Words 16-22 go to their shadow register on every change, as update_shadow8-15 send theirs.
+    ''' </summary>
+    Private Sub update_shadow16(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OcpFilter_NoFilter.Click, OcpFilter_120ns.Click, OcpFilter_240ns.Click, OcpFilter_360ns.Click, OcpFilter_480ns.Click, OcpFilter_DisableHsOcp.Click, OcpFilter_DisableLsOcp.Click, OcpFilter_DisableOcp.Click, OcpResetMode_MotorRestart.Click, OcpResetMode_5econds.Click, OcpMasking_NoMasking.Click, OcpMasking_320ns.Click, OcpMasking_640ns.Click, OcpMasking_1280ns.Click, FirstCycleSpeed_p55Hz.Click, FirstCycleSpeed_1p1Hz.Click, FirstCycleSpeed_2p2Hz.Click, FirstCycleSpeed_4p4Hz.Click, OpenLoopAccelBuffer_None.Click, OpenLoopAccelBuffer_Fast.Click, OpenLoopAccelBuffer_Medium.Click, OpenLoopAccelBuffer_Slow.Click, ClosedLoopAccelBuffer_None.Click, ClosedLoopAccelBuffer_Fast.Click, ClosedLoopAccelBuffer_Medium.Click, ClosedLoopAccelBuffer_Slow.Click, BemfLockDetectFilter_LockDisabled.Click, BemfLockDetectFilter_Robust.Click, BemfLockDetectFilter_Medium.Click, BemfLockDetectFilter_Sensitive.Click, RadioButton132.Click, RadioButton131.Click, RadioButton134.Click, RadioButton133.Click
+        writeShadow(16, 2, eepromWord16())
+    End Sub
+
+    ''' <summary>
+    ''' Word 17's shadow is the speed demand (regPwmDutyI2c): the demand goes out while Run is
+    ''' on, 0 while stopped, so moving the slider does not start the motor. Continuous PWM repeats it.
+    ''' </summary>
+    Private Sub update_shadow17(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton196.Click, RadioButton195.Click, RadioButton194.Click, RadioButton192.Click, RadioButton190.Click, RadioButton188.Click, RadioButton186.Click, RadioButton184.Click, RadioButton182.Click, RadioButton180.Click, RadioButton185.Click, RadioButton183.Click, RadioButton181.Click, RadioButton179.Click, I2CDemandValue.ValueChanged, SetDemandViaI2C.CheckedChanged, PWM_Button1.CheckedChanged, Timer4.Tick
+        writeShadow(17, 2, If(PWM_Button1.Checked, eepromWord17(), eepromWord17() And Not &H1FF))
+    End Sub
+
+    Private Sub update_shadow18(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton144.Click, RadioButton143.Click, RadioButton142.Click, RadioButton141.Click, GateSlewRate_0.Click, GateSlewRate_1.Click, GateSlewRate_2.Click, TrackBar36.ValueChanged, TrackBar35_DS.ValueChanged, IpdCurrentThreshold.ValueChanged
+        writeShadow(18, 2, eepromWord18())
+    End Sub
+
+    Private Sub update_shadow19(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar27_DS.ValueChanged, CissFalling.ValueChanged, CissRising.ValueChanged
+        writeShadow(19, 2, eepromWord19())
+    End Sub
+
+    Private Sub update_shadow20(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RatedVoltage.ValueChanged, SenseResistor.ValueChanged
+        writeShadow(20, 2, eepromWord20())
+    End Sub
+
+    Private Sub update_shadow21(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton148.Click, RadioButton147.Click, RadioButton146.Click, RadioButton145.Click, SpeedInputOff_9p7.Click, SpeedInputOff_5p8.Click, SpeedInputOff_12p8.Click, SpeedInputOff_19p5.Click, RadioButton170.Click, RadioButton169.Click, RadioButton168.Click, RadioButton167.Click, RadioButton172.Click, RadioButton171.Click, RadioButton174.Click, RadioButton173.Click, RadioButton178.Click, RadioButton177.Click, Standby_Enabled.Click, Standby_Disabled.Click, SlightMoveControlDemand.ValueChanged
+        writeShadow(21, 2, eepromWord21())
+    End Sub
+
+    Private Sub update_shadow22(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LockDetectRestartAttempt_Always.Click, LockDetectRestartAttempt_3x.Click, LockDetectRestartAttempt_5x.Click, LockDetectRestartAttempt_10x.Click, BrakeMode_WhenSafe.Click, BrakeMode_Uncontrolled.Click, SoftOffTime_1s.Click, SoftOffTime_4s.Click, VibrationLockDetect_Disabled.Click, VibrationLockDetect_Enabled.Click, LockDetectReset_5s.Click, LockDetectReset_10s.Click, DeadtimeCompensation_Disabled.Click, DeadtimeCompensation_Enabled.Click, RadioButton214.Click, RadioButton213.Click, RadioButton218.Click, RadioButton217.Click, OcpVdsThreshold_1V.Click, OcpVdsThreshold_2V.Click, SpeedResponseTimeConstant_FreqToRPM.ValueChanged
+        writeShadow(22, 2, eepromWord22())
+    End Sub
+
+    Private Sub I2CDemandValue_ValueChanged(sender As Object, e As EventArgs) Handles I2CDemandValue.ValueChanged
+        PWM_Label.Text = (I2CDemandValue.Value * 100 / I2CDemandValue.Maximum).ToString("0") + "% speed demand"
+    End Sub
+
+    Private Sub WritePwmContinuously_CheckedChanged(sender As Object, e As EventArgs) Handles WritePwmContinuously.CheckedChanged
+        Timer4.Enabled = WritePwmContinuously.Checked
+    End Sub
+
+    ''' <summary>
     ''' Writes the 24 words of the R/W EEPROM tab through writeEE, which skips 0-7 and 23, and stops
     ''' at the first failed transfer.
     ''' </summary>
@@ -256,6 +299,94 @@ Partial Public Class MainForm
         ' Offline mode stays on until the program restarts, as Label244 says.
         Label244.Visible = offline.Checked
         offline.Enabled = Not offline.Checked
+    End Sub
+
+    '///////////////////////////////////////////////////////////////////////////
+    '//////////////////////////EEPROM to form, configuration files//////////////
+    '///////////////////////////////////////////////////////////////////////////
+
+    ''' <summary>
+    ''' Reads the 24 EEPROM words into the R/W EEPROM tab and the settings tabs, and checks the trim
+    ''' word. Stops with a log line when the adapter fails part way.
+    ''' </summary>
+    Private Sub ReadEEPROM_Click(sender As Object, e As EventArgs) Handles ReadEEPROM.Click
+        If Not CheckOrMakeConnection() Then Exit Sub
+        Dim eedata(numAddr - 1) As Integer
+        For i = 0 To numAddr - 1
+            eedata(i) = readEE(i)
+            If Not adapterOK AndAlso Not offline.Checked Then
+                Add("Reading the EEPROM stopped at address " & i & ": the adapter failed", False)
+                Exit Sub
+            End If
+        Next
+        showEepromData(eedata)
+        checkTrim(eedata(23))
+    End Sub
+
+    ''' <summary>
+    ''' Puts the words on the R/W EEPROM tab and into the settings tabs. syncing keeps the shown
+    ''' settings from being written back to the shadows.
+    ''' </summary>
+    Sub showEepromData(eedata() As Integer)
+        syncing = True
+        For i = 0 To numAddr - 1
+            tbRegSet(i).Text = eedata(i).ToString("X4")
+        Next
+        parseEepromData(eedata)
+        syncing = False
+    End Sub
+
+    ''' <summary>
+    ''' A word typed on the R/W EEPROM tab moves the settings controls, without writing the shadows.
+    ''' Text written while syncing, or before the form has loaded, does not.
+    ''' </summary>
+    Private Sub manualData_TextChanged(sender As Object, e As EventArgs) Handles manualData00.TextChanged, manualData01.TextChanged, manualData02.TextChanged, manualData03.TextChanged, manualData04.TextChanged, manualData05.TextChanged, manualData06.TextChanged, manualData07.TextChanged, manualData08.TextChanged, manualData09.TextChanged, manualData10.TextChanged, manualData11.TextChanged, manualData12.TextChanged, manualData13.TextChanged, manualData14.TextChanged, manualData15.TextChanged, manualData16.TextChanged, manualData17.TextChanged, manualData18.TextChanged, manualData19.TextChanged, manualData20.TextChanged, manualData21.TextChanged, manualData22.TextChanged, manualData23.TextChanged
+        If syncing OrElse Not formOpened Then Exit Sub
+        syncing = True
+        ManualToUser()
+        syncing = False
+    End Sub
+
+    Private Sub SaveCurrentConfigurationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveCurrentConfigurationToolStripMenuItem.Click
+        SaveFileDialog1.Reset()
+        SaveFileDialog1.Filter = "text files |*.txt"
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then saveConfiguration(SaveFileDialog1.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' The configuration file: the 24 words generateEepromData builds, one 4-digit hex word a line.
+    ''' </summary>
+    Sub saveConfiguration(fileName As String)
+        If SaveTextToFile(String.Join(vbCrLf, generateEepromData().Select(Function(w) w.ToString("X4"))) & vbCrLf, fileName) Then
+            openFileName = fileName
+            setTitle()
+            Add("Configuration saved to " & fileName, False)
+        Else
+            Add("Could not save " & fileName, False)
+        End If
+    End Sub
+
+    Private Sub LoadSavedConfigurationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadSavedConfigurationToolStripMenuItem.Click
+        OpenFileDialog1.Reset()
+        OpenFileDialog1.Filter = "text files |*.txt"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then openConfiguration(OpenFileDialog1.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' Reads a configuration file into the R/W EEPROM tab and the settings tabs; nothing is written
+    ''' to the chip. A file in another format is refused and changes nothing.
+    ''' </summary>
+    Sub openConfiguration(fileName As String)
+        Dim words = IO.File.ReadAllLines(fileName).Select(Function(l) l.Trim()).Where(Function(l) l <> "").ToArray()
+        Dim word As Integer
+        If words.Length <> numAddr OrElse Not words.All(Function(w) w.Length = 4 AndAlso Integer.TryParse(w, Globalization.NumberStyles.AllowHexSpecifier, Nothing, word)) Then
+            Add(fileName & " is not a configuration file (24 lines of 4 hex digits): nothing was changed", False)
+            Exit Sub
+        End If
+        showEepromData(words.Select(Function(w) HexToDecimal(w)).ToArray())
+        openFileName = fileName
+        setTitle()
+        Add("Opened " & fileName, False)
     End Sub
 
 End Class

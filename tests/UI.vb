@@ -74,4 +74,28 @@ Module UI
     Sub Raise(target As Object, method As String, args As EventArgs)
         target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
+
+    ''' <summary>Clicks a control on its own tab, which is shown first, as a person would.</summary>
+    Sub Click(form As MainForm, control As Control)
+        Dim page = control.Parent
+        While Not TypeOf page Is TabPage
+            page = page.Parent
+        End While
+        form.TabControl1.SelectedTab = DirectCast(page, TabPage)
+        DirectCast(control, Object).PerformClick()
+    End Sub
+
+    ''' <summary>EEPROM word N, or its shadow 64 + N, read through the Manual tab.</summary>
+    Function ReadWord(form As MainForm, n As Integer, Optional shadow As Boolean = False) As Integer
+        form.TabControl1.SelectedTab = form.TabPage2_DS
+        form.HexOutEE.Checked = True
+        form.readAddrEE.Text = n.ToString()
+        If shadow Then form.btmReadEEs.PerformClick() Else form.btnReadEE.PerformClick()
+        Return form.HexToDecimal(form.readDataEE.Text)
+    End Function
+
+    ''' <summary>The EEPROM image the stand-in starts with (tests/eeprom.txt).</summary>
+    Function ImagePath() As String
+        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "eeprom.txt")
+    End Function
 End Module
