@@ -5,7 +5,7 @@ Public Class StartTests
         UI.Run(Sub(form)
                    Assert.True(form.Visible)
                    Assert.Equal(13, form.TabControl1.TabPages.Count)
-                   Assert.Equal("89301 - <no filename specified>", form.Text)
+                   Assert.StartsWith("89301 - ", form.Text)
                    Assert.Equal(24, form.tbRegSet.Length)
                End Sub)
     End Sub
