@@ -389,4 +389,117 @@ Partial Public Class MainForm
         Add("Opened " & fileName, False)
     End Sub
 
+    '///////////////////////////////////////////////////////////////////////////
+    '//////////////////////////live data, I2C line buttons//////////////////////
+    '///////////////////////////////////////////////////////////////////////////
+
+    Private Sub readDataOne_Click(sender As Object, e As EventArgs) Handles readDataOne.Click, ReadStatusOne.Click
+        readLiveData()
+    End Sub
+
+    Private Sub ReadDataContinuous_CheckedChanged(sender As Object, e As EventArgs) Handles ReadDataContinuous.CheckedChanged
+        ContinuousDataRead.Enabled = ReadDataContinuous.Checked
+    End Sub
+
+    Private Sub ContinuousDataRead_Tick(sender As Object, e As EventArgs) Handles ContinuousDataRead.Tick
+        If Not readLiveData() Then ReadDataContinuous.Checked = False
+    End Sub
+
+    ''' <summary>
+    ''' One multi-byte read of the live-data block, registers regSpeedReadback (120) to
+    ''' regTemperature (156), into longRead (index = register - 120), shown on the top labels, the
+    ''' Status tab, the plot, the IPD dial and the Lock Detect trace. False when the transfer failed.
+    ''' </summary>
+    Function readLiveData() As Boolean
+        If Not CheckOrMakeConnection() Then Return False
+        readReg(regSpeedReadback, 2 * longRead.Length)
+        If Not adapterOK AndAlso Not offline.Checked Then Return False
+
+        Dim speedHz As Double = toHz(longRead(0))
+        SpeedStatus1.Text = "Speed = " + speedHz.ToString("0.0") + " Hz"
+        SpeedStatus2.Text = "Speed = " + toRpm(speedHz).ToString("0") + " RPM"
+        CurrentStatus.Text = "Current = " + toMilliamps(longRead(1)).ToString("0") + " mA"
+        QCurrentStatus.Text = "Q current = " + toMilliamps(longRead(2)).ToString("0") + " mA"
+        PhaseAngleStatus.Text = "Phase angle = " + longRead(135 - regSpeedReadback).ToString + " deg"
+        AppliedDutyStatus.Text = "Applied duty = " + (longRead(134 - regSpeedReadback) * 100 / 511).ToString("0.0") + " %"
+
+        ' Status tab: raw values as Button115_Click shows them, then converted.
+        Dim boxes() As TextBox = {r128_DS, r129_DS, r130_DS, r131_DS, Nothing, r133_DS, r134_DS, TextBox29}
+        For i = 0 To boxes.Length - 1
+            Dim d As Integer = longRead(128 - regSpeedReadback + i)
+            If boxes(i) IsNot Nothing Then boxes(i).Text = "0x" + d.ToString("X4") + ", " + d.ToString
+        Next
+        Dim motorHz As Double = toHz(longRead(128 - regSpeedReadback))
+        Label47.Text = "= " + motorHz.ToString("0.0") + " Hz, " + toRpm(motorHz).ToString("0") + " RPM"
+        Label48.Text = "= " + toMilliamps(longRead(129 - regSpeedReadback)).ToString("0") + " mA"
+        Label46.Text = "= " + toMilliamps(longRead(130 - regSpeedReadback)).ToString("0") + " mA"
+        Label88.Text = "= " + (longRead(131 - regSpeedReadback) / 5).ToString("0.0") + " V"
+        Dim stateBits As Integer = longRead(132 - regSpeedReadback)
+        Dim stateLabels() As Label = {ls0, ls1, ls2, ls3, ls4, ls5, ls6, ls7}
+        For bit = 0 To 7
+            stateLabels(bit).ForeColor = If((stateBits >> bit And 1) = 1, Color.Red, Color.DimGray)
+        Next
+        Dim faultLabels() As Label = {r1310, r1311, r1312, r1313, r1314, r1315}
+        For bit = 10 To 15
+            faultLabels(bit - 10).ForeColor = If((stateBits >> bit And 1) = 1, Color.Red, Color.Green)
+        Next
+        Label208.Text = "= " + (longRead(133 - regSpeedReadback) * 100 / 511).ToString("0.0") + " %"
+        Label207.Text = "= " + (longRead(134 - regSpeedReadback) * 100 / 511).ToString("0.0") + " %"
+        Label292.Text = "= " + longRead(135 - regSpeedReadback).ToString + " deg"
+        Dim degC As Integer = getDegC(longRead(regTemperature - regSpeedReadback))
+        Label253.Text = "= " + degC.ToString + " deg C"
+        Label255.Text = "= " + (degC * 9 / 5 + 32).ToString("0") + " deg F"
+
+        addPoint(0, speedHz, False)
+        addPoint(1, toMilliamps(longRead(1)), False)
+        addPoint(2, toMilliamps(longRead(2)), True)
+        readAngle()
+        read143()
+
+        If longRead.All(Function(value) value = longRead(0)) Then
+            Label278.Visible = True
+            Button99.Visible = True
+        End If
+        Return True
+    End Function
+
+    ''' <summary>Speed counts to Hz, as timerSS_Tick and TrackBar4_Scroll convert them.</summary>
+    Function toHz(ByVal counts As Integer) As Double
+        Return counts / Double.Parse(SpeedRatio.Text, Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    Function toRpm(ByVal hz As Double) As Double
+        Return 60 * hz / Val(PolePairs.Text)
+    End Function
+
+    ''' <summary>Current counts to mA, as updateFormCurrentReferences converts them.</summary>
+    Function toMilliamps(ByVal counts As Integer) As Double
+        Return counts / (SenseResistor.Value / 125)
+    End Function
+
+    ''' <summary>
+    ''' The Manual tab's line buttons, named "SCL s SDA d": regTestControl2 bit 0 is the SDA level,
+    ''' bit 1 the SCL level, bit 2 drives the lines and bit 3 holds SCL low (Hold SCK low).
+    ''' </summary>
+    Private Sub lineLevels_Click(sender As Object, e As EventArgs) Handles Button2.Click, Button3.Click, Button123.Click, Button121.Click
+        Dim scl As Integer = If(sender Is Button3 OrElse sender Is Button121, 2, 0)
+        Dim sda As Integer = If(sender Is Button123 OrElse sender Is Button121, 1, 0)
+        highZ = False
+        writeReg(regTestControl2, 2, 4 + scl + sda + If(CheckBox24.Checked, 8, 0))
+    End Sub
+
+    Private Sub Button21_Click(sender As Object, e As EventArgs) Handles Button21.Click
+        highZ = True
+        writeReg(regTestControl2, 2, If(CheckBox24.Checked, 8, 0))
+    End Sub
+
+    Private Sub ExitI2CMode_Click(sender As Object, e As EventArgs) Handles Button22.Click, Button227.Click
+        writeReg(regTestControl1, 2, 0)
+    End Sub
+
+    Private Sub CheckBox24_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox24.CheckedChanged
+        Dim d As Integer = readReg(regTestControl2, 2)
+        writeReg(regTestControl2, 2, If(CheckBox24.Checked, d Or 8, d And Not 8))
+    End Sub
+
 End Class
