@@ -86,22 +86,12 @@ Public Class DeviceTests
     Sub RwEepromButtonsWriteTheirWordAndCompareNamesTheDifferences()
         UI.Run(Sub(form)
                    UI.Connect(form)
-                   form.TabControl1.SelectedTab = form.TabPage2_DS
-                   form.HexOutEE.Checked = True
-                   form.TabControl1.SelectedTab = form.TabPage3_DS
                    form.tbRegSet(10).Text = "0ABC"
-                   form.Button88.PerformClick()
-                   form.TabControl1.SelectedTab = form.TabPage2_DS
-                   form.readAddrEE.Text = "10"
-                   form.btnReadEE.PerformClick()
-                   Assert.Equal("0x0ABC", form.readDataEE.Text)
-                   form.TabControl1.SelectedTab = form.TabPage3_DS
+                   UI.Click(form, form.Button88)
+                   Assert.Equal(&HABC, UI.ReadWord(form, 10))
                    form.tbRegSet(11).Text = "0DEF"
-                   form.Button85.PerformClick()
-                   form.TabControl1.SelectedTab = form.TabPage2_DS
-                   form.readAddrEE.Text = "11"
-                   form.btmReadEEs.PerformClick()
-                   Assert.Equal("0x0DEF", form.readDataEE.Text)
+                   UI.Click(form, form.Button85)
+                   Assert.Equal(&HDEF, UI.ReadWord(form, 11, shadow:=True))
                    form.TabControl1.SelectedTab = form.TabPage3_DS
                    For i = 8 To 22
                        form.tbRegSet(i).Text = If(i = 10, "0ABC", "FFFF")
