@@ -167,7 +167,7 @@ Partial Class MainForm
         Me.configToConsole.Location = New System.Drawing.Point(1155, 234)
         Me.configToConsole.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.configToConsole.Name = "configToConsole"
-        Me.configToConsole.Size = New System.Drawing.Size(154, numAddr)
+        Me.configToConsole.Size = New System.Drawing.Size(154, 24)
         Me.configToConsole.TabIndex = 11
         Me.configToConsole.Text = "Write config to console"
         Me.configToConsole.UseVisualStyleBackColor = True
@@ -189,7 +189,7 @@ Partial Class MainForm
         Me.dafaultToForms.Location = New System.Drawing.Point(1155, 260)
         Me.dafaultToForms.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.dafaultToForms.Name = "dafaultToForms"
-        Me.dafaultToForms.Size = New System.Drawing.Size(154, numAddr)
+        Me.dafaultToForms.Size = New System.Drawing.Size(154, 24)
         Me.dafaultToForms.TabIndex = 114
         Me.dafaultToForms.Text = "Load defaults to app forms"
         Me.dafaultToForms.UseVisualStyleBackColor = True
@@ -200,7 +200,7 @@ Partial Class MainForm
         Me.WritePwmContinuously.Location = New System.Drawing.Point(1155, 286)
         Me.WritePwmContinuously.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.WritePwmContinuously.Name = "WritePwmContinuously"
-        Me.WritePwmContinuously.Size = New System.Drawing.Size(154, numAddr)
+        Me.WritePwmContinuously.Size = New System.Drawing.Size(154, 24)
         Me.WritePwmContinuously.TabIndex = 129
         Me.WritePwmContinuously.Text = "Continuously write PWM"
         Me.WritePwmContinuously.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -222,7 +222,7 @@ Partial Class MainForm
         Me.Panel6.Controls.Add(Me.RadioButton5)
         Me.Panel6.Location = New System.Drawing.Point(13, 127)
         Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(316, numAddr)
+        Me.Panel6.Size = New System.Drawing.Size(316, 24)
         Me.Panel6.TabIndex = 33
         '
         'Label80
@@ -237,7 +237,7 @@ Partial Class MainForm
         'RadioButton3
         '
         Me.RadioButton3.AutoSize = True
-        Me.RadioButton3.Location = New System.Drawing.Point(regTestControl2, 3)
+        Me.RadioButton3.Location = New System.Drawing.Point(167, 3)
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.Size = New System.Drawing.Size(66, 17)
         Me.RadioButton3.TabIndex = 28
@@ -250,7 +250,7 @@ Partial Class MainForm
         Me.RadioButton5.Checked = True
         Me.RadioButton5.Location = New System.Drawing.Point(93, 3)
         Me.RadioButton5.Name = "RadioButton5"
-        Me.RadioButton5.Size = New System.Drawing.Size(shadowOffset, 17)
+        Me.RadioButton5.Size = New System.Drawing.Size(64, 17)
         Me.RadioButton5.TabIndex = 27
         Me.RadioButton5.TabStop = True
         Me.RadioButton5.Text = "Enabled"
@@ -261,7 +261,7 @@ Partial Class MainForm
         Me.Label89.AutoSize = True
         Me.Label89.Location = New System.Drawing.Point(19, 185)
         Me.Label89.Name = "Label89"
-        Me.Label89.Size = New System.Drawing.Size(regEepromControl, 13)
+        Me.Label89.Size = New System.Drawing.Size(161, 13)
         Me.Label89.TabIndex = 130
         Me.Label89.Text = "Min electrical period (max speed)"
         '
@@ -272,7 +272,7 @@ Partial Class MainForm
         Me.Panel7.Controls.Add(Me.RadioButton13)
         Me.Panel7.Location = New System.Drawing.Point(13, 102)
         Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(316, numAddr)
+        Me.Panel7.Size = New System.Drawing.Size(316, 24)
         Me.Panel7.TabIndex = 34
         '
         'Label90
@@ -280,14 +280,14 @@ Partial Class MainForm
         Me.Label90.AutoSize = True
         Me.Label90.Location = New System.Drawing.Point(7, 5)
         Me.Label90.Name = "Label90"
-        Me.Label90.Size = New System.Drawing.Size(shadowOffset, 13)
+        Me.Label90.Size = New System.Drawing.Size(64, 13)
         Me.Label90.TabIndex = 32
         Me.Label90.Text = "Startup retry"
         '
         'RadioButton6
         '
         Me.RadioButton6.AutoSize = True
-        Me.RadioButton6.Location = New System.Drawing.Point(regTestControl2, 3)
+        Me.RadioButton6.Location = New System.Drawing.Point(167, 3)
         Me.RadioButton6.Name = "RadioButton6"
         Me.RadioButton6.Size = New System.Drawing.Size(92, 17)
         Me.RadioButton6.TabIndex = 28
@@ -322,7 +322,7 @@ Partial Class MainForm
         Me.Panel8.Controls.Add(Me.RadioButton15)
         Me.Panel8.Location = New System.Drawing.Point(13, 77)
         Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(316, numAddr)
+        Me.Panel8.Size = New System.Drawing.Size(316, 24)
         Me.Panel8.TabIndex = 33
         '
         'Label91
@@ -337,7 +337,7 @@ Partial Class MainForm
         'RadioButton14
         '
         Me.RadioButton14.AutoSize = True
-        Me.RadioButton14.Location = New System.Drawing.Point(regTestControl2, 3)
+        Me.RadioButton14.Location = New System.Drawing.Point(167, 3)
         Me.RadioButton14.Name = "RadioButton14"
         Me.RadioButton14.Size = New System.Drawing.Size(131, 17)
         Me.RadioButton14.TabIndex = 28
@@ -365,7 +365,7 @@ Partial Class MainForm
         Me.Panel9.Controls.Add(Me.RadioButton19)
         Me.Panel9.Location = New System.Drawing.Point(13, 52)
         Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(316, numAddr)
+        Me.Panel9.Size = New System.Drawing.Size(316, 24)
         Me.Panel9.TabIndex = 30
         '
         'Label92
@@ -390,7 +390,7 @@ Partial Class MainForm
         'RadioButton17
         '
         Me.RadioButton17.AutoSize = True
-        Me.RadioButton17.Location = New System.Drawing.Point(regTestControl2, 3)
+        Me.RadioButton17.Location = New System.Drawing.Point(167, 3)
         Me.RadioButton17.Name = "RadioButton17"
         Me.RadioButton17.Size = New System.Drawing.Size(31, 17)
         Me.RadioButton17.TabIndex = 29
@@ -426,7 +426,7 @@ Partial Class MainForm
         Me.Panel10.Controls.Add(Me.RadioButton21)
         Me.Panel10.Location = New System.Drawing.Point(13, 27)
         Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(316, numAddr)
+        Me.Panel10.Size = New System.Drawing.Size(316, 24)
         Me.Panel10.TabIndex = 29
         '
         'Label93
@@ -441,7 +441,7 @@ Partial Class MainForm
         'RadioButton20
         '
         Me.RadioButton20.AutoSize = True
-        Me.RadioButton20.Location = New System.Drawing.Point(regTestControl2, 3)
+        Me.RadioButton20.Location = New System.Drawing.Point(167, 3)
         Me.RadioButton20.Name = "RadioButton20"
         Me.RadioButton20.Size = New System.Drawing.Size(98, 17)
         Me.RadioButton20.TabIndex = 28
@@ -464,7 +464,7 @@ Partial Class MainForm
         'Label94
         '
         Me.Label94.AutoSize = True
-        Me.Label94.Location = New System.Drawing.Point(20, regEepromControl)
+        Me.Label94.Location = New System.Drawing.Point(20, 161)
         Me.Label94.Name = "Label94"
         Me.Label94.Size = New System.Drawing.Size(68, 13)
         Me.Label94.TabIndex = 26
@@ -957,7 +957,7 @@ Partial Class MainForm
         Me.w2.Location = New System.Drawing.Point(259, 65)
         Me.w2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.w2.Name = "w2"
-        Me.w2.Size = New System.Drawing.Size(89, numAddr)
+        Me.w2.Size = New System.Drawing.Size(89, 24)
         Me.w2.TabIndex = 3
         Me.w2.Text = "Write 3 bytes"
         Me.w2.UseVisualStyleBackColor = True
@@ -977,7 +977,7 @@ Partial Class MainForm
         Me.w1.Location = New System.Drawing.Point(259, 35)
         Me.w1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.w1.Name = "w1"
-        Me.w1.Size = New System.Drawing.Size(89, numAddr)
+        Me.w1.Size = New System.Drawing.Size(89, 24)
         Me.w1.TabIndex = 2
         Me.w1.Text = "Write 2 bytes"
         Me.w1.UseVisualStyleBackColor = True
@@ -1072,7 +1072,7 @@ Partial Class MainForm
         Me.r2.Location = New System.Drawing.Point(261, 67)
         Me.r2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.r2.Name = "r2"
-        Me.r2.Size = New System.Drawing.Size(89, numAddr)
+        Me.r2.Size = New System.Drawing.Size(89, 24)
         Me.r2.TabIndex = 3
         Me.r2.Text = "Read 3 bytes"
         Me.r2.UseVisualStyleBackColor = True
@@ -1083,7 +1083,7 @@ Partial Class MainForm
         Me.Button19.Location = New System.Drawing.Point(10, -180)
         Me.Button19.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button19.Name = "Button19"
-        Me.Button19.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button19.Size = New System.Drawing.Size(40, 24)
         Me.Button19.TabIndex = 1076
         Me.Button19.Text = "Reg"
         Me.Button19.UseVisualStyleBackColor = True
@@ -1111,7 +1111,7 @@ Partial Class MainForm
         Me.r1.Location = New System.Drawing.Point(261, 38)
         Me.r1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.r1.Name = "r1"
-        Me.r1.Size = New System.Drawing.Size(89, numAddr)
+        Me.r1.Size = New System.Drawing.Size(89, 24)
         Me.r1.TabIndex = 2
         Me.r1.Text = "Read 2 bytes"
         Me.r1.UseVisualStyleBackColor = True
@@ -1122,7 +1122,7 @@ Partial Class MainForm
         Me.Button18.Location = New System.Drawing.Point(10, -156)
         Me.Button18.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button18.Name = "Button18"
-        Me.Button18.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button18.Size = New System.Drawing.Size(40, 24)
         Me.Button18.TabIndex = 1078
         Me.Button18.Text = "Reg"
         Me.Button18.UseVisualStyleBackColor = True
@@ -1133,7 +1133,7 @@ Partial Class MainForm
         Me.Button17.Location = New System.Drawing.Point(54, -32)
         Me.Button17.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button17.Name = "Button17"
-        Me.Button17.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button17.Size = New System.Drawing.Size(40, 24)
         Me.Button17.TabIndex = 1101
         Me.Button17.Text = "EE"
         Me.Button17.UseVisualStyleBackColor = True
@@ -1154,7 +1154,7 @@ Partial Class MainForm
         Me.Button16.Location = New System.Drawing.Point(10, -132)
         Me.Button16.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button16.Name = "Button16"
-        Me.Button16.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button16.Size = New System.Drawing.Size(40, 24)
         Me.Button16.TabIndex = 1080
         Me.Button16.Text = "Reg"
         Me.Button16.UseVisualStyleBackColor = True
@@ -1165,7 +1165,7 @@ Partial Class MainForm
         Me.Button15.Location = New System.Drawing.Point(54, -56)
         Me.Button15.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button15.Name = "Button15"
-        Me.Button15.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button15.Size = New System.Drawing.Size(40, 24)
         Me.Button15.TabIndex = 1099
         Me.Button15.Text = "EE"
         Me.Button15.UseVisualStyleBackColor = True
@@ -1186,7 +1186,7 @@ Partial Class MainForm
         Me.Button6.Location = New System.Drawing.Point(10, -32)
         Me.Button6.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button6.Size = New System.Drawing.Size(40, 24)
         Me.Button6.TabIndex = 1090
         Me.Button6.Text = "Reg"
         Me.Button6.UseVisualStyleBackColor = True
@@ -1210,7 +1210,7 @@ Partial Class MainForm
         Me.Button14.Location = New System.Drawing.Point(54, -82)
         Me.Button14.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button14.Name = "Button14"
-        Me.Button14.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button14.Size = New System.Drawing.Size(40, 24)
         Me.Button14.TabIndex = 1098
         Me.Button14.Text = "EE"
         Me.Button14.UseVisualStyleBackColor = True
@@ -1232,7 +1232,7 @@ Partial Class MainForm
         Me.Button7.Location = New System.Drawing.Point(10, -56)
         Me.Button7.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button7.Size = New System.Drawing.Size(40, 24)
         Me.Button7.TabIndex = 1086
         Me.Button7.Text = "Reg"
         Me.Button7.UseVisualStyleBackColor = True
@@ -1243,7 +1243,7 @@ Partial Class MainForm
         Me.Button13.Location = New System.Drawing.Point(10, -108)
         Me.Button13.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button13.Name = "Button13"
-        Me.Button13.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button13.Size = New System.Drawing.Size(40, 24)
         Me.Button13.TabIndex = 1082
         Me.Button13.Text = "Reg"
         Me.Button13.UseVisualStyleBackColor = True
@@ -1254,7 +1254,7 @@ Partial Class MainForm
         Me.Button8.Location = New System.Drawing.Point(54, -180)
         Me.Button8.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button8.Size = New System.Drawing.Size(40, 24)
         Me.Button8.TabIndex = 1094
         Me.Button8.Text = "EE"
         Me.Button8.UseVisualStyleBackColor = True
@@ -1265,7 +1265,7 @@ Partial Class MainForm
         Me.Button12.Location = New System.Drawing.Point(54, -108)
         Me.Button12.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button12.Name = "Button12"
-        Me.Button12.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button12.Size = New System.Drawing.Size(40, 24)
         Me.Button12.TabIndex = 1097
         Me.Button12.Text = "EE"
         Me.Button12.UseVisualStyleBackColor = True
@@ -1276,7 +1276,7 @@ Partial Class MainForm
         Me.Button9.Location = New System.Drawing.Point(54, -156)
         Me.Button9.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button9.Name = "Button9"
-        Me.Button9.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button9.Size = New System.Drawing.Size(40, 24)
         Me.Button9.TabIndex = 1095
         Me.Button9.Text = "EE"
         Me.Button9.UseVisualStyleBackColor = True
@@ -1287,7 +1287,7 @@ Partial Class MainForm
         Me.Button10.Location = New System.Drawing.Point(10, -82)
         Me.Button10.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button10.Name = "Button10"
-        Me.Button10.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button10.Size = New System.Drawing.Size(40, 24)
         Me.Button10.TabIndex = 1084
         Me.Button10.Text = "Reg"
         Me.Button10.UseVisualStyleBackColor = True
@@ -1298,7 +1298,7 @@ Partial Class MainForm
         Me.Button11.Location = New System.Drawing.Point(54, -132)
         Me.Button11.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button11.Name = "Button11"
-        Me.Button11.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button11.Size = New System.Drawing.Size(40, 24)
         Me.Button11.TabIndex = 1096
         Me.Button11.Text = "EE"
         Me.Button11.UseVisualStyleBackColor = True
@@ -1361,7 +1361,7 @@ Partial Class MainForm
         Me.Button22.Location = New System.Drawing.Point(346, 58)
         Me.Button22.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button22.Name = "Button22"
-        Me.Button22.Size = New System.Drawing.Size(regCurrentReadback2, 28)
+        Me.Button22.Size = New System.Drawing.Size(122, 28)
         Me.Button22.TabIndex = 3
         Me.Button22.Text = "Exit I2C Mode"
         Me.Button22.UseVisualStyleBackColor = True
@@ -1545,7 +1545,7 @@ Partial Class MainForm
         Me.Button39.Location = New System.Drawing.Point(10, -180)
         Me.Button39.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button39.Name = "Button39"
-        Me.Button39.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button39.Size = New System.Drawing.Size(40, 24)
         Me.Button39.TabIndex = 1076
         Me.Button39.Text = "Reg"
         Me.Button39.UseVisualStyleBackColor = True
@@ -1556,7 +1556,7 @@ Partial Class MainForm
         Me.Button40.Location = New System.Drawing.Point(10, -156)
         Me.Button40.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button40.Name = "Button40"
-        Me.Button40.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button40.Size = New System.Drawing.Size(40, 24)
         Me.Button40.TabIndex = 1078
         Me.Button40.Text = "Reg"
         Me.Button40.UseVisualStyleBackColor = True
@@ -1567,7 +1567,7 @@ Partial Class MainForm
         Me.Button41.Location = New System.Drawing.Point(54, -32)
         Me.Button41.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button41.Name = "Button41"
-        Me.Button41.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button41.Size = New System.Drawing.Size(40, 24)
         Me.Button41.TabIndex = 1101
         Me.Button41.Text = "EE"
         Me.Button41.UseVisualStyleBackColor = True
@@ -1593,7 +1593,7 @@ Partial Class MainForm
         '
         'btnReadEE
         '
-        Me.btnReadEE.Location = New System.Drawing.Point(246, numAddr)
+        Me.btnReadEE.Location = New System.Drawing.Point(246, 24)
         Me.btnReadEE.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.btnReadEE.Name = "btnReadEE"
         Me.btnReadEE.Size = New System.Drawing.Size(83, 40)

@@ -56,7 +56,7 @@ Partial Class MainForm
     Me.r134_DS.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.r134_DS.Name = "r134_DS"
     Me.r134_DS.Size = New System.Drawing.Size(132, 20)
-    Me.r134_DS.TabIndex = numAddr
+    Me.r134_DS.TabIndex = 24
     Me.r134_DS.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
     '
     'r133_DS
@@ -132,7 +132,7 @@ Partial Class MainForm
     Me.Panel103.Location = New System.Drawing.Point(378, 179)
     Me.Panel103.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.Panel103.Name = "Panel103"
-    Me.Panel103.Size = New System.Drawing.Size(362, numAddr)
+    Me.Panel103.Size = New System.Drawing.Size(362, 24)
     Me.Panel103.TabIndex = 56
     '
     'Label226
@@ -176,7 +176,7 @@ Partial Class MainForm
     Me.Panel51.Location = New System.Drawing.Point(378, 155)
     Me.Panel51.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.Panel51.Name = "Panel51"
-    Me.Panel51.Size = New System.Drawing.Size(362, numAddr)
+    Me.Panel51.Size = New System.Drawing.Size(362, 24)
     Me.Panel51.TabIndex = 55
     '
     'Label130
@@ -220,7 +220,7 @@ Partial Class MainForm
     Me.Panel53.Location = New System.Drawing.Point(435, 115)
     Me.Panel53.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.Panel53.Name = "Panel53"
-    Me.Panel53.Size = New System.Drawing.Size(362, numAddr)
+    Me.Panel53.Size = New System.Drawing.Size(362, 24)
     Me.Panel53.TabIndex = 56
     '
     'Label107
@@ -264,7 +264,7 @@ Partial Class MainForm
     Me.Panel99.Location = New System.Drawing.Point(435, 142)
     Me.Panel99.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.Panel99.Name = "Panel99"
-    Me.Panel99.Size = New System.Drawing.Size(362, numAddr)
+    Me.Panel99.Size = New System.Drawing.Size(362, 24)
     Me.Panel99.TabIndex = 55
     '
     'Label221
@@ -308,7 +308,7 @@ Partial Class MainForm
     Me.Panel78.Location = New System.Drawing.Point(54, 187)
     Me.Panel78.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.Panel78.Name = "Panel78"
-    Me.Panel78.Size = New System.Drawing.Size(362, numAddr)
+    Me.Panel78.Size = New System.Drawing.Size(362, 24)
     Me.Panel78.TabIndex = 55
     '
     'Label168
@@ -352,7 +352,7 @@ Partial Class MainForm
     Me.Panel77.Location = New System.Drawing.Point(10, 324)
     Me.Panel77.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.Panel77.Name = "Panel77"
-    Me.Panel77.Size = New System.Drawing.Size(362, numAddr)
+    Me.Panel77.Size = New System.Drawing.Size(362, 24)
     Me.Panel77.TabIndex = 55
     '
     'Label167
@@ -396,7 +396,7 @@ Partial Class MainForm
     Me.Panel76.Location = New System.Drawing.Point(10, 301)
     Me.Panel76.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.Panel76.Name = "Panel76"
-    Me.Panel76.Size = New System.Drawing.Size(362, numAddr)
+    Me.Panel76.Size = New System.Drawing.Size(362, 24)
     Me.Panel76.TabIndex = 55
     '
     'Label156
@@ -448,7 +448,7 @@ Partial Class MainForm
     'BemfLockDetectFilter_Sensitive
     '
     Me.BemfLockDetectFilter_Sensitive.AutoSize = True
-    Me.BemfLockDetectFilter_Sensitive.Location = New System.Drawing.Point(245, numAddr)
+    Me.BemfLockDetectFilter_Sensitive.Location = New System.Drawing.Point(245, 24)
     Me.BemfLockDetectFilter_Sensitive.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.BemfLockDetectFilter_Sensitive.Name = "BemfLockDetectFilter_Sensitive"
     Me.BemfLockDetectFilter_Sensitive.Size = New System.Drawing.Size(69, 18)
@@ -459,7 +459,7 @@ Partial Class MainForm
     'BemfLockDetectFilter_Medium
     '
     Me.BemfLockDetectFilter_Medium.AutoSize = True
-    Me.BemfLockDetectFilter_Medium.Location = New System.Drawing.Point(141, numAddr)
+    Me.BemfLockDetectFilter_Medium.Location = New System.Drawing.Point(141, 24)
     Me.BemfLockDetectFilter_Medium.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.BemfLockDetectFilter_Medium.Name = "BemfLockDetectFilter_Medium"
     Me.BemfLockDetectFilter_Medium.Size = New System.Drawing.Size(61, 18)
@@ -516,7 +516,7 @@ Partial Class MainForm
     'OpenLoopAccelBuffer_Slow
     '
     Me.OpenLoopAccelBuffer_Slow.AutoSize = True
-    Me.OpenLoopAccelBuffer_Slow.Location = New System.Drawing.Point(245, numAddr)
+    Me.OpenLoopAccelBuffer_Slow.Location = New System.Drawing.Point(245, 24)
     Me.OpenLoopAccelBuffer_Slow.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.OpenLoopAccelBuffer_Slow.Name = "OpenLoopAccelBuffer_Slow"
     Me.OpenLoopAccelBuffer_Slow.Size = New System.Drawing.Size(50, 18)
@@ -527,7 +527,7 @@ Partial Class MainForm
     'OpenLoopAccelBuffer_Medium
     '
     Me.OpenLoopAccelBuffer_Medium.AutoSize = True
-    Me.OpenLoopAccelBuffer_Medium.Location = New System.Drawing.Point(134, numAddr)
+    Me.OpenLoopAccelBuffer_Medium.Location = New System.Drawing.Point(134, 24)
     Me.OpenLoopAccelBuffer_Medium.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.OpenLoopAccelBuffer_Medium.Name = "OpenLoopAccelBuffer_Medium"
     Me.OpenLoopAccelBuffer_Medium.Size = New System.Drawing.Size(61, 18)
@@ -584,7 +584,7 @@ Partial Class MainForm
     'ClosedLoopAccelBuffer_Slow
     '
     Me.ClosedLoopAccelBuffer_Slow.AutoSize = True
-    Me.ClosedLoopAccelBuffer_Slow.Location = New System.Drawing.Point(245, numAddr)
+    Me.ClosedLoopAccelBuffer_Slow.Location = New System.Drawing.Point(245, 24)
     Me.ClosedLoopAccelBuffer_Slow.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.ClosedLoopAccelBuffer_Slow.Name = "ClosedLoopAccelBuffer_Slow"
     Me.ClosedLoopAccelBuffer_Slow.Size = New System.Drawing.Size(50, 18)
@@ -595,7 +595,7 @@ Partial Class MainForm
     'ClosedLoopAccelBuffer_Medium
     '
     Me.ClosedLoopAccelBuffer_Medium.AutoSize = True
-    Me.ClosedLoopAccelBuffer_Medium.Location = New System.Drawing.Point(134, numAddr)
+    Me.ClosedLoopAccelBuffer_Medium.Location = New System.Drawing.Point(134, 24)
     Me.ClosedLoopAccelBuffer_Medium.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.ClosedLoopAccelBuffer_Medium.Name = "ClosedLoopAccelBuffer_Medium"
     Me.ClosedLoopAccelBuffer_Medium.Size = New System.Drawing.Size(61, 18)
@@ -652,7 +652,7 @@ Partial Class MainForm
     'FirstCycleSpeed_4p4Hz
     '
     Me.FirstCycleSpeed_4p4Hz.AutoSize = True
-    Me.FirstCycleSpeed_4p4Hz.Location = New System.Drawing.Point(245, numAddr)
+    Me.FirstCycleSpeed_4p4Hz.Location = New System.Drawing.Point(245, 24)
     Me.FirstCycleSpeed_4p4Hz.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.FirstCycleSpeed_4p4Hz.Name = "FirstCycleSpeed_4p4Hz"
     Me.FirstCycleSpeed_4p4Hz.Size = New System.Drawing.Size(56, 18)
@@ -663,7 +663,7 @@ Partial Class MainForm
     'FirstCycleSpeed_2p2Hz
     '
     Me.FirstCycleSpeed_2p2Hz.AutoSize = True
-    Me.FirstCycleSpeed_2p2Hz.Location = New System.Drawing.Point(134, numAddr)
+    Me.FirstCycleSpeed_2p2Hz.Location = New System.Drawing.Point(134, 24)
     Me.FirstCycleSpeed_2p2Hz.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.FirstCycleSpeed_2p2Hz.Name = "FirstCycleSpeed_2p2Hz"
     Me.FirstCycleSpeed_2p2Hz.Size = New System.Drawing.Size(56, 18)
@@ -723,7 +723,7 @@ Partial Class MainForm
     Me.OcpMasking_1280ns.Location = New System.Drawing.Point(241, 25)
     Me.OcpMasking_1280ns.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.OcpMasking_1280ns.Name = "OcpMasking_1280ns"
-    Me.OcpMasking_1280ns.Size = New System.Drawing.Size(shadowOffset, 18)
+    Me.OcpMasking_1280ns.Size = New System.Drawing.Size(64, 18)
     Me.OcpMasking_1280ns.TabIndex = 34
     Me.OcpMasking_1280ns.Text = "1280 ns"
     Me.OcpMasking_1280ns.UseVisualStyleBackColor = True
@@ -947,7 +947,7 @@ Partial Class MainForm
     'StartupLockDetect_13deg
     '
     Me.StartupLockDetect_13deg.AutoSize = True
-    Me.StartupLockDetect_13deg.Location = New System.Drawing.Point(245, numAddr)
+    Me.StartupLockDetect_13deg.Location = New System.Drawing.Point(245, 24)
     Me.StartupLockDetect_13deg.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.StartupLockDetect_13deg.Name = "StartupLockDetect_13deg"
     Me.StartupLockDetect_13deg.Size = New System.Drawing.Size(58, 18)
@@ -958,7 +958,7 @@ Partial Class MainForm
     'StartupLockDetect_9deg
     '
     Me.StartupLockDetect_9deg.AutoSize = True
-    Me.StartupLockDetect_9deg.Location = New System.Drawing.Point(141, numAddr)
+    Me.StartupLockDetect_9deg.Location = New System.Drawing.Point(141, 24)
     Me.StartupLockDetect_9deg.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.StartupLockDetect_9deg.Name = "StartupLockDetect_9deg"
     Me.StartupLockDetect_9deg.Size = New System.Drawing.Size(52, 18)
@@ -1075,7 +1075,7 @@ Partial Class MainForm
     Me.Panel71.Location = New System.Drawing.Point(378, 305)
     Me.Panel71.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.Panel71.Name = "Panel71"
-    Me.Panel71.Size = New System.Drawing.Size(362, numAddr)
+    Me.Panel71.Size = New System.Drawing.Size(362, 24)
     Me.Panel71.TabIndex = 61
     '
     'Label134
@@ -1119,7 +1119,7 @@ Partial Class MainForm
     Me.Panel73.Location = New System.Drawing.Point(378, 209)
     Me.Panel73.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.Panel73.Name = "Panel73"
-    Me.Panel73.Size = New System.Drawing.Size(362, numAddr)
+    Me.Panel73.Size = New System.Drawing.Size(362, 24)
     Me.Panel73.TabIndex = 54
     '
     'Label135
@@ -1163,7 +1163,7 @@ Partial Class MainForm
     Me.Panel74.Location = New System.Drawing.Point(378, 328)
     Me.Panel74.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.Panel74.Name = "Panel74"
-    Me.Panel74.Size = New System.Drawing.Size(362, numAddr)
+    Me.Panel74.Size = New System.Drawing.Size(362, 24)
     Me.Panel74.TabIndex = 60
     '
     'Label136
@@ -1207,7 +1207,7 @@ Partial Class MainForm
     Me.Panel75.Location = New System.Drawing.Point(378, 232)
     Me.Panel75.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.Panel75.Name = "Panel75"
-    Me.Panel75.Size = New System.Drawing.Size(362, numAddr)
+    Me.Panel75.Size = New System.Drawing.Size(362, 24)
     Me.Panel75.TabIndex = 53
     '
     'Label155
@@ -1339,7 +1339,7 @@ Partial Class MainForm
     Me.Panel102.Location = New System.Drawing.Point(378, 128)
     Me.Panel102.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.Panel102.Name = "Panel102"
-    Me.Panel102.Size = New System.Drawing.Size(362, numAddr)
+    Me.Panel102.Size = New System.Drawing.Size(362, 24)
     Me.Panel102.TabIndex = 49
     '
     'Label225
@@ -1391,7 +1391,7 @@ Partial Class MainForm
     'RadioButton151
     '
     Me.RadioButton151.AutoSize = True
-    Me.RadioButton151.Location = New System.Drawing.Point(266, numAddr)
+    Me.RadioButton151.Location = New System.Drawing.Point(266, 24)
     Me.RadioButton151.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.RadioButton151.Name = "RadioButton151"
     Me.RadioButton151.Size = New System.Drawing.Size(31, 18)
@@ -1402,7 +1402,7 @@ Partial Class MainForm
     'RadioButton152
     '
     Me.RadioButton152.AutoSize = True
-    Me.RadioButton152.Location = New System.Drawing.Point(182, numAddr)
+    Me.RadioButton152.Location = New System.Drawing.Point(182, 24)
     Me.RadioButton152.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.RadioButton152.Name = "RadioButton152"
     Me.RadioButton152.Size = New System.Drawing.Size(31, 18)
@@ -1493,7 +1493,7 @@ Partial Class MainForm
     Me.Panel32.Location = New System.Drawing.Point(10, 61)
     Me.Panel32.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
     Me.Panel32.Name = "Panel32"
-    Me.Panel32.Size = New System.Drawing.Size(362, numAddr)
+    Me.Panel32.Size = New System.Drawing.Size(362, 24)
     Me.Panel32.TabIndex = 36
     '
     'Label42

@@ -169,7 +169,7 @@ Partial Class MainForm
         Me.Panel97.Location = New System.Drawing.Point(444, 102)
         Me.Panel97.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel97.Name = "Panel97"
-        Me.Panel97.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel97.Size = New System.Drawing.Size(358, 24)
         Me.Panel97.TabIndex = 1198
         '
         'Label202
@@ -187,7 +187,7 @@ Partial Class MainForm
         Me.SpeedControl_ClosedLoop.Location = New System.Drawing.Point(221, 3)
         Me.SpeedControl_ClosedLoop.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.SpeedControl_ClosedLoop.Name = "SpeedControl_ClosedLoop"
-        Me.SpeedControl_ClosedLoop.Size = New System.Drawing.Size(regPwmDutyI2c, 18)
+        Me.SpeedControl_ClosedLoop.Size = New System.Drawing.Size(81, 18)
         Me.SpeedControl_ClosedLoop.TabIndex = 28
         Me.SpeedControl_ClosedLoop.Text = "Closed loop"
         Me.SpeedControl_ClosedLoop.UseVisualStyleBackColor = True
@@ -257,7 +257,7 @@ Partial Class MainForm
         Me.Panel28.Location = New System.Drawing.Point(444, 130)
         Me.Panel28.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel28.Name = "Panel28"
-        Me.Panel28.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel28.Size = New System.Drawing.Size(358, 24)
         Me.Panel28.TabIndex = 36
         '
         'Label84
@@ -301,7 +301,7 @@ Partial Class MainForm
         Me.Panel114.Location = New System.Drawing.Point(444, 157)
         Me.Panel114.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel114.Name = "Panel114"
-        Me.Panel114.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel114.Size = New System.Drawing.Size(358, 24)
         Me.Panel114.TabIndex = 37
         '
         'Label243
@@ -351,10 +351,10 @@ Partial Class MainForm
         Me.Panel116.Controls.Add(Me.Label258)
         Me.Panel116.Controls.Add(Me.VibrationLockDetect_Enabled)
         Me.Panel116.Controls.Add(Me.VibrationLockDetect_Disabled)
-        Me.Panel116.Location = New System.Drawing.Point(441, regEepromControl)
+        Me.Panel116.Location = New System.Drawing.Point(441, 161)
         Me.Panel116.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel116.Name = "Panel116"
-        Me.Panel116.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel116.Size = New System.Drawing.Size(358, 24)
         Me.Panel116.TabIndex = 1203
         '
         'Label258
@@ -398,7 +398,7 @@ Partial Class MainForm
         Me.Panel115.Location = New System.Drawing.Point(54, 94)
         Me.Panel115.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel115.Name = "Panel115"
-        Me.Panel115.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel115.Size = New System.Drawing.Size(358, 24)
         Me.Panel115.TabIndex = 37
         '
         'Label246
@@ -406,7 +406,7 @@ Partial Class MainForm
         Me.Label246.AutoSize = True
         Me.Label246.Location = New System.Drawing.Point(8, 4)
         Me.Label246.Name = "Label246"
-        Me.Label246.Size = New System.Drawing.Size(shadowOffset, 14)
+        Me.Label246.Size = New System.Drawing.Size(64, 14)
         Me.Label246.TabIndex = 32
         Me.Label246.Text = "Brake mode"
         '
@@ -450,7 +450,7 @@ Partial Class MainForm
         'LockDetectRestartAttempt_10x
         '
         Me.LockDetectRestartAttempt_10x.AutoSize = True
-        Me.LockDetectRestartAttempt_10x.Location = New System.Drawing.Point(245, numAddr)
+        Me.LockDetectRestartAttempt_10x.Location = New System.Drawing.Point(245, 24)
         Me.LockDetectRestartAttempt_10x.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.LockDetectRestartAttempt_10x.Name = "LockDetectRestartAttempt_10x"
         Me.LockDetectRestartAttempt_10x.Size = New System.Drawing.Size(65, 18)
@@ -461,7 +461,7 @@ Partial Class MainForm
         'LockDetectRestartAttempt_5x
         '
         Me.LockDetectRestartAttempt_5x.AutoSize = True
-        Me.LockDetectRestartAttempt_5x.Location = New System.Drawing.Point(141, numAddr)
+        Me.LockDetectRestartAttempt_5x.Location = New System.Drawing.Point(141, 24)
         Me.LockDetectRestartAttempt_5x.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.LockDetectRestartAttempt_5x.Name = "LockDetectRestartAttempt_5x"
         Me.LockDetectRestartAttempt_5x.Size = New System.Drawing.Size(59, 18)
@@ -562,7 +562,7 @@ Partial Class MainForm
         'RadioButton188
         '
         Me.RadioButton188.AutoSize = True
-        Me.RadioButton188.Location = New System.Drawing.Point(107, shadowOffset)
+        Me.RadioButton188.Location = New System.Drawing.Point(107, 64)
         Me.RadioButton188.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton188.Name = "RadioButton188"
         Me.RadioButton188.Size = New System.Drawing.Size(109, 18)
@@ -584,7 +584,7 @@ Partial Class MainForm
         'RadioButton192
         '
         Me.RadioButton192.AutoSize = True
-        Me.RadioButton192.Location = New System.Drawing.Point(107, numAddr)
+        Me.RadioButton192.Location = New System.Drawing.Point(107, 24)
         Me.RadioButton192.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton192.Name = "RadioButton192"
         Me.RadioButton192.Size = New System.Drawing.Size(109, 18)
@@ -645,7 +645,7 @@ Partial Class MainForm
         'RadioButton180
         '
         Me.RadioButton180.AutoSize = True
-        Me.RadioButton180.Location = New System.Drawing.Point(85, shadowOffset)
+        Me.RadioButton180.Location = New System.Drawing.Point(85, 64)
         Me.RadioButton180.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton180.Name = "RadioButton180"
         Me.RadioButton180.Size = New System.Drawing.Size(215, 18)
@@ -690,7 +690,7 @@ Partial Class MainForm
         '
         Me.RadioButton184.AutoSize = True
         Me.RadioButton184.Checked = True
-        Me.RadioButton184.Location = New System.Drawing.Point(85, numAddr)
+        Me.RadioButton184.Location = New System.Drawing.Point(85, 24)
         Me.RadioButton184.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton184.Name = "RadioButton184"
         Me.RadioButton184.Size = New System.Drawing.Size(200, 18)
@@ -737,7 +737,7 @@ Partial Class MainForm
         Me.Panel23.Location = New System.Drawing.Point(17, 15)
         Me.Panel23.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel23.Name = "Panel23"
-        Me.Panel23.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel23.Size = New System.Drawing.Size(358, 24)
         Me.Panel23.TabIndex = 35
         '
         'RadioButtonA12
@@ -944,7 +944,7 @@ Partial Class MainForm
         'Label180
         '
         Me.Label180.AutoSize = True
-        Me.Label180.Location = New System.Drawing.Point(6, numAddr)
+        Me.Label180.Location = New System.Drawing.Point(6, 24)
         Me.Label180.Name = "Label180"
         Me.Label180.Size = New System.Drawing.Size(84, 14)
         Me.Label180.TabIndex = 34
@@ -985,7 +985,7 @@ Partial Class MainForm
         '
         Me.GateSlewRate_0.AutoSize = True
         Me.GateSlewRate_0.Checked = True
-        Me.GateSlewRate_0.Location = New System.Drawing.Point(regCurrentReadback, 13)
+        Me.GateSlewRate_0.Location = New System.Drawing.Point(121, 13)
         Me.GateSlewRate_0.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.GateSlewRate_0.Name = "GateSlewRate_0"
         Me.GateSlewRate_0.Size = New System.Drawing.Size(60, 18)
@@ -1031,7 +1031,7 @@ Partial Class MainForm
         Me.Label196.AutoSize = True
         Me.Label196.Location = New System.Drawing.Point(8, 6)
         Me.Label196.Name = "Label196"
-        Me.Label196.Size = New System.Drawing.Size(regPwmDutyI2c, 28)
+        Me.Label196.Size = New System.Drawing.Size(81, 28)
         Me.Label196.TabIndex = 31
         Me.Label196.Text = "Slight move" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "control demand"
         '
@@ -1043,7 +1043,7 @@ Partial Class MainForm
         Me.Panel117.Location = New System.Drawing.Point(49, 380)
         Me.Panel117.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel117.Name = "Panel117"
-        Me.Panel117.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel117.Size = New System.Drawing.Size(358, 24)
         Me.Panel117.TabIndex = 1199
         '
         'Label259
@@ -1051,7 +1051,7 @@ Partial Class MainForm
         Me.Label259.AutoSize = True
         Me.Label259.Location = New System.Drawing.Point(8, 4)
         Me.Label259.Name = "Label259"
-        Me.Label259.Size = New System.Drawing.Size(regCurrentReadback, 14)
+        Me.Label259.Size = New System.Drawing.Size(121, 14)
         Me.Label259.TabIndex = 32
         Me.Label259.Text = "Deadtime compensation"
         '
@@ -1087,7 +1087,7 @@ Partial Class MainForm
         Me.Panel110.Location = New System.Drawing.Point(435, 168)
         Me.Panel110.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel110.Name = "Panel110"
-        Me.Panel110.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel110.Size = New System.Drawing.Size(358, 24)
         Me.Panel110.TabIndex = 1202
         '
         'Label257
@@ -1200,7 +1200,7 @@ Partial Class MainForm
         Me.Panel95.Location = New System.Drawing.Point(50, 25)
         Me.Panel95.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel95.Name = "Panel95"
-        Me.Panel95.Size = New System.Drawing.Size(362, numAddr)
+        Me.Panel95.Size = New System.Drawing.Size(362, 24)
         Me.Panel95.TabIndex = 148
         '
         'Label194
@@ -1244,7 +1244,7 @@ Partial Class MainForm
         Me.Panel122.Location = New System.Drawing.Point(54, 364)
         Me.Panel122.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel122.Name = "Panel122"
-        Me.Panel122.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel122.Size = New System.Drawing.Size(358, 24)
         Me.Panel122.TabIndex = 1202
         '
         'Label270
@@ -1421,7 +1421,7 @@ Partial Class MainForm
         Me.Panel88.Controls.Add(Me.Label187)
         Me.Panel88.Controls.Add(Me.CissFalling)
         Me.Panel88.Controls.Add(Me.Label188)
-        Me.Panel88.Location = New System.Drawing.Point(76, regEepromControl)
+        Me.Panel88.Location = New System.Drawing.Point(76, 161)
         Me.Panel88.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel88.Name = "Panel88"
         Me.Panel88.Size = New System.Drawing.Size(538, 44)

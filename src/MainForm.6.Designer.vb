@@ -17,7 +17,7 @@ Partial Public Class MainForm
         Me.TabPage7_DS.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPage7_DS.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.TabPage7_DS.Size = New System.Drawing.Size(864, 414)
-        Me.TabPage7_DS.TabIndex = numAddr
+        Me.TabPage7_DS.TabIndex = 24
         Me.TabPage7_DS.Text = "IPD"
         Me.TabPage7_DS.UseVisualStyleBackColor = True
         '
@@ -256,7 +256,7 @@ Partial Public Class MainForm
         Me.GroupBox18.Controls.Add(Me.Button116)
         Me.GroupBox18.Location = New System.Drawing.Point(354, 13)
         Me.GroupBox18.Name = "GroupBox18"
-        Me.GroupBox18.Size = New System.Drawing.Size(375, regEepromAddressAndMode)
+        Me.GroupBox18.Size = New System.Drawing.Size(375, 162)
         Me.GroupBox18.TabIndex = 1326
         Me.GroupBox18.TabStop = False
         Me.GroupBox18.Text = "Debug vibration lock detect"
@@ -336,7 +336,7 @@ Partial Public Class MainForm
         'Label314
         '
         Me.Label314.AutoSize = True
-        Me.Label314.Location = New System.Drawing.Point(76, regCurrentReadback)
+        Me.Label314.Location = New System.Drawing.Point(76, 121)
         Me.Label314.Name = "Label314"
         Me.Label314.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Label314.Size = New System.Drawing.Size(58, 14)
@@ -499,7 +499,7 @@ Partial Public Class MainForm
         Me.ButtonCC.Location = New System.Drawing.Point(32, 184)
         Me.ButtonCC.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.ButtonCC.Name = "ButtonCC"
-        Me.ButtonCC.Size = New System.Drawing.Size(86, numAddr)
+        Me.ButtonCC.Size = New System.Drawing.Size(86, 24)
         Me.ButtonCC.TabIndex = 152
         Me.ButtonCC.Text = "Clear counts"
         Me.ButtonCC.UseVisualStyleBackColor = True
@@ -545,7 +545,7 @@ Partial Public Class MainForm
         Me.Label318.Location = New System.Drawing.Point(138, 58)
         Me.Label318.Name = "Label318"
         Me.Label318.Size = New System.Drawing.Size(45, 14)
-        Me.Label318.TabIndex = regTemperature
+        Me.Label318.TabIndex = 156
         Me.Label318.Text = "Off time"
         '
         'LabelONTIME
@@ -708,10 +708,10 @@ Partial Public Class MainForm
         '
         Me.Panel112.Controls.Add(Me.RadioButton195)
         Me.Panel112.Controls.Add(Me.RadioButton196)
-        Me.Panel112.Location = New System.Drawing.Point(17, regCurrentReadback2)
+        Me.Panel112.Location = New System.Drawing.Point(17, 122)
         Me.Panel112.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel112.Name = "Panel112"
-        Me.Panel112.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel112.Size = New System.Drawing.Size(358, 24)
         Me.Panel112.TabIndex = 1199
         '
         'RadioButton195
@@ -745,7 +745,7 @@ Partial Public Class MainForm
         Me.Panel94.Location = New System.Drawing.Point(403, 314)
         Me.Panel94.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel94.Name = "Panel94"
-        Me.Panel94.Size = New System.Drawing.Size(362, numAddr)
+        Me.Panel94.Size = New System.Drawing.Size(362, 24)
         Me.Panel94.TabIndex = 146
         '
         'RadioButton173
@@ -779,7 +779,7 @@ Partial Public Class MainForm
         Me.Panel123.Location = New System.Drawing.Point(17, 197)
         Me.Panel123.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel123.Name = "Panel123"
-        Me.Panel123.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel123.Size = New System.Drawing.Size(358, 24)
         Me.Panel123.TabIndex = 1206
         '
         'RadioButton221
@@ -813,7 +813,7 @@ Partial Public Class MainForm
         Me.Panel118.Location = New System.Drawing.Point(17, 44)
         Me.Panel118.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel118.Name = "Panel118"
-        Me.Panel118.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel118.Size = New System.Drawing.Size(358, 24)
         Me.Panel118.TabIndex = 1200
         '
         'RadioButton213
@@ -847,7 +847,7 @@ Partial Public Class MainForm
         Me.Panel120.Location = New System.Drawing.Point(17, 227)
         Me.Panel120.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel120.Name = "Panel120"
-        Me.Panel120.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel120.Size = New System.Drawing.Size(358, 24)
         Me.Panel120.TabIndex = 1201
         '
         'RadioButton217
@@ -881,7 +881,7 @@ Partial Public Class MainForm
         Me.Panel124.Location = New System.Drawing.Point(17, 174)
         Me.Panel124.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel124.Name = "Panel124"
-        Me.Panel124.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel124.Size = New System.Drawing.Size(358, 24)
         Me.Panel124.TabIndex = 1205
         '
         'RadioButton223
@@ -915,7 +915,7 @@ Partial Public Class MainForm
         Me.Panel96.Location = New System.Drawing.Point(403, 341)
         Me.Panel96.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel96.Name = "Panel96"
-        Me.Panel96.Size = New System.Drawing.Size(362, numAddr)
+        Me.Panel96.Size = New System.Drawing.Size(362, 24)
         Me.Panel96.TabIndex = 147
         '
         'RadioButton177
@@ -949,7 +949,7 @@ Partial Public Class MainForm
         Me.Panel126.Location = New System.Drawing.Point(17, 152)
         Me.Panel126.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel126.Name = "Panel126"
-        Me.Panel126.Size = New System.Drawing.Size(358, numAddr)
+        Me.Panel126.Size = New System.Drawing.Size(358, 24)
         Me.Panel126.TabIndex = 1204
         '
         'RadioButton227
@@ -983,7 +983,7 @@ Partial Public Class MainForm
         Me.Panel93.Location = New System.Drawing.Point(403, 287)
         Me.Panel93.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Panel93.Name = "Panel93"
-        Me.Panel93.Size = New System.Drawing.Size(362, numAddr)
+        Me.Panel93.Size = New System.Drawing.Size(362, 24)
         Me.Panel93.TabIndex = 145
         '
         'RadioButton171
@@ -1025,7 +1025,7 @@ Partial Public Class MainForm
         'RadioButton141
         '
         Me.RadioButton141.AutoSize = True
-        Me.RadioButton141.Location = New System.Drawing.Point(253, numAddr)
+        Me.RadioButton141.Location = New System.Drawing.Point(253, 24)
         Me.RadioButton141.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton141.Name = "RadioButton141"
         Me.RadioButton141.Size = New System.Drawing.Size(31, 18)
@@ -1036,7 +1036,7 @@ Partial Public Class MainForm
         'RadioButton142
         '
         Me.RadioButton142.AutoSize = True
-        Me.RadioButton142.Location = New System.Drawing.Point(126, numAddr)
+        Me.RadioButton142.Location = New System.Drawing.Point(126, 24)
         Me.RadioButton142.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton142.Name = "RadioButton142"
         Me.RadioButton142.Size = New System.Drawing.Size(31, 18)
@@ -1083,7 +1083,7 @@ Partial Public Class MainForm
         'RadioButton167
         '
         Me.RadioButton167.AutoSize = True
-        Me.RadioButton167.Location = New System.Drawing.Point(253, numAddr)
+        Me.RadioButton167.Location = New System.Drawing.Point(253, 24)
         Me.RadioButton167.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton167.Name = "RadioButton167"
         Me.RadioButton167.Size = New System.Drawing.Size(31, 18)
@@ -1094,7 +1094,7 @@ Partial Public Class MainForm
         'RadioButton168
         '
         Me.RadioButton168.AutoSize = True
-        Me.RadioButton168.Location = New System.Drawing.Point(126, numAddr)
+        Me.RadioButton168.Location = New System.Drawing.Point(126, 24)
         Me.RadioButton168.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton168.Name = "RadioButton168"
         Me.RadioButton168.Size = New System.Drawing.Size(31, 18)
@@ -1141,7 +1141,7 @@ Partial Public Class MainForm
         'RadioButton145
         '
         Me.RadioButton145.AutoSize = True
-        Me.RadioButton145.Location = New System.Drawing.Point(253, numAddr)
+        Me.RadioButton145.Location = New System.Drawing.Point(253, 24)
         Me.RadioButton145.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton145.Name = "RadioButton145"
         Me.RadioButton145.Size = New System.Drawing.Size(31, 18)
@@ -1152,7 +1152,7 @@ Partial Public Class MainForm
         'RadioButton146
         '
         Me.RadioButton146.AutoSize = True
-        Me.RadioButton146.Location = New System.Drawing.Point(126, numAddr)
+        Me.RadioButton146.Location = New System.Drawing.Point(126, 24)
         Me.RadioButton146.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton146.Name = "RadioButton146"
         Me.RadioButton146.Size = New System.Drawing.Size(31, 18)
@@ -1195,7 +1195,7 @@ Partial Public Class MainForm
         '
         'readDataOne
         '
-        Me.readDataOne.Location = New System.Drawing.Point(576, numAddr)
+        Me.readDataOne.Location = New System.Drawing.Point(576, 24)
         Me.readDataOne.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.readDataOne.Name = "readDataOne"
         Me.readDataOne.Size = New System.Drawing.Size(66, 26)
@@ -1218,7 +1218,7 @@ Partial Public Class MainForm
         'ReadDataContinuous
         '
         Me.ReadDataContinuous.Appearance = System.Windows.Forms.Appearance.Button
-        Me.ReadDataContinuous.Location = New System.Drawing.Point(646, numAddr)
+        Me.ReadDataContinuous.Location = New System.Drawing.Point(646, 24)
         Me.ReadDataContinuous.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.ReadDataContinuous.Name = "ReadDataContinuous"
         Me.ReadDataContinuous.Size = New System.Drawing.Size(103, 26)
@@ -1270,7 +1270,7 @@ Partial Public Class MainForm
         Me.RadioButton139.Location = New System.Drawing.Point(266, 4)
         Me.RadioButton139.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton139.Name = "RadioButton139"
-        Me.RadioButton139.Size = New System.Drawing.Size(shadowOffset, 17)
+        Me.RadioButton139.Size = New System.Drawing.Size(64, 17)
         Me.RadioButton139.TabIndex = 28
         Me.RadioButton139.Text = "Enabled"
         Me.RadioButton139.UseVisualStyleBackColor = True
@@ -1291,7 +1291,7 @@ Partial Public Class MainForm
         'RadioButton197
         '
         Me.RadioButton197.AutoSize = True
-        Me.RadioButton197.Location = New System.Drawing.Point(253, numAddr)
+        Me.RadioButton197.Location = New System.Drawing.Point(253, 24)
         Me.RadioButton197.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton197.Name = "RadioButton197"
         Me.RadioButton197.Size = New System.Drawing.Size(72, 17)
@@ -1302,7 +1302,7 @@ Partial Public Class MainForm
         'RadioButton198
         '
         Me.RadioButton198.AutoSize = True
-        Me.RadioButton198.Location = New System.Drawing.Point(126, numAddr)
+        Me.RadioButton198.Location = New System.Drawing.Point(126, 24)
         Me.RadioButton198.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton198.Name = "RadioButton198"
         Me.RadioButton198.Size = New System.Drawing.Size(80, 17)
@@ -1349,7 +1349,7 @@ Partial Public Class MainForm
         Me.Label158.ForeColor = System.Drawing.Color.Blue
         Me.Label158.Location = New System.Drawing.Point(651, 57)
         Me.Label158.Name = "Label158"
-        Me.Label158.Size = New System.Drawing.Size(numAddr, 14)
+        Me.Label158.Size = New System.Drawing.Size(24, 14)
         Me.Label158.TabIndex = 1284
         Me.Label158.Text = "Plot"
         '

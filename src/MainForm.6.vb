@@ -11,7 +11,7 @@ Partial Public Class MainForm
         '
         Me.Button43.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button43.Name = "Button43"
-        Me.Button43.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button43.Size = New System.Drawing.Size(40, 24)
         Me.Button43.TabIndex = 1080
         Me.Button43.Text = "Reg"
         Me.Button43.UseVisualStyleBackColor = True
@@ -22,7 +22,7 @@ Partial Public Class MainForm
         Me.Button44.Location = New System.Drawing.Point(54, -56)
         Me.Button44.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button44.Name = "Button44"
-        Me.Button44.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button44.Size = New System.Drawing.Size(40, 24)
         Me.Button44.TabIndex = 1099
         Me.Button44.Text = "EE"
         Me.Button44.UseVisualStyleBackColor = True
@@ -56,7 +56,7 @@ Partial Public Class MainForm
         Me.Button45.Location = New System.Drawing.Point(10, -32)
         Me.Button45.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button45.Name = "Button45"
-        Me.Button45.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button45.Size = New System.Drawing.Size(40, 24)
         Me.Button45.TabIndex = 1090
         Me.Button45.Text = "Reg"
         Me.Button45.UseVisualStyleBackColor = True
@@ -78,7 +78,7 @@ Partial Public Class MainForm
         Me.Button46.Location = New System.Drawing.Point(54, -82)
         Me.Button46.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button46.Name = "Button46"
-        Me.Button46.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button46.Size = New System.Drawing.Size(40, 24)
         Me.Button46.TabIndex = 1098
         Me.Button46.Text = "EE"
         Me.Button46.UseVisualStyleBackColor = True
@@ -89,7 +89,7 @@ Partial Public Class MainForm
         Me.Button47.Location = New System.Drawing.Point(10, -56)
         Me.Button47.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button47.Name = "Button47"
-        Me.Button47.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button47.Size = New System.Drawing.Size(40, 24)
         Me.Button47.TabIndex = 1086
         Me.Button47.Text = "Reg"
         Me.Button47.UseVisualStyleBackColor = True
@@ -100,7 +100,7 @@ Partial Public Class MainForm
         Me.Button48.Location = New System.Drawing.Point(10, -108)
         Me.Button48.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button48.Name = "Button48"
-        Me.Button48.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button48.Size = New System.Drawing.Size(40, 24)
         Me.Button48.TabIndex = 1082
         Me.Button48.Text = "Reg"
         Me.Button48.UseVisualStyleBackColor = True
@@ -111,7 +111,7 @@ Partial Public Class MainForm
         Me.Button49.Location = New System.Drawing.Point(54, -180)
         Me.Button49.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button49.Name = "Button49"
-        Me.Button49.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button49.Size = New System.Drawing.Size(40, 24)
         Me.Button49.TabIndex = 1094
         Me.Button49.Text = "EE"
         Me.Button49.UseVisualStyleBackColor = True
@@ -122,7 +122,7 @@ Partial Public Class MainForm
         Me.Button50.Location = New System.Drawing.Point(54, -108)
         Me.Button50.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button50.Name = "Button50"
-        Me.Button50.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button50.Size = New System.Drawing.Size(40, 24)
         Me.Button50.TabIndex = 1097
         Me.Button50.Text = "EE"
         Me.Button50.UseVisualStyleBackColor = True
@@ -133,7 +133,7 @@ Partial Public Class MainForm
         Me.Button51.Location = New System.Drawing.Point(54, -156)
         Me.Button51.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button51.Name = "Button51"
-        Me.Button51.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button51.Size = New System.Drawing.Size(40, 24)
         Me.Button51.TabIndex = 1095
         Me.Button51.Text = "EE"
         Me.Button51.UseVisualStyleBackColor = True
@@ -144,7 +144,7 @@ Partial Public Class MainForm
         Me.Button52.Location = New System.Drawing.Point(10, -82)
         Me.Button52.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button52.Name = "Button52"
-        Me.Button52.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button52.Size = New System.Drawing.Size(40, 24)
         Me.Button52.TabIndex = 1084
         Me.Button52.Text = "Reg"
         Me.Button52.UseVisualStyleBackColor = True
@@ -155,7 +155,7 @@ Partial Public Class MainForm
         Me.Button53.Location = New System.Drawing.Point(54, -132)
         Me.Button53.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button53.Name = "Button53"
-        Me.Button53.Size = New System.Drawing.Size(40, numAddr)
+        Me.Button53.Size = New System.Drawing.Size(40, 24)
         Me.Button53.TabIndex = 1096
         Me.Button53.Text = "EE"
         Me.Button53.UseVisualStyleBackColor = True
@@ -315,7 +315,7 @@ Partial Public Class MainForm
         Me.Button23.Location = New System.Drawing.Point(430, 363)
         Me.Button23.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button23.Name = "Button23"
-        Me.Button23.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button23.Size = New System.Drawing.Size(51, 24)
         Me.Button23.TabIndex = 1177
         Me.Button23.Text = "87"
         Me.Button23.UseVisualStyleBackColor = True
@@ -541,7 +541,7 @@ Partial Public Class MainForm
         Me.Button24.Location = New System.Drawing.Point(376, 363)
         Me.Button24.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button24.Name = "Button24"
-        Me.Button24.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button24.Size = New System.Drawing.Size(51, 24)
         Me.Button24.TabIndex = 1175
         Me.Button24.Text = "*23"
         Me.Button24.UseVisualStyleBackColor = True
@@ -551,7 +551,7 @@ Partial Public Class MainForm
         Me.Button25.Location = New System.Drawing.Point(430, 335)
         Me.Button25.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button25.Name = "Button25"
-        Me.Button25.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button25.Size = New System.Drawing.Size(51, 24)
         Me.Button25.TabIndex = 1174
         Me.Button25.Text = "86"
         Me.Button25.UseVisualStyleBackColor = True
@@ -561,7 +561,7 @@ Partial Public Class MainForm
         Me.Button26.Location = New System.Drawing.Point(376, 335)
         Me.Button26.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button26.Name = "Button26"
-        Me.Button26.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button26.Size = New System.Drawing.Size(51, 24)
         Me.Button26.TabIndex = 1172
         Me.Button26.Text = "22"
         Me.Button26.UseVisualStyleBackColor = True
@@ -571,7 +571,7 @@ Partial Public Class MainForm
         Me.Button28.Location = New System.Drawing.Point(430, 307)
         Me.Button28.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button28.Name = "Button28"
-        Me.Button28.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button28.Size = New System.Drawing.Size(51, 24)
         Me.Button28.TabIndex = 1171
         Me.Button28.Text = "85"
         Me.Button28.UseVisualStyleBackColor = True
@@ -581,7 +581,7 @@ Partial Public Class MainForm
         Me.Button31.Location = New System.Drawing.Point(376, 307)
         Me.Button31.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button31.Name = "Button31"
-        Me.Button31.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button31.Size = New System.Drawing.Size(51, 24)
         Me.Button31.TabIndex = 1169
         Me.Button31.Text = "21"
         Me.Button31.UseVisualStyleBackColor = True
@@ -591,7 +591,7 @@ Partial Public Class MainForm
         Me.Button32.Location = New System.Drawing.Point(430, 279)
         Me.Button32.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button32.Name = "Button32"
-        Me.Button32.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button32.Size = New System.Drawing.Size(51, 24)
         Me.Button32.TabIndex = 1168
         Me.Button32.Text = "84"
         Me.Button32.UseVisualStyleBackColor = True
@@ -601,7 +601,7 @@ Partial Public Class MainForm
         Me.Button33.Location = New System.Drawing.Point(376, 279)
         Me.Button33.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button33.Name = "Button33"
-        Me.Button33.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button33.Size = New System.Drawing.Size(51, 24)
         Me.Button33.TabIndex = 1166
         Me.Button33.Text = "20"
         Me.Button33.UseVisualStyleBackColor = True
@@ -641,7 +641,7 @@ Partial Public Class MainForm
         Me.Label75.AutoSize = True
         Me.Label75.Location = New System.Drawing.Point(530, 347)
         Me.Label75.Name = "Label75"
-        Me.Label75.Size = New System.Drawing.Size(regEepromControl, 42)
+        Me.Label75.Size = New System.Drawing.Size(161, 42)
         Me.Label75.TabIndex = 1160
         Me.Label75.Text = "(compares contents to this form" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "and reports result in console - " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "ignores addre" &
     "ss <8, 23)"
@@ -768,7 +768,7 @@ Partial Public Class MainForm
         Me.Button69.Location = New System.Drawing.Point(430, 251)
         Me.Button69.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button69.Name = "Button69"
-        Me.Button69.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button69.Size = New System.Drawing.Size(51, 24)
         Me.Button69.TabIndex = 1144
         Me.Button69.Text = "83"
         Me.Button69.UseVisualStyleBackColor = True
@@ -778,7 +778,7 @@ Partial Public Class MainForm
         Me.Button70.Location = New System.Drawing.Point(376, 251)
         Me.Button70.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button70.Name = "Button70"
-        Me.Button70.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button70.Size = New System.Drawing.Size(51, 24)
         Me.Button70.TabIndex = 1142
         Me.Button70.Text = "19"
         Me.Button70.UseVisualStyleBackColor = True
@@ -788,7 +788,7 @@ Partial Public Class MainForm
         Me.Button71.Location = New System.Drawing.Point(430, 223)
         Me.Button71.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button71.Name = "Button71"
-        Me.Button71.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button71.Size = New System.Drawing.Size(51, 24)
         Me.Button71.TabIndex = 1141
         Me.Button71.Text = "82"
         Me.Button71.UseVisualStyleBackColor = True
@@ -798,7 +798,7 @@ Partial Public Class MainForm
         Me.Button72.Location = New System.Drawing.Point(376, 223)
         Me.Button72.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button72.Name = "Button72"
-        Me.Button72.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button72.Size = New System.Drawing.Size(51, 24)
         Me.Button72.TabIndex = 1139
         Me.Button72.Text = "18"
         Me.Button72.UseVisualStyleBackColor = True
@@ -808,7 +808,7 @@ Partial Public Class MainForm
         Me.Button73.Location = New System.Drawing.Point(430, 195)
         Me.Button73.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button73.Name = "Button73"
-        Me.Button73.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button73.Size = New System.Drawing.Size(51, 24)
         Me.Button73.TabIndex = 1138
         Me.Button73.Text = "81"
         Me.Button73.UseVisualStyleBackColor = True
@@ -818,27 +818,27 @@ Partial Public Class MainForm
         Me.Button74.Location = New System.Drawing.Point(376, 195)
         Me.Button74.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button74.Name = "Button74"
-        Me.Button74.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button74.Size = New System.Drawing.Size(51, 24)
         Me.Button74.TabIndex = 1136
         Me.Button74.Text = "17"
         Me.Button74.UseVisualStyleBackColor = True
         '
         'Button75
         '
-        Me.Button75.Location = New System.Drawing.Point(430, regTestControl2)
+        Me.Button75.Location = New System.Drawing.Point(430, 167)
         Me.Button75.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button75.Name = "Button75"
-        Me.Button75.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button75.Size = New System.Drawing.Size(51, 24)
         Me.Button75.TabIndex = 1135
         Me.Button75.Text = "80"
         Me.Button75.UseVisualStyleBackColor = True
         '
         'Button76
         '
-        Me.Button76.Location = New System.Drawing.Point(376, regTestControl2)
+        Me.Button76.Location = New System.Drawing.Point(376, 167)
         Me.Button76.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button76.Name = "Button76"
-        Me.Button76.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button76.Size = New System.Drawing.Size(51, 24)
         Me.Button76.TabIndex = 1133
         Me.Button76.Text = "16"
         Me.Button76.UseVisualStyleBackColor = True
@@ -848,7 +848,7 @@ Partial Public Class MainForm
         Me.Button77.Location = New System.Drawing.Point(430, 139)
         Me.Button77.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button77.Name = "Button77"
-        Me.Button77.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button77.Size = New System.Drawing.Size(51, 24)
         Me.Button77.TabIndex = 1132
         Me.Button77.Text = "79"
         Me.Button77.UseVisualStyleBackColor = True
@@ -858,7 +858,7 @@ Partial Public Class MainForm
         Me.Button78.Location = New System.Drawing.Point(376, 139)
         Me.Button78.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button78.Name = "Button78"
-        Me.Button78.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button78.Size = New System.Drawing.Size(51, 24)
         Me.Button78.TabIndex = 1130
         Me.Button78.Text = "15"
         Me.Button78.UseVisualStyleBackColor = True
@@ -868,7 +868,7 @@ Partial Public Class MainForm
         Me.Button79.Location = New System.Drawing.Point(430, 111)
         Me.Button79.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button79.Name = "Button79"
-        Me.Button79.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button79.Size = New System.Drawing.Size(51, 24)
         Me.Button79.TabIndex = 1129
         Me.Button79.Text = "78"
         Me.Button79.UseVisualStyleBackColor = True
@@ -878,7 +878,7 @@ Partial Public Class MainForm
         Me.Button80.Location = New System.Drawing.Point(376, 111)
         Me.Button80.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button80.Name = "Button80"
-        Me.Button80.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button80.Size = New System.Drawing.Size(51, 24)
         Me.Button80.TabIndex = 1127
         Me.Button80.Text = "14"
         Me.Button80.UseVisualStyleBackColor = True
@@ -888,7 +888,7 @@ Partial Public Class MainForm
         Me.Button81.Location = New System.Drawing.Point(430, 83)
         Me.Button81.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button81.Name = "Button81"
-        Me.Button81.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button81.Size = New System.Drawing.Size(51, 24)
         Me.Button81.TabIndex = 1126
         Me.Button81.Text = "77"
         Me.Button81.UseVisualStyleBackColor = True
@@ -898,7 +898,7 @@ Partial Public Class MainForm
         Me.Button82.Location = New System.Drawing.Point(376, 83)
         Me.Button82.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button82.Name = "Button82"
-        Me.Button82.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button82.Size = New System.Drawing.Size(51, 24)
         Me.Button82.TabIndex = 1124
         Me.Button82.Text = "13"
         Me.Button82.UseVisualStyleBackColor = True
@@ -908,7 +908,7 @@ Partial Public Class MainForm
         Me.Button83.Location = New System.Drawing.Point(430, 56)
         Me.Button83.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button83.Name = "Button83"
-        Me.Button83.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button83.Size = New System.Drawing.Size(51, 24)
         Me.Button83.TabIndex = 1123
         Me.Button83.Text = "76"
         Me.Button83.UseVisualStyleBackColor = True
@@ -918,7 +918,7 @@ Partial Public Class MainForm
         Me.Button84.Location = New System.Drawing.Point(376, 56)
         Me.Button84.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button84.Name = "Button84"
-        Me.Button84.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button84.Size = New System.Drawing.Size(51, 24)
         Me.Button84.TabIndex = 1121
         Me.Button84.Text = "12"
         Me.Button84.UseVisualStyleBackColor = True
@@ -928,17 +928,17 @@ Partial Public Class MainForm
         Me.Button85.Location = New System.Drawing.Point(177, 361)
         Me.Button85.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button85.Name = "Button85"
-        Me.Button85.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button85.Size = New System.Drawing.Size(51, 24)
         Me.Button85.TabIndex = 1120
         Me.Button85.Text = "75"
         Me.Button85.UseVisualStyleBackColor = True
         '
         'Button86
         '
-        Me.Button86.Location = New System.Drawing.Point(regCurrentReadback2, 361)
+        Me.Button86.Location = New System.Drawing.Point(122, 361)
         Me.Button86.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button86.Name = "Button86"
-        Me.Button86.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button86.Size = New System.Drawing.Size(51, 24)
         Me.Button86.TabIndex = 1118
         Me.Button86.Text = "11"
         Me.Button86.UseVisualStyleBackColor = True
@@ -948,17 +948,17 @@ Partial Public Class MainForm
         Me.Button87.Location = New System.Drawing.Point(177, 333)
         Me.Button87.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button87.Name = "Button87"
-        Me.Button87.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button87.Size = New System.Drawing.Size(51, 24)
         Me.Button87.TabIndex = 1117
         Me.Button87.Text = "74"
         Me.Button87.UseVisualStyleBackColor = True
         '
         'Button88
         '
-        Me.Button88.Location = New System.Drawing.Point(regCurrentReadback2, 333)
+        Me.Button88.Location = New System.Drawing.Point(122, 333)
         Me.Button88.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button88.Name = "Button88"
-        Me.Button88.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button88.Size = New System.Drawing.Size(51, 24)
         Me.Button88.TabIndex = 1115
         Me.Button88.Text = "10"
         Me.Button88.UseVisualStyleBackColor = True
@@ -968,17 +968,17 @@ Partial Public Class MainForm
         Me.Button65.Location = New System.Drawing.Point(177, 307)
         Me.Button65.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button65.Name = "Button65"
-        Me.Button65.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button65.Size = New System.Drawing.Size(51, 24)
         Me.Button65.TabIndex = 1114
         Me.Button65.Text = "73"
         Me.Button65.UseVisualStyleBackColor = True
         '
         'Button66
         '
-        Me.Button66.Location = New System.Drawing.Point(regCurrentReadback2, 307)
+        Me.Button66.Location = New System.Drawing.Point(122, 307)
         Me.Button66.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button66.Name = "Button66"
-        Me.Button66.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button66.Size = New System.Drawing.Size(51, 24)
         Me.Button66.TabIndex = 1112
         Me.Button66.Text = "9"
         Me.Button66.UseVisualStyleBackColor = True
@@ -988,17 +988,17 @@ Partial Public Class MainForm
         Me.Button67.Location = New System.Drawing.Point(177, 279)
         Me.Button67.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button67.Name = "Button67"
-        Me.Button67.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button67.Size = New System.Drawing.Size(51, 24)
         Me.Button67.TabIndex = 1111
         Me.Button67.Text = "72"
         Me.Button67.UseVisualStyleBackColor = True
         '
         'Button68
         '
-        Me.Button68.Location = New System.Drawing.Point(regCurrentReadback2, 279)
+        Me.Button68.Location = New System.Drawing.Point(122, 279)
         Me.Button68.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button68.Name = "Button68"
-        Me.Button68.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button68.Size = New System.Drawing.Size(51, 24)
         Me.Button68.TabIndex = 1109
         Me.Button68.Text = "8"
         Me.Button68.UseVisualStyleBackColor = True
@@ -1008,17 +1008,17 @@ Partial Public Class MainForm
         Me.Button57.Location = New System.Drawing.Point(177, 251)
         Me.Button57.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button57.Name = "Button57"
-        Me.Button57.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button57.Size = New System.Drawing.Size(51, 24)
         Me.Button57.TabIndex = 1108
         Me.Button57.Text = "71"
         Me.Button57.UseVisualStyleBackColor = True
         '
         'Button58
         '
-        Me.Button58.Location = New System.Drawing.Point(regCurrentReadback2, 251)
+        Me.Button58.Location = New System.Drawing.Point(122, 251)
         Me.Button58.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button58.Name = "Button58"
-        Me.Button58.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button58.Size = New System.Drawing.Size(51, 24)
         Me.Button58.TabIndex = 1106
         Me.Button58.Text = "7"
         Me.Button58.UseVisualStyleBackColor = True
@@ -1028,17 +1028,17 @@ Partial Public Class MainForm
         Me.Button59.Location = New System.Drawing.Point(177, 223)
         Me.Button59.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button59.Name = "Button59"
-        Me.Button59.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button59.Size = New System.Drawing.Size(51, 24)
         Me.Button59.TabIndex = 1105
         Me.Button59.Text = "70"
         Me.Button59.UseVisualStyleBackColor = True
         '
         'Button60
         '
-        Me.Button60.Location = New System.Drawing.Point(regCurrentReadback2, 223)
+        Me.Button60.Location = New System.Drawing.Point(122, 223)
         Me.Button60.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button60.Name = "Button60"
-        Me.Button60.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button60.Size = New System.Drawing.Size(51, 24)
         Me.Button60.TabIndex = 1103
         Me.Button60.Text = "6"
         Me.Button60.UseVisualStyleBackColor = True
@@ -1048,37 +1048,37 @@ Partial Public Class MainForm
         Me.Button61.Location = New System.Drawing.Point(177, 195)
         Me.Button61.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button61.Name = "Button61"
-        Me.Button61.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button61.Size = New System.Drawing.Size(51, 24)
         Me.Button61.TabIndex = 1102
         Me.Button61.Text = "69"
         Me.Button61.UseVisualStyleBackColor = True
         '
         'Button62
         '
-        Me.Button62.Location = New System.Drawing.Point(regCurrentReadback2, 195)
+        Me.Button62.Location = New System.Drawing.Point(122, 195)
         Me.Button62.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button62.Name = "Button62"
-        Me.Button62.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button62.Size = New System.Drawing.Size(51, 24)
         Me.Button62.TabIndex = 1100
         Me.Button62.Text = "*5"
         Me.Button62.UseVisualStyleBackColor = True
         '
         'Button63
         '
-        Me.Button63.Location = New System.Drawing.Point(177, regTestControl2)
+        Me.Button63.Location = New System.Drawing.Point(177, 167)
         Me.Button63.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button63.Name = "Button63"
-        Me.Button63.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button63.Size = New System.Drawing.Size(51, 24)
         Me.Button63.TabIndex = 1099
         Me.Button63.Text = "68"
         Me.Button63.UseVisualStyleBackColor = True
         '
         'Button64
         '
-        Me.Button64.Location = New System.Drawing.Point(regCurrentReadback2, regTestControl2)
+        Me.Button64.Location = New System.Drawing.Point(122, 167)
         Me.Button64.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button64.Name = "Button64"
-        Me.Button64.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button64.Size = New System.Drawing.Size(51, 24)
         Me.Button64.TabIndex = 1097
         Me.Button64.Text = "*4"
         Me.Button64.UseVisualStyleBackColor = True
@@ -1088,17 +1088,17 @@ Partial Public Class MainForm
         Me.Button55.Location = New System.Drawing.Point(177, 139)
         Me.Button55.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button55.Name = "Button55"
-        Me.Button55.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button55.Size = New System.Drawing.Size(51, 24)
         Me.Button55.TabIndex = 1096
         Me.Button55.Text = "67"
         Me.Button55.UseVisualStyleBackColor = True
         '
         'Button56
         '
-        Me.Button56.Location = New System.Drawing.Point(regCurrentReadback2, 139)
+        Me.Button56.Location = New System.Drawing.Point(122, 139)
         Me.Button56.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button56.Name = "Button56"
-        Me.Button56.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button56.Size = New System.Drawing.Size(51, 24)
         Me.Button56.TabIndex = 1094
         Me.Button56.Text = "*3"
         Me.Button56.UseVisualStyleBackColor = True
@@ -1108,17 +1108,17 @@ Partial Public Class MainForm
         Me.Button42.Location = New System.Drawing.Point(177, 111)
         Me.Button42.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button42.Name = "Button42"
-        Me.Button42.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button42.Size = New System.Drawing.Size(51, 24)
         Me.Button42.TabIndex = 1093
         Me.Button42.Text = "66"
         Me.Button42.UseVisualStyleBackColor = True
         '
         'Button54
         '
-        Me.Button54.Location = New System.Drawing.Point(regCurrentReadback2, 111)
+        Me.Button54.Location = New System.Drawing.Point(122, 111)
         Me.Button54.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button54.Name = "Button54"
-        Me.Button54.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button54.Size = New System.Drawing.Size(51, 24)
         Me.Button54.TabIndex = 1091
         Me.Button54.Text = "*2"
         Me.Button54.UseVisualStyleBackColor = True
@@ -1128,17 +1128,17 @@ Partial Public Class MainForm
         Me.Button37.Location = New System.Drawing.Point(177, 83)
         Me.Button37.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button37.Name = "Button37"
-        Me.Button37.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button37.Size = New System.Drawing.Size(51, 24)
         Me.Button37.TabIndex = 1090
         Me.Button37.Text = "65"
         Me.Button37.UseVisualStyleBackColor = True
         '
         'Button38
         '
-        Me.Button38.Location = New System.Drawing.Point(regCurrentReadback2, 83)
+        Me.Button38.Location = New System.Drawing.Point(122, 83)
         Me.Button38.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button38.Name = "Button38"
-        Me.Button38.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button38.Size = New System.Drawing.Size(51, 24)
         Me.Button38.TabIndex = 1088
         Me.Button38.Text = "*1"
         Me.Button38.UseVisualStyleBackColor = True
@@ -1148,17 +1148,17 @@ Partial Public Class MainForm
         Me.Button36.Location = New System.Drawing.Point(177, 56)
         Me.Button36.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button36.Name = "Button36"
-        Me.Button36.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button36.Size = New System.Drawing.Size(51, 24)
         Me.Button36.TabIndex = 1087
         Me.Button36.Text = "64"
         Me.Button36.UseVisualStyleBackColor = True
         '
         'Button35
         '
-        Me.Button35.Location = New System.Drawing.Point(regCurrentReadback2, 56)
+        Me.Button35.Location = New System.Drawing.Point(122, 56)
         Me.Button35.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button35.Name = "Button35"
-        Me.Button35.Size = New System.Drawing.Size(51, numAddr)
+        Me.Button35.Size = New System.Drawing.Size(51, 24)
         Me.Button35.TabIndex = 1085
         Me.Button35.Text = "*0"
         Me.Button35.UseVisualStyleBackColor = True
@@ -1516,7 +1516,7 @@ Partial Public Class MainForm
         Me.Label22.AutoSize = True
         Me.Label22.Location = New System.Drawing.Point(369, 59)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(shadowOffset, 14)
+        Me.Label22.Size = New System.Drawing.Size(64, 14)
         Me.Label22.TabIndex = 10
         Me.Label22.Text = "Bus current"
         Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1545,7 +1545,7 @@ Partial Public Class MainForm
         Me.Label88.AutoSize = True
         Me.Label88.Location = New System.Drawing.Point(578, 105)
         Me.Label88.Name = "Label88"
-        Me.Label88.Size = New System.Drawing.Size(numAddr, 14)
+        Me.Label88.Size = New System.Drawing.Size(24, 14)
         Me.Label88.TabIndex = 1286
         Me.Label88.Text = "= V"
         Me.Label88.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1553,6 +1553,6 @@ Partial Public Class MainForm
         'Label46
         '
         Me.Label46.AutoSize = True
-        Me.Label46.Location = New System.Drawing.Point(578, regPwmDutyI2c)
+        Me.Label46.Location = New System.Drawing.Point(578, 81)
     End Sub
 End Class

@@ -93,7 +93,7 @@ Partial Class MainForm
         Me.Button227.Location = New System.Drawing.Point(1155, 172)
         Me.Button227.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button227.Name = "Button227"
-        Me.Button227.Size = New System.Drawing.Size(154, numAddr)
+        Me.Button227.Size = New System.Drawing.Size(154, 24)
         Me.Button227.TabIndex = 1344
         Me.Button227.Text = "Exit I2C mode"
         Me.Button227.UseVisualStyleBackColor = True
@@ -103,7 +103,7 @@ Partial Class MainForm
         Me.Button20.Location = New System.Drawing.Point(1155, 198)
         Me.Button20.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Button20.Name = "Button20"
-        Me.Button20.Size = New System.Drawing.Size(154, numAddr)
+        Me.Button20.Size = New System.Drawing.Size(154, 24)
         Me.Button20.TabIndex = 1343
         Me.Button20.Text = "Close FTDI"
         Me.Button20.UseVisualStyleBackColor = True

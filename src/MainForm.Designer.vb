@@ -1089,7 +1089,7 @@ Partial Class MainForm
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SelectPortToolStripMenuItem, Me.ConfigurationToolStripMenuItem, Me.TextSizeToolStripMenuItem, Me.ApplicationInfoToolStripMenuItem, Me.DisclaimerToolStripMenuItem, Me.HistoryToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
-        Me.MenuStrip1.Size = New System.Drawing.Size(1892, numAddr)
+        Me.MenuStrip1.Size = New System.Drawing.Size(1892, 24)
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
         '
