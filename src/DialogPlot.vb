@@ -202,6 +202,7 @@ Public Class DialogPlot
     'Saving as .png. Also has a correct crop.
     Private Sub SaveToPNGToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles SaveToPNGToolStripMenuItem.Click
         Dim result As Integer
+        Dim wasPaused As Boolean = pause
         pause = True 'pause the curve
 
         'Choosing where the image should be saved
@@ -212,9 +213,11 @@ Public Class DialogPlot
         result = SaveFileDialog1.ShowDialog()
         If Not result = Windows.Forms.DialogResult.Cancel Then
             ' save file...
-            TakeScreenShot(Me).Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Png)
+            Using shot As Bitmap = TakeScreenShot(Me)
+                shot.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Png)
+            End Using
         End If
-        pause = False ' Start curve again.
+        pause = wasPaused ' Start curve again, unless it was paused before.
     End Sub
 
     'Crops the output image so it won't show the menu bar.
@@ -236,6 +239,8 @@ Public Class DialogPlot
         Dim deltaY As Integer = cropOffset.Y - Me.Top + Me.MenuStrip1.Height
         Dim g As Graphics = Graphics.FromImage(croppedImage)
         g.DrawImage(fullImg, 0, 0, New Rectangle(deltaX, deltaY, croppedWidth, croppedHeight), GraphicsUnit.Pixel)
+        g.Dispose()
+        fullImg.Dispose()
         Return croppedImage
     End Function
 

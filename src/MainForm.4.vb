@@ -294,6 +294,7 @@ Partial Public Class MainForm
         Dim lngF As Double, lngN As Long, lngI As Double
         Dim strB As Long
 
+        n = Math.Round(n)
         If n = 0 Then
             CBin = CInt(0)
         Else
@@ -301,7 +302,7 @@ Partial Public Class MainForm
                 lngF = 2 ^ CLng(Math.Log(n) / Math.Log(2) + 0.1)
                 lngI = lngF
                 Do While lngI >= 1
-                    lngN = CLng(n / lngI)
+                    lngN = Fix(n / lngI)
                     strB = CStr(strB) & CStr(lngN)
                     n = n - lngI * lngN
                     lngI = lngI / 2
@@ -489,7 +490,7 @@ Partial Public Class MainForm
         Dim wid As Integer = (DoubleBufferPanel1.Width - 2 * radius)
         Dim hei As Integer = DoubleBufferPanel1.Height - 2 * radius
         Dim centerX As Integer = wid / 2 + radius
-        Dim centerY As Integer = wid / 2 + radius
+        Dim centerY As Integer = hei / 2 + radius
         'outer box:
         e.Graphics.DrawEllipse(penBlack, radius, radius, wid, hei)
         'pointer:

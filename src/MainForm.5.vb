@@ -53,7 +53,7 @@ Partial Public Class MainForm
             Dim x1, x2 As Int32
             x1 = Origin.X + (i) * xAxisLength3 / secondsF
             x2 = Origin.X + (i) * xAxisLength3 / secondsF
-            e.Graphics.DrawLine(axisPen, x1, Origin.Y + yAxisLength, x2, Origin.Y + yAxisLength - 4)
+            e.Graphics.DrawLine(axisPen, x1, Origin.Y + yAxisLength3, x2, Origin.Y + yAxisLength3 - 4)
         Next
         'graph data here...
         axisPen.Dispose()
@@ -255,7 +255,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub CheckBox72_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox72.CheckedChanged
-        If CheckOrMakeConnection() = False Then Exit Sub
+        If CheckBox72.Checked AndAlso CheckOrMakeConnection() = False Then Exit Sub
         If CheckBox72.Checked Then 'start
             writeReg(&HAC, 2, &H4000) 'enter RAM
             TabControl1.SelectedTab = TabPage17 'recently added

@@ -133,6 +133,17 @@ Public Class SettingsTests
                    form.CheckBox72.Checked = False
                    Assert.True(form.VibrationLockDetect_Enabled.Checked)
                    Assert.Equal(demand, UI.ReadWord(form, 17, shadow:=True))
+                   ' Stopped after the adapter is gone: the tabs are free again.
+                   form.CheckBox72.Checked = True
+                   form.SelectPortToolStripMenuItem.ShowDropDown()
+                   Dim disconnect = form.SelectPortToolStripMenuItem.DropDownItems(0)
+                   form.SelectPortToolStripMenuItem.HideDropDown()
+                   disconnect.PerformClick()
+                   form.CheckBox72.Checked = False
+                   form.TabControl1.SelectedTab = form.TabPage9
+                   Assert.Same(form.TabPage9, form.TabControl1.SelectedTab)
+                   UI.Connect(form)
+                   form.writeReg(&H51, 2, demand)
                End Sub)
     End Sub
 End Class

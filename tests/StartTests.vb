@@ -36,6 +36,14 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Sub CBinWritesBinaryDigits()
+        UI.Run(Sub(form)
+                   Assert.Equal("11", form.CBin(3))
+                   Assert.Equal("110", form.CBin(6))
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub SelectPortMenuOpensWithNoPortChosen()
         UI.Run(Sub(form)
                    UI.Connect(form)
