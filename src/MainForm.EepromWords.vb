@@ -21,42 +21,41 @@ Partial Public Class MainForm
         _ee6 = eedata(6)
         _ee7 = eedata(7)
 
-        ' These names give bit positions in word 8 only. Several are reused below for other words
-        ' and bits.
-        Dim value, b10, b11, b12, b13, b14 As Integer
+        ' Each bN holds bit N of the word being read. They are reused below for the same bits of
+        ' other words.
+        Dim value, b11, b12, b13, b14, b15 As Integer
 
         'EE8
         RatedSpeed.Value = (eedata(8)) And &H7FF
-        b10 = (eedata(8) >> 11) And &H1
-        b11 = (eedata(8) >> 12) And &H1
-        b12 = (eedata(8) >> 13) And &H1
-        b13 = (eedata(8) >> 14) And &H1
-        b14 = (eedata(8) >> 15) And &H1
+        b11 = (eedata(8) >> 11) And &H1
+        b12 = (eedata(8) >> 12) And &H1
+        b13 = (eedata(8) >> 13) And &H1
+        b14 = (eedata(8) >> 14) And &H1
+        b15 = (eedata(8) >> 15) And &H1
 
         ' A cleared bit selects the first option of each pair, and a set bit selects the second.
         ' update_shadow8 packs them back the same way.
-        SpeedControl_OpenLoop.Checked = b10 = 0
-        DigitalSpeedMode_PWM.Checked = b11 = 0
-        AccelRange_Low.Checked = b12 = 0
-        Direction_ACB.Checked = b13 = 0
-        PwmInputFreq_High.Checked = b14 = 0
-        SpeedControl_ClosedLoop.Checked = b10 <> 0
-        DigitalSpeedMode_Clock.Checked = b11 <> 0
-        AccelRange_High.Checked = b12 <> 0
-        Direction_ABC.Checked = b13 <> 0
-        PwmInputFreq_Low.Checked = b14 <> 0
+        SpeedControl_OpenLoop.Checked = b11 = 0
+        DigitalSpeedMode_PWM.Checked = b12 = 0
+        AccelRange_Low.Checked = b13 = 0
+        Direction_ACB.Checked = b14 = 0
+        PwmInputFreq_High.Checked = b15 = 0
+        SpeedControl_ClosedLoop.Checked = b11 <> 0
+        DigitalSpeedMode_Clock.Checked = b12 <> 0
+        AccelRange_High.Checked = b13 <> 0
+        Direction_ABC.Checked = b14 <> 0
+        PwmInputFreq_Low.Checked = b15 <> 0
 
         'EE9
         AccelerationAtStartup.Value = (eedata(9)) And &HFF
         MotorResistance.Value = (eedata(9) >> 8) And &HFF
 
         'EE10
-        Dim b0, b1 As Integer
-        ' Word 10 layout: bits 13-15 hold the startup current limit code (0..7), bit 12 (b0) the
-        ' RadioButtonA11/A12 pair, bit 11 (b1) the speed mode, and bits 0-10 the rated current.
+        ' Word 10 layout: bits 13-15 hold the startup current limit code (0..7), bit 12 (b12) the
+        ' RadioButtonA11/A12 pair, bit 11 (b11) the speed mode, and bits 0-10 the rated current.
         value = (eedata(10) >> 13) And &H7
-        b0 = (eedata(10) >> 12) And &H1
-        b1 = (eedata(10) >> 11) And &H1
+        b12 = (eedata(10) >> 12) And &H1
+        b11 = (eedata(10) >> 11) And &H1
 
         If value = 0 Then
             StartupCurrentLimit_2.Checked = True
@@ -76,59 +75,56 @@ Partial Public Class MainForm
             StartupCurrentLimit_1.Checked = True
         End If
 
-        ' b0 holds bit 12 and b1 holds bit 11. update_shadow10 writes them back to those same
-        ' positions.
-        RadioButtonA11.Checked = (b0 = 0)
-        RadioButtonA12.Checked = (b0 <> 0)
-        SpdMode_Digital.Checked = (b1 = 0)
-        SpdMode_Analog.Checked = (b1 <> 0)
+        ' update_shadow10 writes b12 and b11 back to the same positions.
+        RadioButtonA11.Checked = (b12 = 0)
+        RadioButtonA12.Checked = (b12 <> 0)
+        SpdMode_Digital.Checked = (b11 = 0)
+        SpdMode_Analog.Checked = (b11 <> 0)
 
         'EE10
         RatedCurrent.Value = (eedata(10)) And &H7FF
 
         'EE11
-        Dim b2, b3, b4, b5, b6, b7, b8, b9, value1, b15, b16 As Integer
-        b2 = (eedata(11) >> 0) And &H1
-        b3 = (eedata(11) >> 1) And &H1
-        b4 = (eedata(11) >> 2) And &H1
-        b5 = (eedata(11) >> 3) And &H1
-        b6 = (eedata(11) >> 4) And &H1
-        b7 = (eedata(11) >> 5) And &H1
-        b8 = (eedata(11) >> 6) And &H1
-        b9 = (eedata(11) >> 7) And &H1
-        ' b10, b11 and b14 are reassigned here. In word 11 they hold bits 8, 9 and 13, not the
-        ' bits their names suggest.
-        b10 = (eedata(11) >> 8) And &H1
-        b11 = (eedata(11) >> 9) And &H1
+        Dim b0, b1, b2, b3, b4, b5, b6, b7, b8, b9 As Integer
+        b0 = (eedata(11) >> 0) And &H1
+        b1 = (eedata(11) >> 1) And &H1
+        b2 = (eedata(11) >> 2) And &H1
+        b3 = (eedata(11) >> 3) And &H1
+        b4 = (eedata(11) >> 4) And &H1
+        b5 = (eedata(11) >> 5) And &H1
+        b6 = (eedata(11) >> 6) And &H1
+        b7 = (eedata(11) >> 7) And &H1
+        b8 = (eedata(11) >> 8) And &H1
+        b9 = (eedata(11) >> 9) And &H1
         ' Bits 10-11 form one two-bit startup mode code (0..3).
         value = (eedata(11) >> 10) And &H3
-        value1 = (eedata(11) >> 12) And &H1
-        b14 = (eedata(11) >> 13) And &H1
-        b15 = (eedata(11) >> 14) And &H1
-        b16 = (eedata(11) >> 15) And &H1
+        b12 = (eedata(11) >> 12) And &H1
+        b13 = (eedata(11) >> 13) And &H1
+        b14 = (eedata(11) >> 14) And &H1
+        b15 = (eedata(11) >> 15) And &H1
 
 
-        RadioButton35.Checked = b2 = 0
-        RadioButton27.Checked = b3 = 0
-        RadioButton10.Checked = b4 = 0
-        OpedDriveTestmode_Disabled.Checked = b5 = 0
-        RadioButton61.Checked = b6 = 0
-        DirectDriveAngle_Disabled.Checked = b7 = 0
-        MaxStartCurrent_Disabled.Checked = b8 = 0
-        CurrentControl_Disabled.Checked = b9 = 0
-        RadioButton77.Checked = b10 = 0
-        RadioButton79.Checked = b11 = 0
+        RadioButton35.Checked = b0 = 0
+        RadioButton27.Checked = b1 = 0
+        RadioButton10.Checked = b2 = 0
+        OpedDriveTestmode_Disabled.Checked = b3 = 0
+        RadioButton61.Checked = b4 = 0
+        DirectDriveAngle_Disabled.Checked = b5 = 0
+        MaxStartCurrent_Disabled.Checked = b6 = 0
+        CurrentControl_Disabled.Checked = b7 = 0
+        RadioButton77.Checked = b8 = 0
+        RadioButton79.Checked = b9 = 0
 
-        RadioButton34.Checked = b2 <> 0
-        RadioButton26.Checked = b3 <> 0
-        RadioButton9.Checked = b4 <> 0
-        OpedDriveTestmode_Enabled.Checked = b5 <> 0
-        RadioButton60.Checked = b6 <> 0
-        DirectDriveAngle_Enabled.Checked = b7 <> 0
-        MaxStartCurrent_Enabled.Checked = b8 <> 0
-        CurrentControl_Enabled.Checked = b9 <> 0
-        RadioButton76.Checked = b10 <> 0
-        RadioButton78.Checked = b11 <> 0
+        RadioButton34.Checked = b0 <> 0
+        RadioButton26.Checked = b1 <> 0
+        RadioButton9.Checked = b2 <> 0
+        OpedDriveTestmode_Enabled.Checked = b3 <> 0
+        RadioButton60.Checked = b4 <> 0
+        DirectDriveAngle_Enabled.Checked = b5 <> 0
+        MaxStartCurrent_Enabled.Checked = b6 <> 0
+        CurrentControl_Enabled.Checked = b7 <> 0
+        RadioButton76.Checked = b8 <> 0
+        RadioButton78.Checked = b9 <> 0
 
         If value = 0 Then
             StartupMode_6pulseIpd.Checked = True
@@ -140,61 +136,56 @@ Partial Public Class MainForm
             StartupMode_AlignGo.Checked = True
         End If
 
-        DelayStandbyUntilStationary_Disabled.Checked = value1 = 0
-        RadioButton75.Checked = b14 = 0
-        ExtendLockDetectMask_Disabled.Checked = b15 = 0
-        RadioButton69.Checked = b16 = 0
+        DelayStandbyUntilStationary_Disabled.Checked = b12 = 0
+        RadioButton75.Checked = b13 = 0
+        ExtendLockDetectMask_Disabled.Checked = b14 = 0
+        RadioButton69.Checked = b15 = 0
 
-        DelayStandbyUntilStationary_Enabled.Checked = value1 <> 0
-        RadioButton74.Checked = b14 <> 0
-        ExtendLockDetectMask_Enabled.Checked = b15 <> 0
-        RadioButton68.Checked = b16 <> 0
+        DelayStandbyUntilStationary_Enabled.Checked = b12 <> 0
+        RadioButton74.Checked = b13 <> 0
+        ExtendLockDetectMask_Enabled.Checked = b14 <> 0
+        RadioButton68.Checked = b15 <> 0
 
         'EE12
         '*******************************************************************
-        Dim b13_12, b15_14 As Integer
         PositionObserverP.Value = (eedata(12)) And &HFF
         ' Inductance uses bits 8-12 (0..31). Bit 14 of word 12 is not read here, and
         ' update_shadow12 always writes it as 0.
         MotorInductance.Value = (eedata(12) >> 8) And &H1F
-        ' Despite the name, this is bit 13 alone.
-        b13_12 = ((eedata(12) >> 13) And &H1)
-        If b13_12 = 0 Then
+        b13 = ((eedata(12) >> 13) And &H1)
+        If b13 = 0 Then
             OverSpeedFault_Disabled.Checked = True
         Else
             OverSpeedFault_Enabled.Checked = True
         End If
 
-        ' Despite the name, this is bit 15 alone.
-        b15_14 = (eedata(12) >> 15) And &H1
-        OpenWindowTestmode_Disabled.Checked = b15_14 = 0
-        OpenWindowTestmode_Enabled.Checked = b15_14 <> 0
+        b15 = (eedata(12) >> 15) And &H1
+        OpenWindowTestmode_Disabled.Checked = b15 = 0
+        OpenWindowTestmode_Enabled.Checked = b15 <> 0
 
         'EE13
-        Dim b7_6, b13_12_delayStart, b15_14_startUpLockDetect_cycle As Integer
+        Dim b13_12, b14_delayStart, b15_startUpLockDetect_cycle As Integer
 
         PositionObserverI.Value = eedata(13) And &HFF
         TrackBar13_DS.Value = (eedata(13) >> 8) And &HF
-        ' Despite the name, these are bits 12-13 (code 0..3). Bits 8-11 belong to TrackBar13_DS.
-        b7_6 = (eedata(13) >> 12) And &H3
-        If b7_6 = 0 Then
+        ' Bits 12-13 are a code 0..3. Bits 8-11 belong to TrackBar13_DS.
+        b13_12 = (eedata(13) >> 12) And &H3
+        If b13_12 = 0 Then
             RadioButton154.Checked = True
-        ElseIf b7_6 = 1 Then
+        ElseIf b13_12 = 1 Then
             RadioButton153.Checked = True
-        ElseIf b7_6 = 2 Then
+        ElseIf b13_12 = 2 Then
             RadioButton152.Checked = True
-        ElseIf b7_6 = 3 Then
+        ElseIf b13_12 = 3 Then
             RadioButton151.Checked = True
         End If
 
-        ' Despite the name, this is bit 14 alone.
-        b13_12_delayStart = (eedata(13) >> 14) And &H1
-        DelayStart_Disabled.Checked = b13_12_delayStart = 0
-        DelayStart_Enabled.Checked = b13_12_delayStart <> 0
-        ' Despite the name, this is bit 15 alone.
-        b15_14_startUpLockDetect_cycle = (eedata(13) >> 15) And &H1
-        RadioButton158.Checked = b15_14_startUpLockDetect_cycle = 0
-        RadioButton157.Checked = b15_14_startUpLockDetect_cycle <> 0
+        b14_delayStart = (eedata(13) >> 14) And &H1
+        DelayStart_Disabled.Checked = b14_delayStart = 0
+        DelayStart_Enabled.Checked = b14_delayStart <> 0
+        b15_startUpLockDetect_cycle = (eedata(13) >> 15) And &H1
+        RadioButton158.Checked = b15_startUpLockDetect_cycle = 0
+        RadioButton157.Checked = b15_startUpLockDetect_cycle <> 0
 
         'EE14
         Dim b4_fgMode, b5_singleOrDouble, b6_lockup_cycle, b7_BemfLockRestartCnt As Integer
@@ -453,15 +444,15 @@ Partial Public Class MainForm
         TrackBar36.Value = ((eedata(18) >> 0) And &HF)
         TrackBar35_DS.Value = ((eedata(18) >> 4) And &H3)
 
-        Dim _5_4_acqDuration As Integer
-        _5_4_acqDuration = (eedata(18) >> 6) And &H3
-        If _5_4_acqDuration = 0 Then
+        Dim _7_6_acqDuration As Integer
+        _7_6_acqDuration = (eedata(18) >> 6) And &H3
+        If _7_6_acqDuration = 0 Then
             RadioButton144.Checked = True
-        ElseIf _5_4_acqDuration = 1 Then
+        ElseIf _7_6_acqDuration = 1 Then
             RadioButton143.Checked = True
-        ElseIf _5_4_acqDuration = 2 Then
+        ElseIf _7_6_acqDuration = 2 Then
             RadioButton142.Checked = True
-        ElseIf _5_4_acqDuration = 3 Then
+        ElseIf _7_6_acqDuration = 3 Then
             RadioButton141.Checked = True
         End If
 
@@ -852,18 +843,18 @@ Partial Public Class MainForm
     End Sub
 
     Function eepromWord8() As Integer
-        Dim bit8_10, bit8_11, bit8_12, bit8_13, bit8_14 As Integer
+        Dim bit8_11, bit8_12, bit8_13, bit8_14, bit8_15 As Integer
 
-        bit8_10 = IIf(SpeedControl_OpenLoop.Checked, 0, 1)
-        bit8_11 = IIf(DigitalSpeedMode_PWM.Checked, 0, 1)
-        bit8_12 = IIf(AccelRange_Low.Checked, 0, 1)
-        bit8_13 = IIf(Direction_ACB.Checked, 0, 1)
-        bit8_14 = IIf(PwmInputFreq_High.Checked, 0, 1)
+        bit8_11 = IIf(SpeedControl_OpenLoop.Checked, 0, 1)
+        bit8_12 = IIf(DigitalSpeedMode_PWM.Checked, 0, 1)
+        bit8_13 = IIf(AccelRange_Low.Checked, 0, 1)
+        bit8_14 = IIf(Direction_ACB.Checked, 0, 1)
+        bit8_15 = IIf(PwmInputFreq_High.Checked, 0, 1)
 
         ' Bits 0-10 hold rated speed and bits 11-15 one flag each. Example: rated speed 1000 with
         ' only closed loop set gives 1000 + (1 << 11) = 3048 (0BE8). RatedSpeed is not masked, so
         ' it must stay within 0..2047.
-        Return RatedSpeed.Value + (bit8_10 << 11) + (bit8_11 << 12) + (bit8_12 << 13) + (bit8_13 << 14) + (bit8_14 << 15)
+        Return RatedSpeed.Value + (bit8_11 << 11) + (bit8_12 << 12) + (bit8_13 << 13) + (bit8_14 << 14) + (bit8_15 << 15)
     End Function
 
     Private Sub update_shadow9(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AccelerationAtStartup.ValueChanged, MotorResistance.ValueChanged
@@ -879,9 +870,9 @@ Partial Public Class MainForm
     End Sub
 
     Function eepromWord10() As Integer
-        Dim bit10_13_14_15, bit10_12, bit10_11 As Integer
+        Dim bit10_13_14_15, bit10_11, bit10_12 As Integer
 
-        bit10_11 = IIf(RadioButtonA11.Checked, 0, 1)
+        bit10_12 = IIf(RadioButtonA11.Checked, 0, 1)
 
         ' If StartupCurrentLimit_2 is checked, or no button is, the code is 0.
         If StartupCurrentLimit_1_4.Checked = True Then
@@ -902,11 +893,10 @@ Partial Public Class MainForm
             bit10_13_14_15 = 0
         End If
 
-        bit10_12 = IIf(SpdMode_Digital.Checked, 0, 1)
-        ' bit10_11 lands in bit 12 and bit10_12 in bit 11, matching parseEepromData. Example:
-        ' rated current 500, limit code 2 and the second speed mode give 500 + (1 << 11) + (2 <<
-        ' 13) = 18932, shown as 49F4.
-        Return RatedCurrent.Value + (bit10_12 << 11) + (bit10_11 << 12) + (bit10_13_14_15 << 13)
+        bit10_11 = IIf(SpdMode_Digital.Checked, 0, 1)
+        ' Bits 11 and 12 match parseEepromData. Example: rated current 500, limit code 2 and the
+        ' second speed mode give 500 + (1 << 11) + (2 << 13) = 18932, shown as 49F4.
+        Return RatedCurrent.Value + (bit10_11 << 11) + (bit10_12 << 12) + (bit10_13_14_15 << 13)
 
     End Function
 
@@ -973,23 +963,22 @@ Partial Public Class MainForm
 
     Function eepromWord13() As Integer
 
-        Dim bit13_7_6, bit13_13_12, bit13_15_14 As Integer
+        Dim bit13_13_12, bit13_14, bit13_15 As Integer
         ' If RadioButton154 is checked, or no button is, the code is 0.
         If RadioButton153.Checked = True Then
-            bit13_7_6 = 1
+            bit13_13_12 = 1
         ElseIf RadioButton152.Checked = True Then
-            bit13_7_6 = 2
+            bit13_13_12 = 2
         ElseIf RadioButton151.Checked = True Then
-            bit13_7_6 = 3
+            bit13_13_12 = 3
         Else
-            bit13_7_6 = 0
+            bit13_13_12 = 0
         End If
 
-        bit13_13_12 = IIf(DelayStart_Disabled.Checked, 0, 1)
-        bit13_15_14 = If(RadioButton158.Checked, 0, 1)
-        ' Fields go to bits 0-7, 8-11, 12-13, 14 and 15, matching the parse rather than the
-        ' variable names.
-        Return PositionObserverI.Value + (TrackBar13_DS.Value << 8) + (bit13_7_6 << 12) + (bit13_13_12 << 14) + (bit13_15_14 << 15)
+        bit13_14 = IIf(DelayStart_Disabled.Checked, 0, 1)
+        bit13_15 = If(RadioButton158.Checked, 0, 1)
+        ' Fields go to bits 0-7, 8-11, 12-13, 14 and 15, matching the parse.
+        Return PositionObserverI.Value + (TrackBar13_DS.Value << 8) + (bit13_13_12 << 12) + (bit13_14 << 14) + (bit13_15 << 15)
 
     End Function
 
@@ -1016,8 +1005,8 @@ Partial Public Class MainForm
 
     Function eepromWord15() As Integer
 
-        Dim bit15_0, bit15_1, bit15_3_2, bit15_6, bit15_7, bit15_11_8, bit15_13_12, bit15_14, bit15_12, bit15_13 As Integer
-        Dim bit14_safeBraking As Integer
+        Dim bit15_0, bit15_1, bit15_3_2, bit15_4, bit15_5, bit15_6, bit15_7, bit15_11_8, bit15_12, bit15_13 As Integer
+        Dim bit15_15_14 As Integer
         bit15_0 = If(RadioButton28.Checked, 0, 1)
         bit15_1 = If(RadioButton30.Checked, 0, 1)
         ' If no lock detect button is checked, the code stays 0.
@@ -1031,31 +1020,28 @@ Partial Public Class MainForm
             bit15_3_2 = 3
         End If
 
-        ' These names do not follow bit positions: bit15_6 goes to bit 4, bit15_7 to bit 5,
-        ' bit15_11_8 (soft off) to bit 6, bit15_13_12 (soft on) to bit 7, and bit15_14 (dead time)
-        ' to bits 8-11. The layout still matches parseEepromData.
-        bit15_6 = If(RadioButton54.Checked, 0, 1)
-        bit15_7 = If(RadioButton84.Checked, 0, 1)
-        bit15_11_8 = If(SoftOff_Enabled.Checked, 0, 1)
-        bit15_13_12 = If(SoftOn_Disabled.Checked, 0, 1)
+        bit15_4 = If(RadioButton54.Checked, 0, 1)
+        bit15_5 = If(RadioButton84.Checked, 0, 1)
+        bit15_6 = If(SoftOff_Enabled.Checked, 0, 1)
+        bit15_7 = If(SoftOn_Disabled.Checked, 0, 1)
         ' DeadTime is not masked, so it must stay within 0..15 to keep out of bits 12-15.
-        bit15_14 = DeadTime.Value
+        bit15_11_8 = DeadTime.Value
         bit15_12 = If(RadioButton52.Checked, 0, 1)
         bit15_13 = If(RadioButton82.Checked, 0, 1)
 
         If SafeBraking_1x.Checked Then
-            bit14_safeBraking = 0
+            bit15_15_14 = 0
         ElseIf SafeBraking_2x.Checked Then
-            bit14_safeBraking = 1
+            bit15_15_14 = 1
         ElseIf SafeBraking_4x.Checked Then
-            bit14_safeBraking = 2
+            bit15_15_14 = 2
         ElseIf SafeBraking_8x.Checked Then
-            bit14_safeBraking = 3
+            bit15_15_14 = 3
         End If
 
         ' Example: dead time 5 and safe braking 2x, with everything else cleared, gives (5 << 8) +
         ' (1 << 14) = 17664 (4500).
-        Return bit15_0 + (bit15_1 << 1) + (bit15_3_2 << 2) + (bit15_6 << 4) + (bit15_7 << 5) + (bit15_11_8 << 6) + (bit15_13_12 << 7) + (bit15_14 << 8) + (bit15_12 << 12) + (bit15_13 << 13) + (bit14_safeBraking << 14)
+        Return bit15_0 + (bit15_1 << 1) + (bit15_3_2 << 2) + (bit15_4 << 4) + (bit15_5 << 5) + (bit15_6 << 6) + (bit15_7 << 7) + (bit15_11_8 << 8) + (bit15_12 << 12) + (bit15_13 << 13) + (bit15_15_14 << 14)
     End Function
 
 
