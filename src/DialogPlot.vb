@@ -13,7 +13,7 @@ Public Class DialogPlot
     Dim ticksToUse As Long = 0
     Dim pause As Boolean = False
 
-    Private Sub Form1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub DialogPlot_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Dim penAxis As New Pen(Color.FromArgb(255, 0, 0, 0), 2) 'Axis
         Dim penGridLine As New Pen(Color.FromArgb(255, 220, 220, 220), 1) 'Grid lines
 
@@ -58,7 +58,7 @@ Public Class DialogPlot
         penGridLine.Dispose()
 
         'Calculate data to be displayed.
-        Dim pautaScale As Double = (-seconds * 1000) / xAxisLength 'How many ms each xAxis pixel represents.
+        Dim msPerPixel As Double = (-seconds * 1000) / xAxisLength 'How many ms each xAxis pixel represents.
 
         ' While paused, ticksToUse stays frozen, so ms does not advance and the curves neither
         ' scroll nor lose points.
@@ -81,14 +81,14 @@ Public Class DialogPlot
                 ' Index 0 holds the newest point and numPoints - 1 the oldest, so trimming only
                 ' lowers the count and never moves data.
                 Dim xOldestInTime As Long = MainForm.dataPoints(iPlot, MainForm.numPoints(iPlot) - 1).X
-                Dim dayNowXOldest As Long = ms - xOldestInTime
+                Dim msSinceOldest As Long = ms - xOldestInTime
 
                 'Entferne die alte Datapointe nur wenn sie zu alt sind.
-                While ((xOldestInTime = 0) Or (dayNowXOldest > seconds * 1000))
+                While ((xOldestInTime = 0) Or (msSinceOldest > seconds * 1000))
                     MainForm.numPoints(iPlot) -= 1
                     If (MainForm.numPoints(iPlot) <= 0) Then Exit While
                     xOldestInTime = MainForm.dataPoints(iPlot, MainForm.numPoints(iPlot) - 1).X
-                    dayNowXOldest = ms - xOldestInTime
+                    msSinceOldest = ms - xOldestInTime
                 End While
 
                 ' DrawLines needs at least two points, so a trace trimmed below two is skipped for
@@ -96,10 +96,10 @@ Public Class DialogPlot
                 If MainForm.numPoints(iPlot) >= 2 Then
                     Dim myPoints(0 To MainForm.numPoints(iPlot) - 1) As Point
                     For i As Integer = 0 To MainForm.numPoints(iPlot) - 1
-                        ' pautaScale is negative, so a point's age in ms moves it left from the
+                        ' msPerPixel is negative, so a point's age in ms moves it left from the
                         ' right edge. For example, 20 s over 704 px gives about -28.4 ms per
                         ' pixel, so a point 10000 ms old lands 352 px left of the edge.
-                        xPoint = Origin.X + xAxisLength + ((ms - MainForm.dataPoints(iPlot, i).X) / pautaScale)
+                        xPoint = Origin.X + xAxisLength + ((ms - MainForm.dataPoints(iPlot, i).X) / msPerPixel)
                         If iPlot = 0 Then
                             ' yMaxVar1 and yMaxVar2 only ever take values above 1, so these
                             ' divisions never divide by zero. Values are then clamped into the
@@ -141,7 +141,7 @@ Public Class DialogPlot
     End Sub
 
 
-    Private Sub DialogGauge_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub DialogPlot_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ThickerLinesToolStripMenuItem.Checked = GetSetting(MainForm.appCompany, MainForm.appName, "Thick", False)
         NumericUpDown1.Text = GetSetting(MainForm.appCompany, MainForm.appName, "Seconds", 20).ToString
 
@@ -151,7 +151,7 @@ Public Class DialogPlot
         Label7.Select()
     End Sub
 
-    Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub DialogPlot_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         SaveSetting(MainForm.appCompany, MainForm.appName, "Thick", ThickerLinesToolStripMenuItem.Checked)
         SaveSetting(MainForm.appCompany, MainForm.appName, "Seconds", Val(NumericUpDown1.Text))
 
@@ -188,7 +188,7 @@ Public Class DialogPlot
     End Sub
 
     'Changing the size of the main form
-    Private Sub DialogGauge_Size(sender As Object, e As System.EventArgs) Handles MyBase.Shown, Me.Resize
+    Private Sub DialogPlot_Resize(sender As Object, e As System.EventArgs) Handles MyBase.Shown, Me.Resize
         ' The lengths come from the outer window size, so they include the border and title bar.
         xAxisLength = Me.Width - Origin.X - 25
         yAxisLength = Me.Height - Origin.Y - 75

@@ -463,7 +463,7 @@ Partial Public Class MainForm
         Return True
     End Function
 
-    ''' <summary>Speed counts to Hz, as timerSS_Tick and TrackBar4_Scroll convert them.</summary>
+    ''' <summary>Speed counts to Hz, as timerSS_Tick and RatedSpeed_ValueChanged convert them.</summary>
     Function toHz(ByVal counts As Integer) As Double
         Return counts / Double.Parse(SpeedRatio.Text, Globalization.CultureInfo.InvariantCulture)
     End Function

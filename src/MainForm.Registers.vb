@@ -68,12 +68,10 @@ Partial Public Class MainForm
                 ' Offline reads take the value HexToDecimal gives for TextBox62 and repeat it
                 ' big-endian in every 3-byte group. For 0x123456 the buffer becomes 12 34 56 12 34
                 ' 56 …, so a 1-byte read returns 0x12 and a 2-byte read returns 0x1234.
-                For Each datum As Byte In dataBuf
-                    For index As Integer = 2 To dataBuf.Length - 1 Step 3
-                        dataBuf(index - 2) = ((HexToDecimal(TextBox62.Text)) >> 16) And &HFF
-                        dataBuf(index - 1) = ((HexToDecimal(TextBox62.Text)) >> 8) And &HFF
-                        dataBuf(index) = ((HexToDecimal(TextBox62.Text)) >> 0) And &HFF
-                    Next
+                For index As Integer = 2 To dataBuf.Length - 1 Step 3
+                    dataBuf(index - 2) = (HexToDecimal(TextBox62.Text) >> 16) And &HFF
+                    dataBuf(index - 1) = (HexToDecimal(TextBox62.Text) >> 8) And &HFF
+                    dataBuf(index) = HexToDecimal(TextBox62.Text) And &HFF
                 Next
             End If
 
@@ -230,7 +228,7 @@ Partial Public Class MainForm
         End Select
     End Function
 
-    Friend Sub MainForm_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MessageConsole_DS.KeyPress
+    Friend Sub MessageConsole_DS_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MessageConsole_DS.KeyPress
         Dim c As Char = e.KeyChar
         ' Space toggles PWM_Button1, and + and - change the scale one step.
         If (c = " ") Then
@@ -423,7 +421,7 @@ Partial Public Class MainForm
                 writeEE(_writeAddrEE, _writeDataEE)
             End If
         Else
-            MsgBox("Please enter an EEPROM address between 0 and " & 23.ToString)
+            MsgBox("Please enter an EEPROM address between 0 and 23")
         End If
     End Sub
 
@@ -444,7 +442,7 @@ Partial Public Class MainForm
                 writeReg(_writeAddrEEs, 2, _writeDataEEs)
             End If
         Else
-            MsgBox("Please enter an EEPROM address between 0 and " & 23.ToString)
+            MsgBox("Please enter an EEPROM address between 0 and 23")
         End If
     End Sub
 
@@ -460,7 +458,7 @@ Partial Public Class MainForm
                 readDataEE.Text = readEE(Val(readAddrEE.Text)).ToString
             End If
         Else
-            MsgBox("Please enter an EEPROM address between 0 and " & 23.ToString)
+            MsgBox("Please enter an EEPROM address between 0 and 23")
         End If
     End Sub
 
@@ -475,7 +473,7 @@ Partial Public Class MainForm
                 readDataEE.Text = readReg(Val(readAddrEE.Text) + shadowOffset, 2).ToString
             End If
         Else
-            MsgBox("Please enter an EEPROM address between 0 and " & 23.ToString)
+            MsgBox("Please enter an EEPROM address between 0 and 23")
         End If
     End Sub
 

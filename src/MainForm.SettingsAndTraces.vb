@@ -33,7 +33,7 @@ Partial Public Class MainForm
         Label124.Text = "= " + TrackBar13_DS.Value.ToString
     End Sub
 
-    Private Sub TrackBar12_Scroll(sender As Object, e As EventArgs) Handles IpdCurrentThreshold.ValueChanged, SenseResistor.ValueChanged
+    Private Sub IpdCurrentThreshold_ValueChanged(sender As Object, e As EventArgs) Handles IpdCurrentThreshold.ValueChanged, SenseResistor.ValueChanged
         ' 0.015625 is 1/64 per step. For example, threshold 64 with sense 37 (10 mohms) gives
         ' 1/14.45/10*1000 = 6.92 A. A sense of 0 yields a non-finite value, not an exception.
         Label67.Text = "= " + (IpdCurrentThreshold.Value * 0.015625 / 14.45 / (SenseResistor.Value / 3.7) * 1000).ToString("0.00") + " A"
@@ -43,7 +43,7 @@ Partial Public Class MainForm
         Label37.Text = "= " + TrackBar8_DS.Value.ToString
     End Sub
 
-    Private Sub TrackBar4_Scroll(sender As Object, e As EventArgs) Handles RatedSpeed.ValueChanged, PolePairs.TextChanged
+    Private Sub RatedSpeed_ValueChanged(sender As Object, e As EventArgs) Handles RatedSpeed.ValueChanged, PolePairs.TextChanged
         ' SpeedRatio is parsed with invariant culture, so it needs '.' as the decimal point, and a
         ' non-number throws FormatException. For example, speed 1000, ratio 2 and 4 pole pairs
         ' give 500 Hz, 7500 RPM, and an over-speed limit above 1000 Hz.
@@ -52,19 +52,19 @@ Partial Public Class MainForm
         Label239.Text = "Over-speed fault" + vbCrLf + "> " + (2 * RatedSpeed.Value / Double.Parse(SpeedRatio.Text, Globalization.CultureInfo.InvariantCulture)).ToString("0.0") + " Hz" + vbCrLf + "(2x the rated speed)"
     End Sub
 
-    Private Sub TrackBar5_Scroll(sender As Object, e As EventArgs) Handles AccelerationAtStartup.ValueChanged, AccelRange_High.CheckedChanged
+    Private Sub AccelerationAtStartup_ValueChanged(sender As Object, e As EventArgs) Handles AccelerationAtStartup.ValueChanged, AccelRange_High.CheckedChanged
         ' One step is 3.2 Hz/s in the high range and 0.05 Hz/s in the low range, 64 times less. So
         ' 10 steps give 32.00 or 0.50.
         If AccelRange_High.Checked Then Label115.Text = "= " + (AccelerationAtStartup.Value * 3.2).ToString("0.00") + " Hz/s" Else Label115.Text = "= " + (AccelerationAtStartup.Value * 0.05).ToString("0.00") + " Hz/s"
     End Sub
 
-    Private Sub TrackBar7_Scroll(sender As Object, e As EventArgs) Handles MotorResistance.ValueChanged, TextBox8_DS.TextChanged
+    Private Sub MotorResistance_ValueChanged(sender As Object, e As EventArgs) Handles MotorResistance.ValueChanged, TextBox8_DS.TextChanged
         ' updateResistorRatioTB writes TextBox8_DS, so sense resistor and rated voltage changes
         ' reach this label through its TextChanged event. Val returns 0 for empty text.
         Label119.Text = "= " + (MotorResistance.Value / Val(TextBox8_DS.Text)).ToString("0.00") + " ohms"
     End Sub
 
-    Private Sub TrackBar11_Scroll(sender As Object, e As EventArgs) Handles RatedCurrent.ValueChanged
+    Private Sub RatedCurrent_ValueChanged(sender As Object, e As EventArgs) Handles RatedCurrent.ValueChanged
         updateFormCurrentReferences()
     End Sub
 
@@ -125,7 +125,7 @@ Partial Public Class MainForm
     End Function
 
 
-    Private Sub TrackBar15_Scroll(sender As Object, e As EventArgs) Handles SenseResistor.ValueChanged
+    Private Sub SenseResistor_ValueChanged(sender As Object, e As EventArgs) Handles SenseResistor.ValueChanged
         ' Here the slider is read as Value/3.7 mohms, so 37 shows 10.0 mohms.
         Dim senseResistance As Double = SenseResistor.Value / 3.7
         Label171.Text = "= " + senseResistance.ToString("0.0") + " mohms"
@@ -135,7 +135,7 @@ Partial Public Class MainForm
         updateViRatioTB()
     End Sub
 
-    Private Sub TrackBar26_Scroll(sender As Object, e As EventArgs) Handles RatedVoltage.ValueChanged
+    Private Sub RatedVoltage_ValueChanged(sender As Object, e As EventArgs) Handles RatedVoltage.ValueChanged
         ' Volts are Value/5, so 120 gives 24.0 V.
         Label175.Text = "= " + (50 * RatedVoltage.Value / 250).ToString("0.0") + " V"
         updateViRatioTB()
@@ -150,20 +150,20 @@ Partial Public Class MainForm
         Label177.Text = "= " + TrackBar27_DS.Value.ToString
     End Sub
 
-    Private Sub TrackBar29_Scroll(sender As Object, e As EventArgs) Handles SlightMoveControlDemand.ValueChanged
+    Private Sub SlightMoveControlDemand_ValueChanged(sender As Object, e As EventArgs) Handles SlightMoveControlDemand.ValueChanged
         ' The value starts at 2.4 % and adds 3.2 % per step, so 10 gives 34.4 %.
         Label189.Text = "= " + (2.4 + SlightMoveControlDemand.Value * 3.2).ToString + " %"
     End Sub
 
-    Private Sub TrackBar30_Scroll(sender As Object, e As EventArgs) Handles CissFalling.ValueChanged
+    Private Sub CissFalling_ValueChanged(sender As Object, e As EventArgs) Handles CissFalling.ValueChanged
         Label187.Text = "= " + CissFalling.Value.ToString
     End Sub
 
-    Private Sub TrackBar14_Scroll(sender As Object, e As EventArgs) Handles CissRising.ValueChanged
+    Private Sub CissRising_ValueChanged(sender As Object, e As EventArgs) Handles CissRising.ValueChanged
         Label299.Text = "= " + CissRising.Value.ToString
     End Sub
 
-    Private Sub TrackBar32_Scroll(sender As Object, e As EventArgs) Handles SpeedResponseTimeConstant_FreqToRPM.ValueChanged, DigitalSpeedMode_Clock.CheckedChanged, PolePairs.TextChanged
+    Private Sub SpeedResponseTimeConstant_FreqToRPM_ValueChanged(sender As Object, e As EventArgs) Handles SpeedResponseTimeConstant_FreqToRPM.ValueChanged, DigitalSpeedMode_Clock.CheckedChanged, PolePairs.TextChanged
         ' In clock mode the slider means RPM/Hz = Value/pole pairs; otherwise it means seconds =
         ' Value/15. The pole-pair check also catches empty text, for which Val gives 0.
         If Not DigitalSpeedMode_Clock.Checked Then
@@ -296,7 +296,7 @@ Partial Public Class MainForm
 
         n = Math.Round(n)
         If n = 0 Then
-            CBin = CInt(0)
+            CBin = "0"
         Else
             If n > 0 Then
                 lngF = 2 ^ CLng(Math.Log(n) / Math.Log(2) + 0.1)
@@ -338,7 +338,7 @@ Partial Public Class MainForm
     ''' A fixed offset of 53 is subtracted, so 78 gives 25.
     ''' </summary>
     Function getDegC(ByVal num) As Integer
-        Return CInt(CDbl(num - 53))
+        Return CInt(num - 53)
     End Function
 
     ''' <summary>
@@ -346,7 +346,7 @@ Partial Public Class MainForm
     ''' uncheck, so one handler per group covers both choices. Panel29 is enabled only for digital
     ''' mode with PWM.
     ''' </summary>
-    Private Sub RadioButton206_CheckedChanged(sender As Object, e As EventArgs) Handles SpeedControl_OpenLoop.CheckedChanged, DigitalSpeedMode_PWM.CheckedChanged, SpdMode_Digital.CheckedChanged
+    Private Sub SpeedMode_CheckedChanged(sender As Object, e As EventArgs) Handles SpeedControl_OpenLoop.CheckedChanged, DigitalSpeedMode_PWM.CheckedChanged, SpdMode_Digital.CheckedChanged
 
         If SpdMode_Analog.Checked Then
             Panel98.Enabled = False
@@ -373,7 +373,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub RadioButton208_CheckedChanged(sender As Object, e As EventArgs) Handles BrakeMode_WhenSafe.CheckedChanged
+    Private Sub BrakeMode_WhenSafe_CheckedChanged(sender As Object, e As EventArgs) Handles BrakeMode_WhenSafe.CheckedChanged
         If BrakeMode_WhenSafe.Checked Then
             Panel16.Enabled = True
         Else
@@ -381,7 +381,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub RadioButton67_CheckedChanged(sender As Object, e As EventArgs) Handles StartupMode_6pulseIpd.CheckedChanged, StartupMode_AlignGo.CheckedChanged, StartupMode_2pulseIpd.CheckedChanged, StartupMode_SlightMove.CheckedChanged
+    Private Sub StartupMode_CheckedChanged(sender As Object, e As EventArgs) Handles StartupMode_6pulseIpd.CheckedChanged, StartupMode_AlignGo.CheckedChanged, StartupMode_2pulseIpd.CheckedChanged, StartupMode_SlightMove.CheckedChanged
         ' The IPD tab is found by its text. It is disabled only in align-and-go startup.
         For Each tab As TabPage In TabControl1.TabPages
             If tab.Text = "IPD" Then tab.Enabled = Not StartupMode_AlignGo.Checked
@@ -396,10 +396,10 @@ Partial Public Class MainForm
         Panel90.Enabled = StartupMode_SlightMove.Checked
     End Sub
 
-    Private Sub RadioButton149_CheckedChanged(sender As Object, e As EventArgs) Handles DigitalSpeedMode_Clock.CheckedChanged
+    Private Sub DigitalSpeedMode_Clock_CheckedChanged(sender As Object, e As EventArgs) Handles DigitalSpeedMode_Clock.CheckedChanged
         If DigitalSpeedMode_Clock.Checked Then
             ' Checking closed loop unchecks open loop if it was set, which reruns the panel logic
-            ' in RadioButton206_CheckedChanged. Panel97 stays disabled while clock mode is on.
+            ' in SpeedMode_CheckedChanged. Panel97 stays disabled while clock mode is on.
             SpeedControl_ClosedLoop.Checked = True
             Panel97.Enabled = False
         Else
@@ -424,9 +424,7 @@ Partial Public Class MainForm
     ''' </summary>
     Sub write166()
         If CheckOrMakeConnection() Then
-            Dim d As Integer = 0
-            d += 16
-            writeReg(regTestControl1, 2, d)
+            writeReg(regTestControl1, 2, 16)
         End If
     End Sub
 
@@ -596,16 +594,16 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub Button118_Click(sender As Object, e As EventArgs) Handles Button118.Click
-        ' Cache slots numAddr and 23 are filled from registers 144 and 143 before read143 displays
+        ' Cache slots 24 and 23 are filled from registers 144 and 143 before read143 displays
         ' them.
-        longRead(numAddr) = readReg(144, 2)
+        longRead(24) = readReg(144, 2)
         longRead(23) = readReg(143, 2)
         read143()
     End Sub
 
     Sub read143()
         Dim d As Integer = 0
-        d = longRead(numAddr)
+        d = longRead(24)
         TextBox35.Text = "0x" + d.ToString("X4") + ", " + d.ToString
         If adapterOK Then
             ref144 = d

@@ -124,7 +124,7 @@ Partial Public Class MainForm
         Add(path, False)
     End Sub
 
-    Private Sub RadioButtonA4_CheckedChanged(sender As Object, e As EventArgs) Handles Direction_ABC.CheckedChanged
+    Private Sub Direction_ABC_CheckedChanged(sender As Object, e As EventArgs) Handles Direction_ABC.CheckedChanged
         ' Only outputs B and C trade places between directions. A keeps the 1312 and 1315 labels.
         If Direction_ABC.Checked Then
             r1310.Text = "Output B low"
@@ -172,7 +172,7 @@ Partial Public Class MainForm
             ' For example, a readback of 200 with SpeedRatio 1 and PolePairs 4 gives 60 * 200 / 1
             ' / 4 = 3000. SpeedRatio is parsed with the invariant culture, so it needs a dot as
             ' decimal separator and throws on text that is not a number.
-            Dim DSval As Double = CDbl(60 * readReg(regSpeedReadback, 2)) / Double.Parse(SpeedRatio.Text, System.Globalization.CultureInfo.InvariantCulture) / Val(PolePairs.Text)
+            Dim DSval As Double = 60 * readReg(regSpeedReadback, 2) / Double.Parse(SpeedRatio.Text, System.Globalization.CultureInfo.InvariantCulture) / Val(PolePairs.Text)
             ' Both limits are exclusive, and Val gives 0 for text it cannot read.
             If DSval > Val(TextBoxMin_DS.Text) And DSval < Val(TextBoxMax_DS.Text) Then
                 successfuls += 1
@@ -191,11 +191,11 @@ Partial Public Class MainForm
         TimerSS.Enabled = True
     End Sub
 
-    Private Sub TrackBarOn_ValueChanged(sender As Object, e As EventArgs) Handles OnTime_DS.ValueChanged
+    Private Sub OnTime_DS_ValueChanged(sender As Object, e As EventArgs) Handles OnTime_DS.ValueChanged
         LabelONTIME.Text = "= " + OnTime_DS.Value.ToString + " s"
     End Sub
 
-    Private Sub TrackBarOff_ValueChanged(sender As Object, e As EventArgs) Handles OffTime_DS.ValueChanged
+    Private Sub OffTime_DS_ValueChanged(sender As Object, e As EventArgs) Handles OffTime_DS.ValueChanged
         LabelOT.Text = "= " + OffTime_DS.Value.ToString + " s"
     End Sub
 
