@@ -1,7 +1,3 @@
-Imports System.Drawing.Imaging
-Imports System.IO
-Imports System.IO.Ports
-
 Public Class DialogPlot
 
     Private Origin As New Point(40, 40) 'The upper left corner of the plot area; the axes are drawn from here.

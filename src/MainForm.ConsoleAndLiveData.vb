@@ -1,7 +1,6 @@
 Imports System.IO.Ports
 
 Partial Public Class MainForm
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' The plot's three lines (speed, current, Q current): newest point at index 0, savedPoints + 1

@@ -1,5 +1,4 @@
 Partial Class MainForm
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents PictureBox1 As PictureBox
     Friend WithEvents SaveFileDialog1 As SaveFileDialog

@@ -1,8 +1,4 @@
-Imports System.Threading
-Imports System.IO.Ports.SerialPort
-
 Partial Public Class MainForm
-    Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart3()

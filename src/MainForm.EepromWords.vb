@@ -1,9 +1,4 @@
-Imports System.IO.Ports
-
-
 Partial Public Class MainForm
-    Inherits Form
-
 
     ''' <summary>
     ''' Splits the configuration words at indices 0-23 into controls. Words 0-7 and 23 are kept only

@@ -1,5 +1,4 @@
 Partial Class MainForm
-    Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart2()

@@ -1,7 +1,6 @@
 Imports System.Threading
 
 Partial Public Class MainForm
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' The shadow copy of register N sits at N + 64; for example, EEPROM address 23 maps to

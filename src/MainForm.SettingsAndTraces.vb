@@ -1,9 +1,7 @@
 Option Explicit On
-Imports Microsoft.VisualBasic.Strings
 Imports System.Math
 Imports System.IO
 Partial Public Class MainForm
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Each call removes one point from every listed font and scales the form by 1/1.1. A font at 1

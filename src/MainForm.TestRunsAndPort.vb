@@ -1,9 +1,5 @@
-Imports System.Threading
 Imports System.IO.Ports
-Imports System.Math
-Imports System.Windows.Forms.Application
 Partial Public Class MainForm
-    Inherits System.Windows.Forms.Form
 
     Const regSpeedReadback As Integer = &H78
     Const regPwmDutyI2c As Integer = &H51

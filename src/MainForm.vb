@@ -1,9 +1,7 @@
-Imports System.Drawing.Drawing2D
 Imports System.IO.Ports
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class MainForm
-    Inherits System.Windows.Forms.Form
 
     Friend formName, appCompany, appName As String
     Private history As String
