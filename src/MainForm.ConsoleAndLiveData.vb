@@ -252,14 +252,14 @@ Partial Public Class MainForm
                     manualData16, manualData17, manualData18, manualData19, manualData20, manualData21, manualData22, manualData23}
         ' The live-data block, registers regSpeedReadback (120) to regTemperature (156).
         ReDim longRead(regTemperature - regSpeedReadback)
-        ReDim dataPoints2(savedPoints2)
-        ReDim dataPoints4(savedPoints4)
-        ReDim buttC(13)
-        seconds2 = 10
-        seconds4 = 10
+        ReDim angleDataPoints(angleSavedPoints)
+        ReDim lockDataPoints(lockSavedPoints)
+        ReDim cissButtonsChecked(13)
+        angleSeconds = 10
+        lockSeconds = 10
         startMs = Now.Ticks / 10000
-        startMs2 = startMs
-        startMs4 = startMs
+        angleStartMs = startMs
+        lockStartMs = startMs
         ' The files hold no other default words than the form as designed.
         defaultData = generateEepromData()
         openFileName = "<no filename specified>"

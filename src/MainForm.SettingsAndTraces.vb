@@ -437,7 +437,7 @@ Partial Public Class MainForm
         TextBox28.Text = "0x" + d.ToString("X4") + ", " + d.ToString
         If adapterOK Then
             angle = d
-            addPoint2(angle)
+            addAnglePoint(angle)
             DoubleBufferPanel1.Refresh()
             Dim d2 As Integer
             d = readReg(151, 2)
@@ -471,7 +471,7 @@ Partial Public Class MainForm
             TextBox28.Text = "0x" + d.ToString("X4") + ", " + d.ToString
             If adapterOK Then
                 angle = d
-                addPoint2(angle)
+                addAnglePoint(angle)
                 DoubleBufferPanel1.Refresh()
             End If
         End If
@@ -505,17 +505,17 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' This uses the same history scheme as addPoint, for the angle series, so dataPoints2 needs at
-    ''' least 2001 entries.
+    ''' This uses the same history scheme as addPoint, for the angle series, so angleDataPoints
+    ''' needs at least 2001 entries.
     ''' </summary>
-    Sub addPoint2(ByVal data As Integer)
+    Sub addAnglePoint(ByVal data As Integer)
         For i As Integer = 2000 To 1 Step -1
-            dataPoints2(i) = dataPoints2(i - 1)
+            angleDataPoints(i) = angleDataPoints(i - 1)
         Next
-        Dim deltaT As Double = Now.Ticks / 10000 - startMs2   'store new data elapsed ms
-        dataPoints2(0) = New Point(deltaT, data)    'store new data
-        numPoints2 += 1
-        If numPoints2 > 2000 Then numPoints2 -= 2
+        Dim deltaT As Double = Now.Ticks / 10000 - angleStartMs   'store new data elapsed ms
+        angleDataPoints(0) = New Point(deltaT, data)    'store new data
+        angleNumPoints += 1
+        If angleNumPoints > 2000 Then angleNumPoints -= 2
         DoubleBufferPanel2.Refresh()
     End Sub
 
@@ -525,9 +525,9 @@ Partial Public Class MainForm
         yAxisLength = DoubleBufferPanel2.Height - Origin.Y - 3
         Dim penBlack As New Pen(Color.FromArgb(255, 0, 0, 0), 2)
         Dim penLtGray As New Pen(Color.FromArgb(255, 220, 220, 220), 1)
-        Dim numGridLinesX As Integer = seconds2
+        Dim numGridLinesX As Integer = angleSeconds
         ' This is the grid step in seconds, rounded to even: 10 gives 2, 20 gives 2, 30 gives 4.
-        ' seconds2 must be at least 1, since it is also a divisor below.
+        ' angleSeconds must be at least 1, since it is also a divisor below.
         Dim d As Integer = (5 + numGridLinesX) / 10
         e.Graphics.DrawLine(penBlack, Origin.X, Origin.Y, Origin.X, Origin.Y + yAxisLength)
         e.Graphics.DrawLine(penBlack, Origin.X, Origin.Y + yAxisLength, Origin.X + xAxisLength, Origin.Y + yAxisLength)
@@ -555,33 +555,33 @@ Partial Public Class MainForm
         Next
         penBlack.Dispose()
         penLtGray.Dispose()
-        ' A negative ms-per-pixel value puts newer points further right. With seconds2 = 10 and a
-        ' 500 px axis it is -20, so a point 2000 ms old lands 100 px left of the right edge.
-        Dim timeFactor As Double = -seconds2 * 1000 / xAxisLength 'ms per pixel
+        ' A negative ms-per-pixel value puts newer points further right. With angleSeconds = 10
+        ' and a 500 px axis it is -20, so a point 2000 ms old lands 100 px left of the right edge.
+        Dim timeFactor As Double = -angleSeconds * 1000 / xAxisLength 'ms per pixel
         ticksToUse = Now.Ticks
-        Dim dt As Long = CType(ticksToUse / 10000 - startMs2, Long)
+        Dim dt As Long = CType(ticksToUse / 10000 - angleStartMs, Long)
         lastPaintMs = dt
-        If numPoints2 < 2 Then Exit Sub
-        Dim lastTime As Long = dataPoints2(numPoints2 - 1).X
+        If angleNumPoints < 2 Then Exit Sub
+        Dim lastTime As Long = angleDataPoints(angleNumPoints - 1).X
         Dim ts2 As Long = dt - lastTime
         ' Points are dropped from the old end while they fall outside the window or still have
         ' time 0, the default of an unfilled slot. Only the count shrinks; the array itself is
         ' left as it is.
-        Do While lastTime = 0 Or ts2 > seconds2 * 1000
-            numPoints2 -= 1
-            If numPoints2 <= 0 Then Exit Do
-            lastTime = dataPoints2(numPoints2 - 1).X
+        Do While lastTime = 0 Or ts2 > angleSeconds * 1000
+            angleNumPoints -= 1
+            If angleNumPoints <= 0 Then Exit Do
+            lastTime = angleDataPoints(angleNumPoints - 1).X
             ts2 = dt - lastTime
         Loop
         Dim x As Integer
         Dim y As Integer
-        If numPoints2 < 2 Then Exit Sub
-        Dim points(numPoints2 - 1) As Point
-        For i As Integer = 0 To (numPoints2 - 1)
-            x = Origin.X + xAxisLength + ((dt - dataPoints2(i).X) / timeFactor)
+        If angleNumPoints < 2 Then Exit Sub
+        Dim points(angleNumPoints - 1) As Point
+        For i As Integer = 0 To (angleNumPoints - 1)
+            x = Origin.X + xAxisLength + ((dt - angleDataPoints(i).X) / timeFactor)
             ' Values 0 to 359 span the full axis height, as for an angle in degrees. Anything
             ' outside that range is clamped to the axis.
-            y = Origin.Y + yAxisLength - CInt(dataPoints2(i).Y * yAxisLength / 359)
+            y = Origin.Y + yAxisLength - CInt(angleDataPoints(i).Y * yAxisLength / 359)
             If y < Origin.Y Then y = Origin.Y Else If y > Origin.Y + yAxisLength Then y = Origin.Y + yAxisLength
             points(i) = New Point(x, y)
         Next
@@ -608,19 +608,19 @@ Partial Public Class MainForm
             d = longRead(23)
             TextBox36.Text = "0x" + d.ToString("X4") + ", " + d.ToString
             If adapterOK Then
-                addPoint3(d)
+                addLockPoint(d)
             End If
         End If
     End Sub
 
-    Sub addPoint3(ByVal data As Integer)
+    Sub addLockPoint(ByVal data As Integer)
         For i As Integer = 2000 To 1 Step -1
-            dataPoints4(i) = dataPoints4(i - 1)
+            lockDataPoints(i) = lockDataPoints(i - 1)
         Next
-        Dim deltaT As Double = Now.Ticks / 10000 - startMs4   'store new data elapsed ms
-        dataPoints4(0) = New Point(deltaT, data)    'store new data
-        numPoints4 += 1
-        If numPoints4 > 2000 Then numPoints4 -= 2
+        Dim deltaT As Double = Now.Ticks / 10000 - lockStartMs   'store new data elapsed ms
+        lockDataPoints(0) = New Point(deltaT, data)    'store new data
+        lockNumPoints += 1
+        If lockNumPoints > 2000 Then lockNumPoints -= 2
         DoubleBufferPanel7.Refresh()
     End Sub
 

@@ -6,50 +6,50 @@ Partial Public Class MainForm
 
     Private Sub DoubleBufferPanel7_Paint(sender As Object, e As PaintEventArgs) Handles DoubleBufferPanel7.Paint
         'style
-        xAxisLength3 = DoubleBufferPanel7.Width - Origin.X - 3
-        yAxisLength3 = DoubleBufferPanel7.Height - Origin.Y - 3
+        lockXAxisLength = DoubleBufferPanel7.Width - Origin.X - 3
+        lockYAxisLength = DoubleBufferPanel7.Height - Origin.Y - 3
         Dim axisPen As New Pen(Color.FromArgb(255, 0, 0, 0), 2) 'black, thick
         Dim gridPen As New Pen(Color.FromArgb(255, 220, 220, 220), 1) 'grey
         Dim gridPenRed As New Pen(Color.FromArgb(255, 220, 50, 50), 1) 'red-ish
 
         'draw axes
-        Dim secondsF As Integer = seconds4
+        Dim secondsF As Integer = lockSeconds
         ' Aims for about ten ticks. The Double result is rounded to even on assignment, so 30 s
         ' gives 4 (from 3.5) and 20 s gives 2 (from 2.5).
         Dim notchX As Integer = ((5 + secondsF) / 10) 'step between tick marks (on x axis)
 
-        e.Graphics.DrawLine(axisPen, Origin.X, Origin.Y, Origin.X, Origin.Y + yAxisLength3)
-        e.Graphics.DrawLine(axisPen, Origin.X, Origin.Y + yAxisLength3, Origin.X + xAxisLength3, Origin.Y + yAxisLength3)
+        e.Graphics.DrawLine(axisPen, Origin.X, Origin.Y, Origin.X, Origin.Y + lockYAxisLength)
+        e.Graphics.DrawLine(axisPen, Origin.X, Origin.Y + lockYAxisLength, Origin.X + lockXAxisLength, Origin.Y + lockYAxisLength)
         'draw value guidelines + y axis labels
         For i As Integer = 0 To 8
             Dim y1, y2 As Int32
-            y1 = Origin.Y + i * yAxisLength3 / 8
-            y2 = Origin.Y + (i) * yAxisLength3 / 8
+            y1 = Origin.Y + i * lockYAxisLength / 8
+            y2 = Origin.Y + (i) * lockYAxisLength / 8
             If ((i = 1) Or (i = 7)) Then ' red lines for min and max rpm
-                e.Graphics.DrawLine(gridPenRed, Origin.X + xAxisLength3, y1, Origin.X, y2)
+                e.Graphics.DrawLine(gridPenRed, Origin.X + lockXAxisLength, y1, Origin.X, y2)
             Else
-                e.Graphics.DrawLine(gridPen, Origin.X + xAxisLength3, y1, Origin.X, y2)
+                e.Graphics.DrawLine(gridPen, Origin.X + lockXAxisLength, y1, Origin.X, y2)
             End If
         Next
         'draw x tick marks
         For i As Integer = secondsF To 1 Step -notchX
             Dim x1, x2 As Int32
-            x1 = Origin.X + i * xAxisLength3 / secondsF
-            x2 = Origin.X + i * xAxisLength3 / secondsF
-            e.Graphics.DrawLine(gridPen, x1, Origin.Y + yAxisLength3, x2, Origin.Y)
+            x1 = Origin.X + i * lockXAxisLength / secondsF
+            x2 = Origin.X + i * lockXAxisLength / secondsF
+            e.Graphics.DrawLine(gridPen, x1, Origin.Y + lockYAxisLength, x2, Origin.Y)
         Next
         'draw tick marks on axes
         For i As Integer = 0 To 7 Step 1
             Dim y1, y2 As Int32
-            y1 = Origin.Y + i * yAxisLength3 / 8
-            y2 = Origin.Y + i * yAxisLength3 / 8
+            y1 = Origin.Y + i * lockYAxisLength / 8
+            y2 = Origin.Y + i * lockYAxisLength / 8
             e.Graphics.DrawLine(axisPen, Origin.X + 4, y1, Origin.X, y2)
         Next
         For i As Integer = secondsF To 1 Step -notchX
             Dim x1, x2 As Int32
-            x1 = Origin.X + (i) * xAxisLength3 / secondsF
-            x2 = Origin.X + (i) * xAxisLength3 / secondsF
-            e.Graphics.DrawLine(axisPen, x1, Origin.Y + yAxisLength3, x2, Origin.Y + yAxisLength3 - 4)
+            x1 = Origin.X + (i) * lockXAxisLength / secondsF
+            x2 = Origin.X + (i) * lockXAxisLength / secondsF
+            e.Graphics.DrawLine(axisPen, x1, Origin.Y + lockYAxisLength, x2, Origin.Y + lockYAxisLength - 4)
         Next
         'graph data here...
         axisPen.Dispose()
@@ -59,48 +59,48 @@ Partial Public Class MainForm
         ' Negative so that older samples fall to the left of the right edge. For example, 10 s
         ' across 500 px gives -20 ms per pixel, and a sample 1000 ms old is drawn 50 px left of
         ' the edge.
-        Dim millisecondsPerPixel As Double = -1 * seconds4 * 1000 / xAxisLength3
+        Dim millisecondsPerPixel As Double = -1 * lockSeconds * 1000 / lockXAxisLength
         ticksToUse = System.DateTime.Now.Ticks
-        Dim currentMs As Long = (ticksToUse / 10000) - startMs4
-        lastPaintMs3 = currentMs
+        Dim currentMs As Long = (ticksToUse / 10000) - lockStartMs
+        lockLastPaintMs = currentMs
         Dim lastMs As Long
-        If (numPoints4 >= 2) Then
-            lastMs = dataPoints4(numPoints4 - 1).X
+        If (lockNumPoints >= 2) Then
+            lastMs = lockDataPoints(lockNumPoints - 1).X
             ' Drops trailing entries that are unset (X = 0) or older than the visible window.
-            ' numPoints4 is shared state, so discarded points stay gone for later paints.
-            While (lastMs = 0) Or ((currentMs - lastMs) > seconds4 * 1000)
-                numPoints4 -= 1
-                If numPoints4 <= 0 Then Exit While
-                lastMs = dataPoints4(numPoints4 - 1).X
+            ' lockNumPoints is shared state, so discarded points stay gone for later paints.
+            While (lastMs = 0) Or ((currentMs - lastMs) > lockSeconds * 1000)
+                lockNumPoints -= 1
+                If lockNumPoints <= 0 Then Exit While
+                lastMs = lockDataPoints(lockNumPoints - 1).X
             End While
             'calculate x,y for each point to draw a path of lines
-            If (numPoints4 >= 2) Then 'we might have thrown away all but 1 point above
-                Dim pathPoints(numPoints4 - 1) As Point
+            If (lockNumPoints >= 2) Then 'we might have thrown away all but 1 point above
+                Dim pathPoints(lockNumPoints - 1) As Point
                 Dim xp As Int32
                 Dim yp As Int32
-                For i As Integer = 0 To (numPoints4 - 1) Step 1
+                For i As Integer = 0 To (lockNumPoints - 1) Step 1
                     'x, convert ms to pixels:
-                    xp = Origin.X + xAxisLength3 + ((currentMs - dataPoints4(i).X) / millisecondsPerPixel)
+                    xp = Origin.X + lockXAxisLength + ((currentMs - lockDataPoints(i).X) / millisecondsPerPixel)
                     'y, scale the value to the plot height:
                     If (ref144 = 0) Then
                         ' A zero reference would divide by zero, so every point is pinned to the
                         ' bottom axis instead.
-                        yp = Origin.Y + yAxisLength3
+                        yp = Origin.Y + lockYAxisLength
                     Else
                         ' Maps a reading so that ref144/2 lands on the lower red guideline and
                         ' 2*ref144 on the upper one. For example, with ref144 = 1000 a value of
                         ' 500 sits 1/8 of the height above the bottom and 2000 sits 7/8 up. Values
                         ' outside 250..2250 are clamped to the plot edges below.
-                        yp = Origin.Y + yAxisLength3 - Math.Round(yAxisLength3 * (((dataPoints4(i).Y) / ref144 / 2) - 1 / 8))
+                        yp = Origin.Y + lockYAxisLength - Math.Round(lockYAxisLength * (((lockDataPoints(i).Y) / ref144 / 2) - 1 / 8))
                         If (yp < Origin.Y) Then
                             yp = Origin.Y
-                        ElseIf (yp > (Origin.Y + yAxisLength3)) Then
-                            yp = Origin.Y + yAxisLength3
+                        ElseIf (yp > (Origin.Y + lockYAxisLength)) Then
+                            yp = Origin.Y + lockYAxisLength
                         End If
                     End If
                     pathPoints(i) = New Point(xp, yp)
                 Next
-                Dim drawingPen As New Pen(Color.FromArgb(255, 10, 10, 250), CType(lineWidth3, Single))
+                Dim drawingPen As New Pen(Color.FromArgb(255, 10, 10, 250), CType(lockLineWidth, Single))
                 e.Graphics.DrawLines(drawingPen, pathPoints) ' draw the line
                 drawingPen.Dispose()
             End If
@@ -255,24 +255,24 @@ Partial Public Class MainForm
         If CheckBox72.Checked Then 'start
             writeReg(&HAC, 2, &H4000) 'enter RAM
             TabControl1.SelectedTab = TabPage17 'recently added
-            butt = {StartupLockDetect_5deg, StartupLockDetect_Disabled, StartupLockDetect_13deg, StartupLockDetect_9deg,
+            cissButtons = {StartupLockDetect_5deg, StartupLockDetect_Disabled, StartupLockDetect_13deg, StartupLockDetect_9deg,
                     BemfLockDetectFilter_Robust, BemfLockDetectFilter_LockDisabled,
                     BemfLockDetectFilter_Sensitive, BemfLockDetectFilter_Medium,
                     RadioButton60, RadioButton61,
                     OverSpeedFault_Enabled, OverSpeedFault_Disabled,
                     VibrationLockDetect_Disabled, VibrationLockDetect_Enabled}
-            ' The indices here and in the restore loop rely on the order of butt. Reordering the
-            ' list changes which buttons are forced and restored.
+            ' The indices here and in the restore loop rely on the order of cissButtons. Reordering
+            ' the list changes which buttons are forced and restored.
             For c = 0 To 13
-                buttC(c) = butt(c).Checked
+                cissButtonsChecked(c) = cissButtons(c).Checked
             Next
             ' RadioButton.PerformClick does nothing unless the button can be selected, which is
             ' why the tab holding these buttons is shown before the clicks.
-            butt(1).PerformClick() 'offset
-            butt(5).PerformClick() 'bemf
-            butt(9).PerformClick()
-            butt(12).PerformClick()
-            butt(11).PerformClick()
+            cissButtons(1).PerformClick() 'offset
+            cissButtons(5).PerformClick() 'bemf
+            cissButtons(9).PerformClick()
+            cissButtons(12).PerformClick()
+            cissButtons(11).PerformClick()
             TabControl1.SelectedTab = TabPage20 'recently added
             ' Read before the &H300 write so the stop path can put the previous duty back.
             savePWM = readReg(regPwmDutyI2c, 2) 'recently added
@@ -291,7 +291,7 @@ Partial Public Class MainForm
             For c = 0 To 13
                 ' Only the buttons that were checked are clicked, which restores each radio
                 ' group's previous choice.
-                If buttC(c) Then butt(c).PerformClick()
+                If cissButtonsChecked(c) Then cissButtons(c).PerformClick()
             Next
             TabControl1.SelectedTab = TabPage20
             writeReg(regPwmDutyI2c, 2, savePWM) 'recently added

@@ -64,28 +64,28 @@ Partial Public Class MainForm
     Private lastPaintMs As Long
     Private lineWidth As Object
     Private ticksToUse As Long
-    Private seconds2 As Integer
-    Private Const savedPoints2 As Integer = 2000
-    Private startMs2 As Double
-    Private dataPoints2() As Point
-    Private numPoints2 As Integer
+    Private angleSeconds As Integer
+    Private Const angleSavedPoints As Integer = 2000
+    Private angleStartMs As Double
+    Private angleDataPoints() As Point
+    Private angleNumPoints As Integer
     Private ref144 As Integer
-    Private xAxisLength3, yAxisLength3 As Integer
+    Private lockXAxisLength, lockYAxisLength As Integer
     Private seconds3 As Integer
-    Private lastPaintMs3 As Long
-    Private lineWidth3 As Object
+    Private lockLastPaintMs As Long
+    Private lockLineWidth As Object
     Private ticksToUse3 As Long
-    Private seconds4 As Integer
-    Private Const savedPoints4 As Integer = 2000
-    Private startMs4 As Double
-    Private dataPoints4() As Point
-    Private numPoints4 As Integer
+    Private lockSeconds As Integer
+    Private Const lockSavedPoints As Integer = 2000
+    Private lockStartMs As Double
+    Private lockDataPoints() As Point
+    Private lockNumPoints As Integer
     Private starts, successfuls As Integer
     Private mask() As String
     Private first2 As Boolean
     Private savePWM As Integer
-    Private butt() As RadioButton
-    Private buttC() As Boolean
+    Private cissButtons() As RadioButton
+    Private cissButtonsChecked() As Boolean
     Private preventChange As Boolean
     Private myHashes As Hashtable
     Private FileNo As Integer
